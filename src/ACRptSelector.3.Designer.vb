@@ -1,0 +1,4 @@
+Partial Class ACRptSelector
+    Inherits System.Windows.Forms.Form
+
+End Class

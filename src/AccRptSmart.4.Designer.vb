@@ -1,0 +1,4 @@
+Partial Class AccRptSmart
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class MenueRetailFrm
+    Inherits System.Windows.Forms.Form
+
+End Class

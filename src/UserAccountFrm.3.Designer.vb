@@ -1,0 +1,4 @@
+Partial Class UserAccountFrm
+    Inherits System.Windows.Forms.Form
+
+End Class
