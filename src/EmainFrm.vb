@@ -8,6 +8,7 @@ Public Class EmainFrm
     End Sub
 
     Private Sub EmailFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ErgDatasTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         Me.ErgDatasTableAdapter.Fill(Me.RPDataDataSet.ErgDatas)
         ' Fill loads the existing rows, then AddNew starts a fresh row that every bound text box
         ' edits, so Done inserts a new record.

@@ -127,8 +127,8 @@ Partial Public Class Form1
 
     Private Sub AccountsHeadReviewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AccountsHeadReviewToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor 'System.Windows.Forms.Cursor
-        HeadReviewFrm.MdiParent = Me
-        HeadReviewFrm.Show()
+        AllHeadFrm.MdiParent = Me
+        AllHeadFrm.Show()
         MenueRetailFrm.AnalysisPnl.Visible = False
         MenueRetailFrm.LogoPnl.Visible = True
         Me.Cursor = Cursors.Default

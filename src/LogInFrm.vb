@@ -17,6 +17,67 @@ Partial Public Class LogInFrm
     Friend WithEvents MainSingleDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents RPDBVersionLabel1 As System.Windows.Forms.Label
     Friend WithEvents BlinkMsgTimer As System.Windows.Forms.Timer
+    Dim drag As Boolean
+    Dim mousex As Integer
+    Dim mousey As Integer
+
+    Private Sub LogInFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        UserSingleTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        ErgDatasTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        SavePasswordTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        DBVerTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        MainSingleTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.UserSingleTableAdapter.Fill(Me.RPDataDataSet.UserSingle)
+        Me.ErgDatasTableAdapter.Fill(Me.RPDataDataSet.ErgDatas)
+        Me.SavePasswordTableAdapter.Fill(Me.RPDataDataSet.SavePassword)
+        Me.DBVerTableAdapter.Fill(Me.RPDataDataSet.DBVer)
+        Me.MainSingleTableAdapter.Fill(Me.RPDataDataSet.MainSingle)
+        Try
+            Me.RegData2018TableAdapter.Fill(Me.QuarotixDataSet.RegData2018)
+            Me.LicenBank2018TableAdapter.Fill(Me.QuarotixDataSet.LicenBank2018)
+            Me.BlockSysIDTableAdapter.Fill(Me.QuarotixDataSet.BlockSysID)
+            ServerStatus.Text = "Online"
+        Catch
+            ServerStatus.Text = "Offline"
+        End Try
+        lblCpuIds.Text = CpuId()
+        lblSystemSerialNumbers.Text = SystemSerialNumber()
+        pcname.Text = My.Computer.Name
+        SystemCode.Text = lblCpuIds.Text & lblSystemSerialNumbers.Text
+        YearlyToday.Value = Today
+        If PsvSvTickTextBox.Text = "yes" Then
+            TextBox1.Text = SvPasswordTextBox.Text
+            CheckBox1.Checked = True
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseMove
+        If drag Then
+            Me.Top = Windows.Forms.Cursor.Position.Y - mousey
+            Me.Left = Windows.Forms.Cursor.Position.X - mousex
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseDown
+        drag = True
+        mousex = Windows.Forms.Cursor.Position.X - Me.Left
+        mousey = Windows.Forms.Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
+        drag = False
+        Me.Refresh()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        End
+    End Sub
+
+    Private Sub UserSingleBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles UserSingleBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.UserSingleBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
+    End Sub
 
     Private Sub LogInFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ErgDatasBindingSource.Filter = "RGSysid = '" & SystemCode.Text & "'"
@@ -272,7 +333,7 @@ Partial Public Class LogInFrm
         Return cpuInfo
     End Function
 
-    Private Sub BlinkingTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub BlinkingTimer_Tick(sender As Object, e As EventArgs) Handles BlinkingTimer.Tick
         If RegBtn.ForeColor = Color.Red Then
             RegBtn.ForeColor = Color.White
         Else
@@ -376,7 +437,7 @@ Partial Public Class LogInFrm
         End If
     End Sub
 
-    Private Sub ChatBtn_Click(sender As Object, e As EventArgs)
+    Private Sub ChatBtn_Click(sender As Object, e As EventArgs) Handles ChatBtn.Click
         If LoadingFrm.BrandName.Text = "Business Plus" Then
             System.Diagnostics.Process.Start("https://tawk.to/chat/TAWK_PROPERTY_ID_PLACEHOLDER_1/default")
         Else
@@ -385,7 +446,7 @@ Partial Public Class LogInFrm
         End If
     End Sub
 
-    Private Sub BlinkMsgTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub BlinkMsgTimer_Tick(sender As Object, e As EventArgs) Handles BlinkMsgTimer.Tick
         If RGPerMsgLabel2.ForeColor = Color.Red Then
             RGPerMsgLabel2.ForeColor = Color.Black
         Else

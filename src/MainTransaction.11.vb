@@ -173,14 +173,14 @@ L0:
 
 
             FormStrip.Visible = False
-            BillSettleFrm.MdiParent = Form1
+            BillWiseRpt.MdiParent = Form1
             ' On first show, the settlement form's Load runs before the fields below are set.
-            BillSettleFrm.Show()
-            BillSettleFrm.SetVcTxt.Text = TittleHead.Text
-            BillSettleFrm.SetVcNoTxt.Text = VcNoMain.Text
+            BillWiseRpt.Show()
+            BillWiseRpt.SetVcTxt.Text = TittleHead.Text
+            BillWiseRpt.SetVcNoTxt.Text = VcNoMain.Text
             ' The settlement form gets the net amount as displayed, so the totals must already be
             ' worked out.
-            BillSettleFrm.RcptAmt.Text = BillAmountNet.Text
+            BillWiseRpt.RcptAmt.Text = BillAmountNet.Text
         Else
             FormStrip.Visible = False
             MsgBox("Bill Wise Settlement allowes    Sales Return, Purchase Return, Receipt, Payment, And Journal")

@@ -916,7 +916,7 @@ NoInDiscDone:
 
 
         If e.KeyCode = Keys.F9 Then
-            Button7_Click(sender, e)
+            Button7_Click_1(sender, e)
         End If
 
 

@@ -514,8 +514,8 @@ Partial Public Class MenueRetailFrm
     ''' </summary>
     Private Sub CusReviewBtn_Click(sender As Object, e As EventArgs) Handles CusReviewBtn.Click
         Me.Cursor = Cursors.WaitCursor
-        HeadReviewFrm.MdiParent = Form1
-        HeadReviewFrm.Show()
+        AllHeadFrm.MdiParent = Form1
+        AllHeadFrm.Show()
         AnalysisPnl.Visible = False
         LogoPnl.Visible = True
         Me.Cursor = Cursors.Default

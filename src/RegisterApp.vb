@@ -1,5 +1,6 @@
 Public Class RegisterApp
     Private Sub RegisterApp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ErgDatasTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         Me.ErgDatasTableAdapter.Fill(Me.RPDataDataSet.ErgDatas)
         Me.LicenBank2018TableAdapter.Fill(Me.QuarotixDataSet.LicenBank2018)
         Me.RegData2018TableAdapter.Fill(Me.QuarotixDataSet.RegData2018)

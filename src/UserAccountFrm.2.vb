@@ -3,6 +3,21 @@ Imports System
 Partial Public Class UserAccountFrm
     Inherits System.Windows.Forms.Form
 
+    Private Sub UserAccountFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.UserPermissionsTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.UserSingleTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.LedgerMasterTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.MainTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.MainSingleTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.PmrRcptMainTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.UserPermissionsTableAdapter.Fill(Me.RPDataDataSet.UserPermissions)
+        Me.UserSingleTableAdapter.Fill(Me.RPDataDataSet.UserSingle)
+        Me.LedgerMasterTableAdapter.Fill(Me.RPDataDataSet.LedgerMaster)
+        Me.MainTableAdapter.Fill(Me.RPDataDataSet.Main)
+        Me.MainSingleTableAdapter.Fill(Me.RPDataDataSet.MainSingle)
+        Me.PmrRcptMainTableAdapter.Fill(Me.RPDataDataSet.PmrRcptMain)
+    End Sub
+
     'Update permissions
     Private Sub ViewReport_Click(sender As Object, e As EventArgs) Handles ViewReport.Click
         ' Form1's permissions are narrowed to this user and the voucher named in HeddNameLabel.

@@ -1,0 +1,59 @@
+Public Class ApplicationSettingsFrm
+
+    Dim drag As Boolean
+    Dim mousex As Integer
+    Dim mousey As Integer
+
+    Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel2.MouseMove
+        If drag Then
+            Me.Top = Cursor.Position.Y - mousey
+            Me.Left = Cursor.Position.X - mousex
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel2.MouseDown
+        drag = True
+        mousex = Cursor.Position.X - Me.Left
+        mousey = Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
+        drag = False
+        Me.Refresh()
+    End Sub
+
+    Private Sub ApplicationSettingsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ApplicationSettingsTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.ApplicationSettingsTableAdapter.Fill(Me.RPDataDataSet.ApplicationSettings)
+    End Sub
+
+    Private Sub ApplicationSettingsFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        RectangleShape2.Width = Me.Width
+        RectangleShape2.Height = Me.Height
+        RectangleShape2.Left = 0
+        RectangleShape2.Top = 0
+        ' The permission row is chosen by user name and TittleHead's text.
+        Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Replace(Form1.UserLabel.Text, "'", "''") & "'and PerVoucher ='" & TittleHead.Text & "'"
+        If Form1.PerViewTextBox.Text = "Block" Then
+            BeginInvoke(New MethodInvoker(AddressOf Close))
+            MsgBox("User Permission Denied")
+        End If
+    End Sub
+
+    Private Sub SaveBtn_Click(sender As Object, e As EventArgs) Handles SaveBtn.Click
+        If Form1.PerEditTextBox.Text = "Block" Then
+            MsgBox("User Permission Denied")
+            Exit Sub
+        End If
+        Me.Validate()
+        Me.ApplicationSettingsBindingSource.EndEdit()
+        Me.ApplicationSettingsTableAdapter.Update(Me.RPDataDataSet)
+        ' Form1 holds the copy that every form reads, filled only in its Load.
+        Form1.ApplicationSettingsTableAdapter.Fill(Form1.RPDataDataSet.ApplicationSettings)
+        MsgBox("Saved")
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,46 @@
+Imports System.IO
+
+Public Class InvoiceDesigns
+
+    Dim drag As Boolean
+    Dim mousex As Integer
+    Dim mousey As Integer
+
+    Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel2.MouseMove
+        If drag Then
+            Me.Top = Cursor.Position.Y - mousey
+            Me.Left = Cursor.Position.X - mousex
+        End If
+    End Sub
+
+    Private Sub Panel2_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel2.MouseDown
+        drag = True
+        mousex = Cursor.Position.X - Me.Left
+        mousey = Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
+        drag = False
+        Me.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the templates the way PurchasePrintFrm reads them: every file of
+    ''' CurrentDirectory\Templates\Invoices, by name without extension. A template copied into
+    ''' that folder shows in the print forms' template list. A missing folder leaves the list empty.
+    ''' </summary>
+    Private Sub InvoiceDesigns_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        RectangleShape2.Width = Me.Width
+        RectangleShape2.Height = Me.Height
+        RectangleShape2.Left = 0
+        RectangleShape2.Top = 0
+        Dim folder As String = String.Concat(Environment.CurrentDirectory, "\Templates\Invoices")
+        FolderLabel.Text = "Templates in " & folder
+        ListBox1.Items.Clear()
+        On Error GoTo L0
+        For Each foundFile As String In Directory.GetFiles(folder)
+            ListBox1.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
+        Next
+L0:
+    End Sub
+End Class
