@@ -145,7 +145,7 @@ Partial Class ApplicationSettingsFrm
         '
         'MajorCurrTextBox
         '
-        Me.MajorCurrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "MajorCurr", True))
+        Me.MajorCurrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "MajorCurr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MajorCurrTextBox.Location = New System.Drawing.Point(130, 64)
         Me.MajorCurrTextBox.Name = "MajorCurrTextBox"
         Me.MajorCurrTextBox.Size = New System.Drawing.Size(200, 20)
@@ -153,7 +153,7 @@ Partial Class ApplicationSettingsFrm
         '
         'MinorCurrTextBox
         '
-        Me.MinorCurrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "MinorCurr", True))
+        Me.MinorCurrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "MinorCurr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MinorCurrTextBox.Location = New System.Drawing.Point(130, 94)
         Me.MinorCurrTextBox.Name = "MinorCurrTextBox"
         Me.MinorCurrTextBox.Size = New System.Drawing.Size(200, 20)
@@ -161,7 +161,7 @@ Partial Class ApplicationSettingsFrm
         '
         'DecimalPlComboBox
         '
-        Me.DecimalPlComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "DecimalPl", True))
+        Me.DecimalPlComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "DecimalPl", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DecimalPlComboBox.Items.AddRange(New Object() {"2", "3", "4", "5"})
         Me.DecimalPlComboBox.Location = New System.Drawing.Point(130, 124)
         Me.DecimalPlComboBox.Name = "DecimalPlComboBox"
@@ -170,7 +170,7 @@ Partial Class ApplicationSettingsFrm
         '
         'InwModeComboBox
         '
-        Me.InwModeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "InwMode", True))
+        Me.InwModeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "InwMode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.InwModeComboBox.Items.AddRange(New Object() {"International", "Asian"})
         Me.InwModeComboBox.Location = New System.Drawing.Point(130, 154)
         Me.InwModeComboBox.Name = "InwModeComboBox"
@@ -179,7 +179,7 @@ Partial Class ApplicationSettingsFrm
         '
         'SymbolTextBox
         '
-        Me.SymbolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "Symbol", True))
+        Me.SymbolTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "Symbol", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.SymbolTextBox.Location = New System.Drawing.Point(130, 184)
         Me.SymbolTextBox.Name = "SymbolTextBox"
         Me.SymbolTextBox.Size = New System.Drawing.Size(200, 20)
@@ -187,7 +187,7 @@ Partial Class ApplicationSettingsFrm
         '
         'CusTxt04ComboBox
         '
-        Me.CusTxt04ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "CusTxt04", True))
+        Me.CusTxt04ComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ApplicationSettingsBindingSource, "CusTxt04", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CusTxt04ComboBox.Items.AddRange(New Object() {"Enable", "Disable"})
         Me.CusTxt04ComboBox.Location = New System.Drawing.Point(130, 214)
         Me.CusTxt04ComboBox.Name = "CusTxt04ComboBox"
@@ -213,7 +213,7 @@ Partial Class ApplicationSettingsFrm
         Me.RectangleShape2.BorderColor = System.Drawing.Color.DarkSlateGray
         Me.RectangleShape2.BorderWidth = 6
         Me.RectangleShape2.Name = "RectangleShape2"
-        Me.RectangleShape2.Size = New System.Drawing.Size(46, 44)
+        Me.RectangleShape2.Size = New System.Drawing.Size(360, 305)
         '
         'ShapeContainer1
         '

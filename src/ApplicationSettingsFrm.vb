@@ -28,10 +28,6 @@ Public Class ApplicationSettingsFrm
     End Sub
 
     Private Sub ApplicationSettingsFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
         ' The permission row is chosen by user name and TittleHead's text.
         Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Replace(Form1.UserLabel.Text, "'", "''") & "'and PerVoucher ='" & TittleHead.Text & "'"
         If Form1.PerViewTextBox.Text = "Block" Then

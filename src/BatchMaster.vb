@@ -28,13 +28,6 @@ Public Class BatchMaster
         ItemSearchModeComboBox.Text = "By ItemName"
     End Sub
 
-    Private Sub BatchMaster_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
-    End Sub
-
     ''' <summary>
     ''' BatChCus2 holds the item code, BatChCus1 the item name (as ItemFrm renames them). An item
     ''' code must match exactly, so "By ItemCode" lists the batches of that one item.
@@ -65,14 +58,15 @@ Public Class BatchMaster
             MsgBox("This Batch Already Exist")
             Exit Sub
         End If
-        Dim row As DataRowView = CType(BatchNoHeadBindingSource.AddNew(), DataRowView)
+        Dim row As DataRow = RPDataDataSet.BatchNoHead.NewRow()
         row("BatChCus1") = ItemNameTxt.Text
         row("BatChCus2") = ItemCodeTxt.Text
         row("BatchNo") = BatchNoTxt.Text
         row("ExpiryDate") = ExpiryDatePicker.Value.Date
-        Me.Validate()
-        Me.BatchNoHeadBindingSource.EndEdit()
+        RPDataDataSet.BatchNoHead.Rows.Add(row)
         Me.BatchNoHeadTableAdapter.Update(Me.RPDataDataSet)
+        ' Read again so the new row carries the ID the database gave it, which a later delete needs.
+        Me.BatchNoHeadTableAdapter.Fill(Me.RPDataDataSet.BatchNoHead)
         MsgBox("New Batch Created")
         BatchNoTxt.Text = ""
     End Sub

@@ -261,7 +261,7 @@ Partial Class Calculator
         Me.RectangleShape2.BorderColor = System.Drawing.Color.DarkSlateGray
         Me.RectangleShape2.BorderWidth = 6
         Me.RectangleShape2.Name = "RectangleShape2"
-        Me.RectangleShape2.Size = New System.Drawing.Size(46, 44)
+        Me.RectangleShape2.Size = New System.Drawing.Size(255, 358)
         '
         'ShapeContainer1
         '

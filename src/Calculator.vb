@@ -27,13 +27,6 @@ Public Class Calculator
         Me.Refresh()
     End Sub
 
-    Private Sub Calculator_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
-    End Sub
-
     Private Sub Digit_Click(sender As Object, e As EventArgs) Handles Button0.Click, Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, DotBtn.Click
         Dim t As String = If(fresh, "0", DisplayTxt.Text)
         fresh = False

@@ -25,15 +25,12 @@ Public Class InvoiceDesigns
     End Sub
 
     ''' <summary>
-    ''' Lists the templates the way PurchasePrintFrm reads them: every file of
-    ''' CurrentDirectory\Templates\Invoices, by name without extension. A template copied into
-    ''' that folder shows in the print forms' template list. A missing folder leaves the list empty.
+    ''' Lists the templates, each time the kept dialog is shown, the way PurchasePrintFrm reads them:
+    ''' every file of CurrentDirectory\Templates\Invoices, by name without extension. A template
+    ''' copied into that folder shows in the print forms' template list. A missing folder leaves the
+    ''' list empty.
     ''' </summary>
-    Private Sub InvoiceDesigns_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
+    Private Sub InvoiceDesigns_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
         Dim folder As String = String.Concat(Environment.CurrentDirectory, "\Templates\Invoices")
         FolderLabel.Text = "Templates in " & folder
         ListBox1.Items.Clear()

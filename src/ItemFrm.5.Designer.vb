@@ -323,6 +323,7 @@ Partial Class ItemFrm
         ManufacturerLabel2 = New System.Windows.Forms.Label()
         RackLabel2 = New System.Windows.Forms.Label()
         VouchersLabel = New System.Windows.Forms.Label()
+        CType(Me.RPDataDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel2.SuspendLayout()
         Me.Panel6.SuspendLayout()
         Me.TabControl1.SuspendLayout()
@@ -860,6 +861,9 @@ Partial Class ItemFrm
         Me.ItemMasterDataGridView.AllowUserToAddRows = False
         Me.ItemMasterDataGridView.AllowUserToDeleteRows = False
         Me.ItemMasterDataGridView.AutoGenerateColumns = False
+        'Each grid takes the form's BindingContext here: under Mono a grid created while the form is re-initialised
+        'would otherwise stop the bindings of the controls beside it from binding.
+        Me.ItemMasterDataGridView.BindingContext = Me.BindingContext
         Me.ItemMasterDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ItemMasterDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.ItemUnit, Me.ItemTaxPer, Me.ItemPurchaseTaxPer, Me.ItemCategory, Me.ItemMode, Me.ItemCusCorrency01})
         Me.ItemMasterDataGridView.DataSource = Me.ItemMasterBindingSource
@@ -1046,6 +1050,7 @@ Partial Class ItemFrm
         Me.ConvGrid2.AllowUserToAddRows = False
         Me.ConvGrid2.AllowUserToDeleteRows = False
         Me.ConvGrid2.AutoGenerateColumns = False
+        Me.ConvGrid2.BindingContext = Me.BindingContext
         Me.ConvGrid2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ConvGrid2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn179, Me.DataGridViewTextBoxColumn180, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
         Me.ConvGrid2.DataSource = Me.UnitConversionBindingSource
@@ -1097,6 +1102,7 @@ Partial Class ItemFrm
         Me.UnitConversionDataGridView.AllowUserToAddRows = False
         Me.UnitConversionDataGridView.AllowUserToDeleteRows = False
         Me.UnitConversionDataGridView.AutoGenerateColumns = False
+        Me.UnitConversionDataGridView.BindingContext = Me.BindingContext
         Me.UnitConversionDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.UnitConversionDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UnitConvItemCode, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.ConvCostPrice, Me.ConvSalePrice})
         Me.UnitConversionDataGridView.DataSource = Me.UnitConversionBindingSource
@@ -1466,6 +1472,7 @@ Partial Class ItemFrm
         Me.ItemMasterDataGridView1.AllowUserToAddRows = False
         Me.ItemMasterDataGridView1.AllowUserToDeleteRows = False
         Me.ItemMasterDataGridView1.AutoGenerateColumns = False
+        Me.ItemMasterDataGridView1.BindingContext = Me.BindingContext
         Me.ItemMasterDataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ItemMasterDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22})
         Me.ItemMasterDataGridView1.DataSource = Me.ItemMasterBindingSource2
@@ -1505,6 +1512,7 @@ Partial Class ItemFrm
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.AutoGenerateColumns = False
+        Me.DataGridView1.BindingContext = Me.BindingContext
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn17})
         Me.DataGridView1.DataSource = Me.UnitConversionBindingSource
@@ -1837,6 +1845,7 @@ Partial Class ItemFrm
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AllowUserToDeleteRows = False
         Me.DataGridView2.AutoGenerateColumns = False
+        Me.DataGridView2.BindingContext = Me.BindingContext
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn23})
         Me.DataGridView2.DataSource = Me.ItemMasterBindingSource2
@@ -1943,6 +1952,7 @@ Partial Class ItemFrm
         Me.MainDataGridView1.AllowUserToAddRows = False
         Me.MainDataGridView1.AllowUserToDeleteRows = False
         Me.MainDataGridView1.AutoGenerateColumns = False
+        Me.MainDataGridView1.BindingContext = Me.BindingContext
         Me.MainDataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MainDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn38, Me.MVoucherMode, Me.DataGridViewTextBoxColumn62, Me.MItemCode, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44})
         Me.MainDataGridView1.DataSource = Me.MainBindingSource
@@ -2014,7 +2024,7 @@ Partial Class ItemFrm
         Me.Panel3.Location = New System.Drawing.Point(960, 80)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(10, 10)
-        Me.Panel3.TabIndex = 6
+        Me.Panel3.TabIndex = 5
         '
         'GroupBox2
         '
@@ -2100,6 +2110,7 @@ Partial Class ItemFrm
         Me.MainDataGridView.AllowUserToAddRows = False
         Me.MainDataGridView.AllowUserToDeleteRows = False
         Me.MainDataGridView.AutoGenerateColumns = False
+        Me.MainDataGridView.BindingContext = Me.BindingContext
         Me.MainDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MainDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn36})
         Me.MainDataGridView.DataSource = Me.MainBindingSource1
@@ -2160,6 +2171,7 @@ Partial Class ItemFrm
         Me.MainDataGridView2.AllowUserToAddRows = False
         Me.MainDataGridView2.AllowUserToDeleteRows = False
         Me.MainDataGridView2.AutoGenerateColumns = False
+        Me.MainDataGridView2.BindingContext = Me.BindingContext
         Me.MainDataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MainDataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn79, Me.DataGridViewTextBoxColumn80})
         Me.MainDataGridView2.DataSource = Me.MainBindingSource2
@@ -2208,7 +2220,7 @@ Partial Class ItemFrm
         Me.Panel1.Location = New System.Drawing.Point(960, 60)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(10, 10)
-        Me.Panel1.TabIndex = 5
+        Me.Panel1.TabIndex = 6
         '
         'GroupBox1
         '
@@ -2617,14 +2629,15 @@ Partial Class ItemFrm
         Me.Controls.Add(Me.ItemMasterBindingNavigator)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.ShapeContainer1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "ItemFrm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        CType(Me.RPDataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
         Me.Panel6.ResumeLayout(False)

@@ -186,7 +186,7 @@ Partial Class PriceUpdatorFrm
         Me.RectangleShape2.BorderColor = System.Drawing.Color.DarkSlateGray
         Me.RectangleShape2.BorderWidth = 6
         Me.RectangleShape2.Name = "RectangleShape2"
-        Me.RectangleShape2.Size = New System.Drawing.Size(46, 44)
+        Me.RectangleShape2.Size = New System.Drawing.Size(700, 475)
         '
         'ShapeContainer1
         '

@@ -318,11 +318,10 @@ Partial Class RackMasterFrm
         '
         'RectangleShape2
         '
-        Me.RectangleShape2.BackColor = System.Drawing.Color.Transparent
         Me.RectangleShape2.BorderColor = System.Drawing.Color.DarkSlateGray
         Me.RectangleShape2.BorderWidth = 6
         Me.RectangleShape2.Name = "RectangleShape2"
-        Me.RectangleShape2.Size = New System.Drawing.Size(46, 44)
+        Me.RectangleShape2.Size = New System.Drawing.Size(495, 356)
         '
         'ShapeContainer1
         '

@@ -29,13 +29,6 @@ Public Class RackMasterFrm
         Me.RackMasterTableAdapter.Fill(Me.RPDataDataSet.RackMaster)
     End Sub
 
-    Private Sub RackMasterFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
-    End Sub
-
     Private Function RackExists(name As String) As Boolean
         Return RPDataDataSet.RackMaster.Select("RackName = '" & Replace(name, "'", "''") & "'").Length > 0
     End Function
@@ -45,10 +38,12 @@ Public Class RackMasterFrm
             MsgBox("This Rack Already Exist")
             Exit Sub
         End If
-        CType(Me.RackMasterBindingSource.AddNew(), DataRowView)("RackName") = TextBox1.Text
-        Me.Validate()
-        Me.RackMasterBindingSource.EndEdit()
+        Dim row As DataRow = RPDataDataSet.RackMaster.NewRow()
+        row("RackName") = TextBox1.Text
+        RPDataDataSet.RackMaster.Rows.Add(row)
         Me.RackMasterTableAdapter.Update(Me.RPDataDataSet)
+        ' Read again so the new row carries the ID the database gave it, which a later edit needs.
+        Me.RackMasterTableAdapter.Fill(Me.RPDataDataSet.RackMaster)
         MsgBox("New Rack Created")
         TextBox1.Text = ""
     End Sub
@@ -69,7 +64,6 @@ Public Class RackMasterFrm
             Next
         End Using
         CType(Me.RackMasterBindingSource.Current, DataRowView)("RackName") = EditRack.Text
-        Me.Validate()
         Me.RackMasterBindingSource.EndEdit()
         Me.RackMasterTableAdapter.Update(Me.RPDataDataSet)
         MsgBox("Successfully Updated")

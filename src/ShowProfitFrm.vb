@@ -23,14 +23,10 @@ Public Class ShowProfitFrm
     End Sub
 
     ''' <summary>
-    ''' The dialog instance is kept between showings, so the profit is summed on every activation:
+    ''' The dialog instance is kept between showings, so the profit is summed each time it is shown:
     ''' cell 16 of each line of the bill being entered is that line's profit.
     ''' </summary>
-    Private Sub ShowProfitFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        RectangleShape2.Width = Me.Width
-        RectangleShape2.Height = Me.Height
-        RectangleShape2.Left = 0
-        RectangleShape2.Top = 0
+    Private Sub ShowProfitFrm_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
         Dim profit As Double = 0
         For Each row As DataGridViewRow In MainTransaction.MainDataGridView.Rows
             If IsNumeric(row.Cells(16).Value) Then profit += CDbl(row.Cells(16).Value)

@@ -8,8 +8,8 @@ Public Module Workspace
     Public Function NewDataFolder(ParamArray companies() As String) As String
         Dim folder = Path.Combine(Path.GetTempPath(), "rp-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        For Each company In companies
-            File.Copy(Template, Path.Combine(folder, company & ".accdb"))
+        For Each name In companies
+            File.Copy(Template, Path.Combine(folder, name & ".accdb"))
         Next
         Directory.CreateDirectory("c:")
         File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
