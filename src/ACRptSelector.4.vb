@@ -36,7 +36,7 @@ L0:
 
     End Sub
 
-    Private Sub ACRptSelector_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ACRptSelector_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
         ' The rectangle is resized to the whole form each time the form is activated.
         RectangleShape2.Width = Me.Width
@@ -179,7 +179,7 @@ L0:
         netprotxt.Text = Val(GrossProTxt.Text) - Val(ExpenseTxt.Text)
     End Sub
 
-    Private Sub ACRptSelector_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ACRptSelector_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Escape closes the form, and Enter runs the report.
         If e.KeyCode = Keys.Escape Then
             Button4_Click(sender, e)

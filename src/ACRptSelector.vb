@@ -42,7 +42,7 @@ Partial Public Class ACRptSelector
 
     End Sub
 
-    Private Sub TrailBalance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrailBalance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Registry.SetValue changes the short-date format for the whole current Windows user, not
         ' just this program, and the change stays after the form closes.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

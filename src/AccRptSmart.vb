@@ -107,7 +107,7 @@ Partial Public Class AccRptSmart
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub AllHeadFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AllHeadFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Stops the stepping timer so it no longer advances through the heads.
         nextingtimer.Enabled = False
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class AccRptSmart
 
     End Sub
 
-    Private Sub AccRptSmart_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AccRptSmart_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Stretches the shape to cover the whole form from its top-left corner.
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
@@ -143,7 +143,7 @@ Partial Public Class AccRptSmart
         RectangleShape2.Top = 0
     End Sub
 
-    Private Sub AccRptSmart_Load(sender As Object, e As EventArgs)
+    Private Sub AccRptSmart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This is written under HKEY_CURRENT_USER, so it changes the short date format for every
         ' program the user runs, not just this form.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -251,5 +251,167 @@ Partial Public Class AccRptSmart
             BVSettlementDataGridView.Columns(4).DefaultCellStyle.Format = "N5"
         End If
 5:
+    End Sub
+
+    Private Sub SearchBtn_Click(sender As Object, e As EventArgs) Handles SearchBtn.Click
+        RPDataDataSet.HeadAllRpt.Clear()
+        TabControl1.Visible = False
+        Select Case ComboBox1.Text
+            Case "ALL"
+                LedgerNamesMasterBindingSource.Filter = ""
+            Case "ASSETS", "LIABILITIES", "CAPITAL"
+                LedgerNamesMasterBindingSource.Filter = "LedgerACGroup Like '%" & Strings.Left(ComboBox1.Text, 6) & "%'"
+            Case Else
+                LedgerNamesMasterBindingSource.Filter = "LedgerType = '" & ComboBox1.Text & "'"
+        End Select
+        listcounttxt.Text = headlist.Items.Count
+        headlist.SelectedIndex = -1
+        nextingtimer.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        SearchBtn_Click(sender, e)
+    End Sub
+
+    Private Sub LrdSrchTxt_TextChanged(sender As Object, e As EventArgs) Handles LrdSrchTxt.TextChanged
+        HeadAllRptBindingSource.Filter = "Head Like '%" & LrdSrchTxt.Text.Replace("'", "''") & "%'"
+    End Sub
+
+    ''' <summary>
+    ''' The selected head's statement for DateTimePicker1 to DateTimePicker2, as HeadReportFrm2 builds it: an
+    ''' opening row from the earlier entries, then one row per entry (Nexting) with the running balance.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim head As String = Replace(HeadAllRptDataGridView.CurrentRow.Cells(0).Value & "", "'", "''")
+        OPDate.Value = DateTimePicker1.Value.AddDays(-1)
+        LedgerMasterBindingSource1.Filter = "LedDate >= '" & OPOldDt.Text & "'and LedDate <='" & OPDate.Text & "'and LedName ='" & head & "'"
+        Dim dr As String = 0
+        Dim cr As String = 0
+        For i = 0 To LedgerMasterDataGridView1.RowCount - 1
+            dr += LedgerMasterDataGridView1.Rows(i).Cells(6).Value
+            cr += LedgerMasterDataGridView1.Rows(i).Cells(7).Value
+        Next
+        LedgerMasterBindingSource1.Filter = "LedDate >= '" & DateTimePicker1.Text & "'and LedDate <='" & DateTimePicker2.Text & "'and LedName ='" & head & "'"
+        LedgerMasterDataGridView1.Sort(LedgerMasterDataGridView1.Columns(3), System.ComponentModel.ListSortDirection.Ascending)
+        RPDataDataSet.LedgerReport.Clear()
+        LedgerReportBindingSource.AddNew()
+        LedgerReportDataGridView.CurrentRow.Cells(0).Value = DateTimePicker1.Text
+        LedgerReportDataGridView.CurrentRow.Cells(1).Value = "Opening"
+        LedgerReportDataGridView.CurrentRow.Cells(4).Value = "Previous Balance (Opening)"
+        LedgerReportDataGridView.CurrentRow.Cells(6).Value = dr
+        LedgerReportDataGridView.CurrentRow.Cells(7).Value = cr
+        LedgerReportDataGridView.CurrentRow.Cells(8).Value = Val(dr) - Val(cr)
+        ComBalTxt.Text = Val(dr) - Val(cr)
+        totalcount.Text = loadinglist.Items.Count
+        loadinglist.SelectedIndex = -1
+        Nexting.Enabled = loadinglist.Items.Count > 0
+        TabControl1.Visible = True
+        TabControl1.SelectedTab = TabPage1
+    End Sub
+
+    Private Sub Nexting_Tick(sender As Object, e As EventArgs) Handles Nexting.Tick
+        loadinglist.SelectedIndex = loadinglist.SelectedIndex + 1
+        LedgerReportBindingSource.AddNew()
+        LedgerReportDataGridView.CurrentRow.Cells(0).Value = LedgerMasterDataGridView1.CurrentRow.Cells(3).Value
+        LedgerReportDataGridView.CurrentRow.Cells(1).Value = LedgerMasterDataGridView1.CurrentRow.Cells(4).Value
+        LedgerReportDataGridView.CurrentRow.Cells(2).Value = LedgerMasterDataGridView1.CurrentRow.Cells(5).Value
+        LedgerReportDataGridView.CurrentRow.Cells(3).Value = LedgerMasterDataGridView1.CurrentRow.Cells(2).Value
+        LedgerReportDataGridView.CurrentRow.Cells(4).Value = LedgerMasterDataGridView1.CurrentRow.Cells(15).Value
+        LedgerReportDataGridView.CurrentRow.Cells(5).Value = LedgerMasterDataGridView1.CurrentRow.Cells(9).Value
+        LedgerReportDataGridView.CurrentRow.Cells(6).Value = LedgerMasterDataGridView1.CurrentRow.Cells(6).Value
+        LedgerReportDataGridView.CurrentRow.Cells(7).Value = LedgerMasterDataGridView1.CurrentRow.Cells(7).Value
+        ComBalTxt.Text = Val(ComBalTxt.Text) + Val(LedgerReportDataGridView.CurrentRow.Cells(6).Value) - Val(LedgerReportDataGridView.CurrentRow.Cells(7).Value)
+        LedgerReportDataGridView.CurrentRow.Cells(8).Value = ComBalTxt.Text
+        nextingcount.Text = loadinglist.SelectedIndex + 1
+        If nextingcount.Text = totalcount.Text Then
+            Nexting.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Lists the selected customer's sales or supplier's purchases with their journals and opening, as
+    ''' BillWiseRpt does; status "" lists all, "Settled" the settled ones, "Pending" the others.
+    ''' </summary>
+    Private Sub BillWise(ByVal status As String)
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim head As String = Replace(HeadAllRptDataGridView.CurrentRow.Cells(0).Value & "", "'", "''")
+        Dim vc As String = "Sales"
+        If HeadAllRptDataGridView.CurrentRow.Cells(1).Value & "" = "SUPPLIER" Then vc = "Purchase"
+        If status = "Settled" Then vc = vc & "'and SettleStaus ='Settled"
+        If status = "Pending" Then vc = vc & "'and SettleStaus <>'Settled"
+        LedgerMasterBindingSource2.Filter = "LedVtype = '" & vc & "'and LedName ='" & head & _
+        "'or LedVtype = 'Journal'and LedName ='" & head & _
+        "'or LedVtype ='Opening'and LedName ='" & head & "'"
+        DataGridView1.Sort(DataGridView1.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+        TabControl1.Visible = True
+        TabControl1.SelectedTab = TabPage2
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
+        If HeadAllRptDataGridView.CurrentRow.Cells(1).Value & "" = "CUSTOMER" Or HeadAllRptDataGridView.CurrentRow.Cells(1).Value & "" = "SUPPLIER" Then
+            BillWise("")
+        Else
+            MsgBox("Please Select Customer or Supplier Head")
+        End If
+    End Sub
+
+    Private Sub PendingBtn_Click(sender As Object, e As EventArgs) Handles PendingBtn.Click
+        BillWise("Pending")
+    End Sub
+
+    Private Sub SettledBtn_Click(sender As Object, e As EventArgs) Handles SettledBtn.Click
+        BillWise("Settled")
+    End Sub
+
+    Private Sub AllBtn_Click(sender As Object, e As EventArgs) Handles AllBtn.Click
+        BillWise("")
+    End Sub
+
+    Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
+        BVSettlementBindingSource.Filter = "VcNo = '" & Val(DataGridView1.CurrentRow.Cells(4).Value & "") & "'and VcTyped ='" & DataGridView1.CurrentRow.Cells(2).Value & "'"
+        Dim total As String = 0
+        For i As Integer = 0 To BVSettlementDataGridView.RowCount - 1
+            total += BVSettlementDataGridView.Rows(i).Cells(4).Value
+        Next
+        TotalTxt.Text = total
+    End Sub
+
+    ''' <summary>
+    ''' Opens the voucher of a double-clicked statement row in its own window, as HeadReportFrm2 does.
+    ''' </summary>
+    Private Sub OpenVoucher(ByVal vc As Object, ByVal no As Object)
+        VcName.Text = vc & ""
+        VCNo.Text = no & ""
+        If VcName.Text = "Receipt" Or VcName.Text = "Payment" Or VcName.Text = "Contra" Or VcName.Text = "Journal" Then
+            PaymentFrm2.MdiParent = Form1
+            PaymentFrm2.Show()
+            PaymentFrm2.HedderLabel.Text = VcName.Text
+            PaymentFrm2.VCNoTxt.Text = VCNo.Text
+        ElseIf VcName.Text <> "" And VcName.Text <> "Opening" Then
+            MainTransaction.MdiParent = Form1
+            MainTransaction.Text = VcName.Text
+            MainTransaction.INOUTText.Text = "OUT"
+            If VcName.Text = "Purchase" Or VcName.Text = "Sales Return" Or VcName.Text = "Opening Stock" Or VcName.Text = "Stock Adjustment(Stock In)" Or VcName.Text = "Receipt Note" Then MainTransaction.INOUTText.Text = "IN"
+            If VcName.Text = "Sales Order" Or VcName.Text = "Quotation" Then MainTransaction.INOUTText.Text = "NOOUT"
+            If VcName.Text = "Purchase Order" Then MainTransaction.INOUTText.Text = "NOIN"
+            MainTransaction.Show()
+            MainTransaction.Panel8.Visible = True
+            MainTransaction.VcnoSearch.Text = VCNo.Text
+        End If
+    End Sub
+
+    Private Sub LedgerReportDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles LedgerReportDataGridView.DoubleClick
+        If LedgerReportDataGridView.CurrentRow IsNot Nothing Then OpenVoucher(LedgerReportDataGridView.CurrentRow.Cells(1).Value, LedgerReportDataGridView.CurrentRow.Cells(2).Value)
+    End Sub
+
+    Private Sub DataGridView1_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView1.DoubleClick
+        If DataGridView1.CurrentRow IsNot Nothing Then OpenVoucher(DataGridView1.CurrentRow.Cells(2).Value, DataGridView1.CurrentRow.Cells(4).Value)
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Me.Close()
     End Sub
 End Class

@@ -43,7 +43,7 @@ Partial Public Class ClearTransactionsFrm
     ''' Each connection string must be set before its Fill, or the Fill reads through the adapter's
     ''' default connection.
     ''' </summary>
-    Private Sub ClearTransactionsFrm_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub ClearTransactionsFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' This writes the current user's Windows short-date format, so it also changes every other
         ' program for that user.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

@@ -13,7 +13,7 @@ Partial Public Class LedgerFrm
 
     End Sub
 
-    Private Sub LedgerFrm_Load(sender As Object, e As EventArgs)
+    Private Sub LedgerFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         ' This changes the Windows short-date format for the whole current user, not just this

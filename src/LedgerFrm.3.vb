@@ -156,7 +156,7 @@ Partial Public Class LedgerFrm
         Me.Refresh()
     End Sub
 
-    Private Sub LedgerFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LedgerFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0
@@ -340,7 +340,7 @@ Partial Public Class LedgerFrm
 
     End Sub
 
-    Private Sub ViewPerTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ViewPerTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewPerTimer.Tick
         ' The counter lives in a label and closes the form on the fifth tick.
         ViewPermissionclose.Text = Val(ViewPermissionclose.Text) + 1
         If ViewPermissionclose.Text = 5 Then
@@ -566,7 +566,7 @@ Line1:
     End Sub
 
 
-    Private Sub LedgerFrm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub LedgerFrm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Down Then
             LedgerNamesMasterDataGridView.Focus()

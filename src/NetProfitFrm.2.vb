@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Partial Public Class NetProfitFrm
     Inherits System.Windows.Forms.Form
 
-    Private Sub NetProfitFrm_Load(sender As Object, e As EventArgs)
+    Private Sub NetProfitFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Writes the current user's regional short date setting, so day/month/year applies to
         ' every program this user runs, not only this form.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

@@ -8,7 +8,7 @@ Partial Public Class NetProfitFrm
 
     End Sub
 
-    Private Sub ViewPerTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub ViewPerTimer_Tick(sender As Object, e As EventArgs) Handles ViewPerTimer.Tick
         ' Val turns an empty or non-numeric counter into 0, so the count restarts from 1 rather
         ' than throwing.
         ViewPermissionclose.Text = Val(ViewPermissionclose.Text) + 1
@@ -23,7 +23,7 @@ Partial Public Class NetProfitFrm
 
     End Sub
 
-    Private Sub NetProfitFrm_Activated(sender As Object, e As EventArgs)
+    Private Sub NetProfitFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Quotes are doubled so a user or screen name containing an apostrophe does not break the
         ' filter expression. The filter is set before PerViewTextBox is read below.
         My.Forms.Form1.UserPermissionsBindingSource.Filter = "UserName = '" + My.Forms.Form1.UserLabel.Text.Replace("'", "''") + "'and PerVoucher ='" + HeddNameLabel.Text.Replace("'", "''") + "'"
@@ -108,8 +108,53 @@ Partial Public Class NetProfitFrm
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub NetProfitFrm_Closed(sender As Object, e As EventArgs)
+    Private Sub NetProfitFrm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         ' Stops the counter so the timer does not keep ticking after the form has closed.
         ViewPerTimer.Enabled = False
     End Sub
+
+    Private Sub MainBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles MainBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.MainBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
+    End Sub
+
+    ''' <summary>
+    ''' Net profit for DateTimePicker1 to DateTimePicker2: the sales' profit, less the profit that sales returns
+    ''' give back, plus the incomes, less the expenses and the employees (the head type each ledger entry carries).
+    ''' </summary>
+    Private Sub POSTabBtn_Click(sender As Object, e As EventArgs) Handles POSTabBtn.Click
+        Dim m As String = "and MDate >= '" & DateTimePicker1.Text & "'and MDate <='" & DateTimePicker2.Text & "'"
+        Dim l As String = "'and LedDate >= '" & DateTimePicker1.Text & "'and LedDate <='" & DateTimePicker2.Text & "'"
+        MainBindingSource.Filter = "MVoucherMode IN ('Sales','Cash Memo','POS','Services')" & m
+        MainBindingSource1.Filter = "MVoucherMode = 'Sales Return'" & m
+        LedgerMasterBindingSource.Filter = "LedTypeHD = 'EXPENSE" & l
+        LedgerMasterBindingSource1.Filter = "LedTypeHD = 'INCOME" & l
+        LedgerMasterBindingSource2.Filter = "LedTypeHD = 'EMPLOYEE" & l
+        Dim n As String = "N" & Form1.DecimalPlTextBox.Text
+        SalesProfitTxt.Text = Format(Sum(MainDataGridView, 9), n)
+        SalesRtnTotal.Text = Format(Sum(DataGridView1, 9), n)
+        ExpDrTxt.Text = Format(Sum(LedgerMasterDataGridView, 5), n)
+        ExpCrTxt.Text = Format(Sum(LedgerMasterDataGridView, 6), n)
+        ExpTotalTxt.Text = Format(Sum(LedgerMasterDataGridView, 5) - Sum(LedgerMasterDataGridView, 6), n)
+        IncDrTxt.Text = Format(Sum(DataGridView2, 5), n)
+        IncCrTxt.Text = Format(Sum(DataGridView2, 6), n)
+        IncTotalTxt.Text = Format(Sum(DataGridView2, 6) - Sum(DataGridView2, 5), n)
+        StfDrTxt.Text = Format(Sum(DataGridView3, 5), n)
+        StfCrTxt.Text = Format(Sum(DataGridView3, 6), n)
+        StfTotalTxt.Text = Format(Sum(DataGridView3, 5) - Sum(DataGridView3, 6), n)
+        TotalSalesProfitTxt.Text = SalesProfitTxt.Text
+        TotalDefStrnTXT.Text = SalesRtnTotal.Text
+        TotalExpensesTxt.Text = ExpTotalTxt.Text
+        TotalIncomsTxt.Text = IncTotalTxt.Text
+        TotalEmployeeTxt.Text = StfTotalTxt.Text
+        NetProfitTXT.Text = Format(Sum(MainDataGridView, 9) + Sum(DataGridView2, 6) - Sum(DataGridView2, 5) - Sum(DataGridView1, 9) - Sum(LedgerMasterDataGridView, 5) + Sum(LedgerMasterDataGridView, 6) - Sum(DataGridView3, 5) + Sum(DataGridView3, 6), n)
+        TabControl1.Visible = True
+    End Sub
+
+    Private Function Sum(ByVal grid As DataGridView, ByVal column As Integer) As Double
+        For i As Integer = 0 To grid.RowCount - 1
+            Sum += Val(grid.Rows(i).Cells(column).Value & "")
+        Next
+    End Function
 End Class

@@ -3,6 +3,25 @@ Partial Public Class UpdateDB
 
     Friend WithEvents LastInvVoucherModeTextBox As System.Windows.Forms.TextBox
 
+    Private Sub LedgerTypeMasterBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles LedgerTypeMasterBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.LedgerTypeMasterBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
+    End Sub
+
+    Private Sub UpdateDB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.LedgerTypeMasterTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.LedgerNamesMasterTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.ApplicationSettingsTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.DBVerTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.MainLastINVTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        Me.LedgerTypeMasterTableAdapter.Fill(Me.RPDataDataSet.LedgerTypeMaster)
+        Me.LedgerNamesMasterTableAdapter.Fill(Me.RPDataDataSet.LedgerNamesMaster)
+        Me.ApplicationSettingsTableAdapter.Fill(Me.RPDataDataSet.ApplicationSettings)
+        Me.DBVerTableAdapter.Fill(Me.RPDataDataSet.DBVer)
+        Me.MainLastINVTableAdapter.Fill(Me.RPDataDataSet.MainLastINV)
+    End Sub
+
     ''' <summary>
     ''' Runs the whole upgrade once: a default setting, the version stamp, missing invoice modes,
     ''' account groups and standard ledgers, then starts Timer2 to walk the ledger list. Every

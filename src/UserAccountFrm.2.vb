@@ -43,7 +43,7 @@ Partial Public Class UserAccountFrm
     End Sub
 
     'Update username
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' This uses the same filter and block check as saving permissions.
         Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Form1.UserLabel.Text.Replace("'", "''") & "'and PerVoucher ='" & HeddNameLabel.Text.Replace("'", "''") & "'"
 
@@ -165,7 +165,7 @@ Partial Public Class UserAccountFrm
     End Sub
 
     'View permission timer close form
-    Private Sub ViewPerTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub ViewPerTimer_Tick(sender As Object, e As EventArgs) Handles ViewPerTimer.Tick
         ' The tick count is kept in a text box, and Val reads an empty box as 0. Counting from
         ' empty, the form closes on the fifth tick.
         ViewPermissionclose.Text = Val(ViewPermissionclose.Text) + 1
@@ -174,21 +174,21 @@ Partial Public Class UserAccountFrm
         End If
     End Sub
 
-    Private Sub HomeBtn_Click(sender As Object, e As EventArgs)
+    Private Sub HomeBtn_Click(sender As Object, e As EventArgs) Handles HomeBtn.Click
         TabControl1.SelectedIndex = 0
     End Sub
 
     'Tab control set pages
-    Private Sub NewBtn_Click(sender As Object, e As EventArgs)
+    Private Sub NewBtn_Click(sender As Object, e As EventArgs) Handles NewBtn.Click
         TabControl1.SelectedIndex = 1
     End Sub
 
-    Private Sub EditBtn_Click(sender As Object, e As EventArgs)
+    Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         TabControl1.SelectedIndex = 2
     End Sub
 
     'Refresh form
-    Private Sub RefreshBtn_Click(sender As Object, e As EventArgs)
+    Private Sub RefreshBtn_Click(sender As Object, e As EventArgs) Handles RefreshBtn.Click
         Me.Controls.Clear()
         InitializeComponent()
         UserAccountFrm_Load(e, e)
@@ -204,7 +204,7 @@ Partial Public Class UserAccountFrm
 
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         ' The permission list is narrowed to the selected user name, with quotes doubled as above.
         UserPermissionsBindingSource.Filter = "UserName = '" & ListBox1.Text.Replace("'", "''") & "'"
     End Sub
@@ -242,5 +242,44 @@ Partial Public Class UserAccountFrm
 
     Private Sub Panel6_Paint(sender As Object, e As PaintEventArgs)
 
+    End Sub
+
+    Private Sub UserAccountFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        RectangleShape2.Width = Me.Width
+        RectangleShape2.Height = Me.Height
+        RectangleShape2.Left = 0
+        RectangleShape2.Top = 0
+        Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Form1.UserLabel.Text.Replace("'", "''") & "'and PerVoucher ='" & HeddNameLabel.Text.Replace("'", "''") & "'"
+        If Form1.PerViewTextBox.Text = "Block" Then
+            MsgBox("User Permission Denied")
+            ViewPerTimer.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel1.MouseMove
+        If drag Then
+            Me.Top = Windows.Forms.Cursor.Position.Y - mousey
+            Me.Left = Windows.Forms.Cursor.Position.X - mousex
+        End If
+    End Sub
+
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel1.MouseDown
+        drag = True
+        mousex = Windows.Forms.Cursor.Position.X - Me.Left
+        mousey = Windows.Forms.Cursor.Position.Y - Me.Top
+    End Sub
+
+    Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
+        drag = False
+        Me.Refresh()
+    End Sub
+
+    ' A ticked or cleared permission box goes into its row at once, so Save writes it.
+    Private Sub UserPermissionsDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles UserPermissionsDataGridView.CellContentClick
+        UserPermissionsDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 End Class

@@ -1,0 +1,116 @@
+' Stands in for what Windows Forms on .NET does with data bindings and Mono's doesn't: a value set in a bound
+' control (by code or by the user) reaches its row before EndEdit, BindingSource.AddNew makes the new row current,
+' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
+' bindings filled, and controls that a shown form adds (InitializeComponent again) bind like the first ones.
+Imports System.ComponentModel
+Imports System.Runtime.CompilerServices
+
+Namespace Global.RetailPlus
+    Public NotInheritable Class BindingFix
+        Inherits TypeDescriptionProvider
+
+        Private Shared ReadOnly seen As New ConditionalWeakTable(Of Object, Object)
+
+        ' Mono's Binding reads its control's properties through TypeDescriptor when it is added, so the provider
+        ' sees every bound control and listens to its DataBindings. Forms are looked at when a bound control's
+        ' handle is made, and any open form when the program is idle (forms that only have grids).
+        Public Shared Sub Install()
+            Static done As Boolean
+            If done Then Return
+            done = True
+            TypeDescriptor.AddProvider(New BindingFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
+            AddHandler Application.Idle, Sub() Array.ForEach(Application.OpenForms.Cast(Of Form)().ToArray(), AddressOf Found)
+        End Sub
+
+        Private Sub New(parent As TypeDescriptionProvider)
+            MyBase.New(parent)
+        End Sub
+
+        Public Overrides Function GetTypeDescriptor(objectType As Type, instance As Object) As ICustomTypeDescriptor
+            Dim c = TryCast(instance, Control)
+            If c IsNot Nothing Then
+                RemoveHandler c.DataBindings.CollectionChanged, AddressOf Added
+                AddHandler c.DataBindings.CollectionChanged, AddressOf Added
+            End If
+            Return MyBase.GetTypeDescriptor(objectType, instance)
+        End Function
+
+        ' Mono's Binding constructor drops formattingEnabled (every designer binding passes True), without which a
+        ' value the control can't take throws out of the push. The binding pulls its control's value into the row
+        ' whenever the control changes it, except while it pushes the row's value in (Format to BindingComplete).
+        Private Shared Sub Added(sender As Object, e As CollectionChangeEventArgs)
+            Dim b = TryCast(e.Element, Binding)
+            If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
+            Dim pushing As Boolean
+            b.FormattingEnabled = True
+            AddHandler b.Format, Sub() pushing = True
+            AddHandler b.BindingComplete, Sub(s, a) If a.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then pushing = False
+            Dim changed = TypeDescriptor.GetEvents(b.Control).Find(b.PropertyName & "Changed", False)
+            If changed IsNot Nothing Then changed.AddEventHandler(b.Control, New EventHandler(Sub() If Not pushing AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()))
+            AddHandler b.Control.HandleCreated, Sub(s, a) Found(CType(s, Control).FindForm())
+            WatchAll(TryCast(b.DataSource, BindingSource))
+        End Sub
+
+        Private Shared Sub Found(f As Form)
+            If f Is Nothing OrElse Not IsNew(f) Then Return
+            WatchGrids(f)
+            AddHandler f.ControlAdded, AddressOf ControlAdded
+        End Sub
+
+        ' A control added to a shown form gets its handle before its BindingContext, and a grid's handle takes its
+        ' parents' BindingContext without raising BindingContextChanged, so nothing below them would bind: every
+        ' control of the added one re-inherits its BindingContext, which binds it.
+        Private Shared Sub ControlAdded(sender As Object, e As ControlEventArgs)
+            If Not CType(sender, Control).Created Then Return
+            Rebind(e.Control)
+            WatchGrids(e.Control)
+        End Sub
+
+        Private Shared Sub Rebind(c As Control)
+            Dim grid = TryCast(c, DataGridView)
+            Dim source = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, ISupportInitializeNotification))
+            ' A grid bound while its BindingSource is still in InitializeComponent finds no data for its columns.
+            If source IsNot Nothing AndAlso Not source.IsInitialized Then
+                AddHandler source.Initialized, Sub() Rebind(grid)
+            ElseIf c.BindingContext IsNot Nothing Then
+                c.BindingContext = Nothing
+            End If
+            For Each child As Control In c.Controls
+                Rebind(child)
+            Next
+        End Sub
+
+        Private Shared Sub WatchGrids(parent As Control)
+            For Each c As Control In parent.Controls
+                If TypeOf c Is DataGridView Then WatchAll(TryCast(CType(c, DataGridView).DataSource, BindingSource))
+                WatchGrids(c)
+            Next
+        End Sub
+
+        ' Every BindingSource of the form (its designer's container) moves to the row that AddNew adds.
+        Private Shared Sub WatchAll(bs As BindingSource)
+            If bs Is Nothing Then Return
+            Dim all As IEnumerable(Of BindingSource) = {bs}
+            If bs.Site IsNot Nothing Then all = bs.Site.Container.Components.OfType(Of BindingSource)()
+            For Each x In all
+                If Not IsNew(x) Then Continue For
+                Dim source = x, adding As Boolean
+                AddHandler source.AddingNew, Sub() adding = True
+                AddHandler source.ListChanged, Sub(s, a)
+                                                   If Not adding OrElse a.ListChangedType <> ListChangedType.ItemAdded Then Return
+                                                   adding = False
+                                                   ' Into an empty list Mono moves the position before a grid has the row,
+                                                   ' so the grid is shown the list again to get its current row.
+                                                   If source.Count = 1 Then source.ResetBindings(False) Else source.Position = a.NewIndex
+                                               End Sub
+            Next
+        End Sub
+
+        Private Shared Function IsNew(o As Object) As Boolean
+            Dim x As Object = Nothing
+            If seen.TryGetValue(o, x) Then Return False
+            seen.Add(o, Nothing)
+            Return True
+        End Function
+    End Class
+End Namespace
