@@ -256,6 +256,8 @@ Partial Public Class AccRptSmart
     Private Sub SearchBtn_Click(sender As Object, e As EventArgs) Handles SearchBtn.Click
         RPDataDataSet.HeadAllRpt.Clear()
         TabControl1.Visible = False
+        ' Mono leaves the list's position past the end of a shorter list, so the walk starts from the top first.
+        headlist.SelectedIndex = -1
         Select Case ComboBox1.Text
             Case "ALL"
                 LedgerNamesMasterBindingSource.Filter = ""
@@ -340,7 +342,7 @@ Partial Public Class AccRptSmart
         Dim vc As String = "Sales"
         If HeadAllRptDataGridView.CurrentRow.Cells(1).Value & "" = "SUPPLIER" Then vc = "Purchase"
         If status = "Settled" Then vc = vc & "'and SettleStaus ='Settled"
-        If status = "Pending" Then vc = vc & "'and SettleStaus <>'Settled"
+        If status = "Pending" Then vc = vc & "'and IsNull(SettleStaus,'') <>'Settled"
         LedgerMasterBindingSource2.Filter = "LedVtype = '" & vc & "'and LedName ='" & head & _
         "'or LedVtype = 'Journal'and LedName ='" & head & _
         "'or LedVtype ='Opening'and LedName ='" & head & "'"

@@ -512,7 +512,7 @@ L0:
             ' AND binds tighter than OR, so the SettleStaus test applies only to the Sales clause.
             ' Journal and Opening rows of this party are listed whatever their status.
             Me.LedgerMasterBindingSource.Filter = "LedVtype = 'Sales'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
-            "'and SettleStaus <>'Settled'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
+            "'and IsNull(SettleStaus,'') <>'Settled'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
             "'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
             "'or LedVtype ='Opening'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & "'"
         End If
@@ -520,7 +520,7 @@ L0:
 
         If LedgerTypeTextBox.Text = "SUPPLIER" Then
             Me.LedgerMasterBindingSource.Filter = "LedVtype = 'Purchase'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
-            "'and SettleStaus <>'Settled'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
+            "'and IsNull(SettleStaus,'') <>'Settled'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
             "'or LedVtype = 'Journal'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & _
             "'or LedVtype ='Opening'and LedName ='" & Me.LedgerTxt.Text.Replace("'", "''") & "'"
         End If

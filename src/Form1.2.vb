@@ -46,7 +46,7 @@ Partial Public Class Form1
         Me.Cursor = Cursors.WaitCursor 'System.Windows.Forms.Cursor
         MainRepoartSelectorFrm.MdiParent = Me
         MainRepoartSelectorFrm.HeddNameLabel.Text = "Recipt Note Report"
-        MainRepoartSelectorFrm.VcName.Text = "Recipt Note"
+        MainRepoartSelectorFrm.VcName.Text = "Receipt Note"
         MainRepoartSelectorFrm.Show()
         MenueRetailFrm.ReportPnl.Visible = False
         MenueRetailFrm.LogoPnl.Visible = True
@@ -453,8 +453,8 @@ Partial Public Class Form1
     Private Sub POSReportToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles POSReportToolStripMenuItem1.Click
         Me.Cursor = Cursors.WaitCursor 'System.Windows.Forms.Cursor
         MainRepoartSelectorFrm.MdiParent = Me
-        MainRepoartSelectorFrm.HeddNameLabel.Text = "POS"
-        MainRepoartSelectorFrm.VcName.Text = "POS Report"
+        MainRepoartSelectorFrm.HeddNameLabel.Text = "POS Report"
+        MainRepoartSelectorFrm.VcName.Text = "POS"
         MainRepoartSelectorFrm.Show()
         MenueRetailFrm.ReportPnl.Visible = False
         MenueRetailFrm.LogoPnl.Visible = True

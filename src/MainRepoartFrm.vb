@@ -53,8 +53,14 @@ Public Class MainRepoartFrm
         MainTransaction.MdiParent = Form1
         MainTransaction.Text = VcName.Text
         MainTransaction.INOUTText.Text = "OUT"
-        If VcName.Text = "Purchase" Or VcName.Text = "Sales Return" Or VcName.Text = "Opening Stock" Or VcName.Text = "Stock Adjustment(Stock In)" Or VcName.Text = "Receipt Note" Then
+        If VcName.Text = "Purchase" Or VcName.Text = "Opening Stock" Or VcName.Text = "Stock Adjustment(Stock In)" Or VcName.Text = "Receipt Note" Then
             MainTransaction.INOUTText.Text = "IN"
+        End If
+        If VcName.Text = "Sales Return" Then
+            MainTransaction.INOUTText.Text = "SRIN"
+        End If
+        If VcName.Text = "Purchase Return" Then
+            MainTransaction.INOUTText.Text = "PROUT"
         End If
         If VcName.Text = "Sales Order" Or VcName.Text = "Quotation" Then
             MainTransaction.INOUTText.Text = "NOOUT"

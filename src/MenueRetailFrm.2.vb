@@ -383,7 +383,7 @@ Partial Public Class MenueRetailFrm
         Me.Cursor = Cursors.WaitCursor
         MainRepoartSelectorFrm.MdiParent = Form1
         MainRepoartSelectorFrm.HeddNameLabel.Text = "Recipt Note Report"
-        MainRepoartSelectorFrm.VcName.Text = "Recipt Note"
+        MainRepoartSelectorFrm.VcName.Text = "Receipt Note"
         MainRepoartSelectorFrm.Show()
         ReportPnl.Visible = False
         LogoPnl.Visible = True

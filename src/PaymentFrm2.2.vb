@@ -39,7 +39,7 @@ Partial Public Class PaymentFrm2
 
         FormStrip.Visible = False
     End Sub
-    Private Sub PaymentFrm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PaymentFrm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This changes the short date format for the whole Windows user account, not just this
         ' form.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -208,7 +208,7 @@ L0:
     End Sub
 
     Private Sub CalcBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcBtn.Click
-        Process.Start("calc")
+        Calculator.ShowDialog()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

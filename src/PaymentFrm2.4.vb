@@ -343,7 +343,7 @@ L0:
         End If
     End Sub
 
-    Private Sub PaymentFrm2_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PaymentFrm2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
         ' Stretches the rectangle to cover the whole form; SaveTimer_Tick does the same after a
         ' reset.
@@ -376,7 +376,7 @@ L0:
         PayFromCombo.Text = "Cash"
     End Sub
 
-    Private Sub PaymentFrm2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub PaymentFrm2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Enter moves to the next control, except in AmountTxt, where it adds the entry instead.
         If e.KeyCode = Keys.Enter And (AmountTxt.Focused = False) Then
             SendKeys.Send("{TAB}")

@@ -9,6 +9,7 @@ Public Class PmtRptPrintForm
         PmrRcptMainTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         CompanyTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         MainLastINVTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
+        InvtitleTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
 
         Me.PmtRcptSingleTableAdapter.Fill(Me.RPDataDataSet.PmtRcptSingle)
         Me.PmrRcptMainTableAdapter.Fill(Me.RPDataDataSet.PmrRcptMain)

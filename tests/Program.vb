@@ -1,6 +1,7 @@
 ' The child process of the tests (Session.Child): drives a path of the program that ends with End.
 Module Program
     Sub Main(args As String())
+        Global.RetailPlus.BindingFix.Install()
         Using boxes As New MessageBoxes
             Select Case args(0)
                 Case "register"

@@ -16,6 +16,7 @@ Friend Module Session
     End Property
 
     Public Sub Start()
+        Global.RetailPlus.BindingFix.Install()
         If started Then Return
         started = True
         Folder = NewDataFolder(Company)

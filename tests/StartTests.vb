@@ -9,4 +9,12 @@ Public Class StartTests
         Assert.Equal(folder & "\", frm.DataPath.Text)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub FirstLogInRegistersTheTrialThenTheAdministratorOpensTheMainWindow()
+        Start()
+        Assert.Equal("Free", Scalar("SELECT RGPermissions FROM ErgDatas"))
+        Assert.Equal("user@example.com", Scalar("SELECT RGEmail FROM ErgDatas"))
+        Assert.Equal("Admin", Forms.Form1.UserLabel.Text)
+    End Sub
 End Class

@@ -55,6 +55,9 @@ Namespace Global.RetailPlus
             If f Is Nothing OrElse Not IsNew(f) Then Return
             WatchGrids(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
+            ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
+            ' and grids would stay empty: the child re-inherits it when it joins the main window.
+            If f.IsMdiContainer Then AddHandler f.Controls.OfType(Of MdiClient)().First().ControlAdded, AddressOf ControlAdded
         End Sub
 
         ' A control added to a shown form gets its handle before its BindingContext, and a grid's handle takes its
@@ -82,9 +85,21 @@ Namespace Global.RetailPlus
 
         Private Shared Sub WatchGrids(parent As Control)
             For Each c As Control In parent.Controls
-                If TypeOf c Is DataGridView Then WatchAll(TryCast(CType(c, DataGridView).DataSource, BindingSource))
+                If TypeOf c Is DataGridView Then WatchAll(TryCast(CType(c, DataGridView).DataSource, BindingSource)) : ListMoves(CType(c, DataGridView))
                 WatchGrids(c)
             Next
+        End Sub
+
+        ' A grid that hears of a move of its list's position before it has the list's new rows (a filter that fills an
+        ' empty list, AddNew) puts its current cell on its new row, which Mono takes for a row the user began: it adds one
+        ' to the list. Such a move is made while the grid is told that it binds; the user's mouse and keys undo that.
+        Private Shared Sub ListMoves(g As DataGridView)
+            Dim bs = TryCast(g.DataSource, BindingSource)
+            If bs Is Nothing OrElse Not IsNew(g) Then Return
+            Dim binding = GetType(DataGridView).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            AddHandler bs.PositionChanged, Sub() binding.SetValue(g, g.NewRowIndex >= 0 AndAlso bs.Position >= g.NewRowIndex)
+            AddHandler g.MouseDown, Sub() binding.SetValue(g, False)
+            AddHandler g.KeyDown, Sub() binding.SetValue(g, False)
         End Sub
 
         ' Every BindingSource of the form (its designer's container) moves to the row that AddNew adds.
@@ -94,9 +109,14 @@ Namespace Global.RetailPlus
             If bs.Site IsNot Nothing Then all = bs.Site.Container.Components.OfType(Of BindingSource)()
             For Each x In all
                 If Not IsNew(x) Then Continue For
-                Dim source = x, adding As Boolean
+                Dim source = x, adding As Boolean, count As Integer = x.Count
                 AddHandler source.AddingNew, Sub() adding = True
                 AddHandler source.ListChanged, Sub(s, a)
+                                                   ' Mono's DataView tells once more of a row that AddNew added when it
+                                                   ' commits it: a grid would show it twice, the second time blank.
+                                                   Dim again = a.ListChangedType = ListChangedType.ItemAdded AndAlso source.Count = count
+                                                   count = source.Count
+                                                   If again Then source.ResetBindings(False) : Return
                                                    If Not adding OrElse a.ListChangedType <> ListChangedType.ItemAdded Then Return
                                                    adding = False
                                                    ' Into an empty list Mono moves the position before a grid has the row,
