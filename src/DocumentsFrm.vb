@@ -42,7 +42,7 @@ Public Class DocumentsFrm
 
         ' The filters read the text boxes at load time, so they must already hold the voucher
         ' values. When both conditions hold, the ledger filter below replaces this one.
-        If MainTransaction.Validate Or PaymentFrm2.Visible Then
+        If MainTransaction.Visible Or PaymentFrm2.Visible Then
             AttachBindingSource.Filter = "AtcVcNo ='" & AtcVcnoTxt.Text & "'and AtcVcTittle ='" & AttachVcTittle.Text & "'"
         End If
 

@@ -66,7 +66,7 @@ Partial Public Class Form1
 
     Private Sub PriceUpdatorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PriceUpdatorToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor 'System.Windows.Forms.Cursor
-        ApplicationSettingsFrm.MdiParent = Me
+        PriceUpdatorFrm.MdiParent = Me
         PriceUpdatorFrm.Show()
         MenueRetailFrm.SettingPnl.Visible = False
         MenueRetailFrm.LogoPnl.Visible = True

@@ -942,6 +942,7 @@ Partial Class ItemFrm
         '
         'ItemImagePictureBox1
         '
+        Me.ItemImagePictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.ItemMasterBindingSource, "ItemImage", True))
         Me.ItemImagePictureBox1.Location = New System.Drawing.Point(576, 108)
         Me.ItemImagePictureBox1.Name = "ItemImagePictureBox1"
         Me.ItemImagePictureBox1.Size = New System.Drawing.Size(160, 120)
@@ -1826,6 +1827,7 @@ Partial Class ItemFrm
         'ItemImagePictureBox2
         '
         Me.ItemImagePictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ItemImagePictureBox2.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.ItemMasterBindingSource, "ItemImage", True))
         Me.ItemImagePictureBox2.Location = New System.Drawing.Point(560, 12)
         Me.ItemImagePictureBox2.Name = "ItemImagePictureBox2"
         Me.ItemImagePictureBox2.Size = New System.Drawing.Size(170, 130)
@@ -2386,6 +2388,7 @@ Partial Class ItemFrm
         '
         'ItemImagePictureBox
         '
+        Me.ItemImagePictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.ItemMasterBindingSource, "ItemImage", True))
         Me.ItemImagePictureBox.Location = New System.Drawing.Point(6, 460)
         Me.ItemImagePictureBox.Name = "ItemImagePictureBox"
         Me.ItemImagePictureBox.Size = New System.Drawing.Size(40, 30)

@@ -1901,7 +1901,7 @@ Partial Class LogInFrm
         Me.ServerStatus.Name = "ServerStatus"
         Me.ServerStatus.Size = New System.Drawing.Size(37, 13)
         Me.ServerStatus.TabIndex = 454
-        Me.ServerStatus.Text = "Online"
+        Me.ServerStatus.Text = "Offline"
         '
         'BlockSysIDBindingSource
         '

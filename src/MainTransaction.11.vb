@@ -153,6 +153,10 @@ L0:
         intexlxta.Text = ListBox1a.SelectedIndex + 1
     End Sub
 
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        intexlxt.Text = ListBox1.SelectedIndex + 1
+    End Sub
+
 
     Private Sub Button3_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 

@@ -410,7 +410,7 @@ Partial Public Class MainTransaction
     ''' <summary>
     ''' Totals the extra ledger grid into ExtraAccBtn and recomputes BillAmountNet from it.
     ''' </summary>
-    Private Sub MainTransaction_Activated(sender As System.Object, e As System.EventArgs)
+    Private Sub MainTransaction_Activated(sender As System.Object, e As System.EventArgs) Handles MyBase.Activated
         Dim SUM1 As String
         Dim SUM2 As String
         Dim AddItem1 As String = 0

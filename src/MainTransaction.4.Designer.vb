@@ -2169,7 +2169,6 @@ Partial Class MainTransaction
         '
         'LedgerMasterDataGridView1
         '
-        Me.LedgerMasterDataGridView1.AllowUserToAddRows = False
         Me.LedgerMasterDataGridView1.AutoGenerateColumns = False
         Me.LedgerMasterDataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.LedgerMasterDataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -3854,7 +3853,6 @@ Partial Class MainTransaction
         '
         'MainSingleDataGridView
         '
-        Me.MainSingleDataGridView.AllowUserToAddRows = False
         Me.MainSingleDataGridView.AutoGenerateColumns = False
         Me.MainSingleDataGridView.BackgroundColor = System.Drawing.Color.White
         Me.MainSingleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -4101,7 +4099,6 @@ Partial Class MainTransaction
         '
         'LedgerMasterDataGridView
         '
-        Me.LedgerMasterDataGridView.AllowUserToAddRows = False
         Me.LedgerMasterDataGridView.AutoGenerateColumns = False
         Me.LedgerMasterDataGridView.BackgroundColor = System.Drawing.Color.White
         Me.LedgerMasterDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -4252,7 +4249,6 @@ Partial Class MainTransaction
         '
         'MainDataGridView1
         '
-        Me.MainDataGridView1.AllowUserToAddRows = False
         Me.MainDataGridView1.AutoGenerateColumns = False
         Me.MainDataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.MainDataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

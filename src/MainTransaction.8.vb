@@ -380,7 +380,7 @@ Partial Public Class MainTransaction
     ''' <summary>
     ''' Works out the selected party's ledger balance and adds its size to the net bill.
     ''' </summary>
-    Private Sub PartyMain_TextChanged(sender As Object, e As EventArgs)
+    Private Sub PartyMain_TextChanged(sender As Object, e As EventArgs) Handles PartyMain.TextChanged
         ' Doubling apostrophes keeps a party name such as O'Neil from breaking the filter
         ' expression. The filters have to be set before the loops below, because the loops read
         ' only the rows the grid shows.
@@ -423,7 +423,7 @@ Partial Public Class MainTransaction
 
     End Sub
 
-    Private Sub EmployeeMain_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub EmployeeMain_SelectedIndexChanged(sender As Object, e As EventArgs) Handles EmployeeMain.SelectedIndexChanged
 
     End Sub
 

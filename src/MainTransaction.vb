@@ -16,7 +16,7 @@ Partial Public Class MainTransaction
     Friend WithEvents LedgerMasterTableAdapter As RetailPlus.RPDataDataSetTableAdapters.LedgerMasterTableAdapter
     Friend WithEvents BVSettlementTableAdapter As RetailPlus.RPDataDataSetTableAdapters.BVSettlementTableAdapter
 
-    Private Sub MainTransaction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainTransaction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Writes the short date pattern into the current user's regional settings, so it also
         ' applies to other programs run by that user, not only this form.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

@@ -311,7 +311,7 @@ Partial Public Class MenueRetailFrm
     End Sub
     Private Sub PriceUpdatorBtn_Click(sender As Object, e As EventArgs) Handles PriceUpdatorBtn.Click
         Cursor = Cursors.WaitCursor
-        ApplicationSettingsFrm.MdiParent = Form1
+        PriceUpdatorFrm.MdiParent = Form1
         PriceUpdatorFrm.Show()
         SettingPnl.Visible = False
         LogoPnl.Visible = True

@@ -58,7 +58,7 @@ Partial Public Class QuickPrintFrm
 
     End Sub
 
-    Private Sub QuickPrintFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuickPrintFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
 
@@ -203,7 +203,7 @@ Err:
 
     End Sub
 
-    Private Sub INVTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub INVTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INVTxt.TextChanged
 
         ' These filters narrow the bound sources to the current invoice number within the voucher
         ' mode named by MainTransaction's caption. Doubling single quotes keeps a value that
@@ -251,7 +251,7 @@ Err:
 
     End Sub
 
-    Private Sub QuickPrintFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub QuickPrintFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If MainTransaction.Visible Then
             PrintClickTimer.Enabled = False
             ' Hands the voucher mode back to MainTransaction through its caption and restarts its

@@ -12,14 +12,14 @@ Namespace Global.RetailPlus
         Private Shared ReadOnly seen As New ConditionalWeakTable(Of Object, Object)
 
         ' Mono's Binding reads its control's properties through TypeDescriptor when it is added, so the provider
-        ' sees every bound control and listens to its DataBindings. Forms are looked at when a bound control's
-        ' handle is made, and any open form when the program is idle (forms that only have grids).
+        ' sees every bound control and listens to its DataBindings. The open forms are looked at when a binding is
+        ' added (a form that rebuilds itself adds its bindings before its controls) and when the program is idle.
         Public Shared Sub Install()
             Static done As Boolean
             If done Then Return
             done = True
             TypeDescriptor.AddProvider(New BindingFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
-            AddHandler Application.Idle, Sub() Array.ForEach(Application.OpenForms.Cast(Of Form)().ToArray(), AddressOf Found)
+            AddHandler Application.Idle, AddressOf FindForms
         End Sub
 
         Private Sub New(parent As TypeDescriptionProvider)
@@ -37,22 +37,38 @@ Namespace Global.RetailPlus
 
         ' Mono's Binding constructor drops formattingEnabled (every designer binding passes True), without which a
         ' value the control can't take throws out of the push. The binding pulls its control's value into the row
-        ' whenever the control changes it, except while it pushes the row's value in (Format to BindingComplete).
+        ' when the control changes it (a property without a change event, such as PictureBox.Image, is looked at
+        ' when the control is invalidated), except while it pushes the row's value in (Format to BindingComplete).
         Private Shared Sub Added(sender As Object, e As CollectionChangeEventArgs)
             Dim b = TryCast(e.Element, Binding)
             If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
-            Dim pushing As Boolean
+            Dim c = b.Control, prop = TypeDescriptor.GetProperties(c).Find(b.PropertyName, False)
+            Dim pushing As Boolean, pushed As Object = Nothing
             b.FormattingEnabled = True
             AddHandler b.Format, Sub() pushing = True
-            AddHandler b.BindingComplete, Sub(s, a) If a.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then pushing = False
-            Dim changed = TypeDescriptor.GetEvents(b.Control).Find(b.PropertyName & "Changed", False)
-            If changed IsNot Nothing Then changed.AddEventHandler(b.Control, New EventHandler(Sub() If Not pushing AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()))
-            AddHandler b.Control.HandleCreated, Sub(s, a) Found(CType(s, Control).FindForm())
+            AddHandler b.BindingComplete, Sub(s, a)
+                                              If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
+                                              pushing = False
+                                              pushed = prop.GetValue(c)
+                                          End Sub
+            Dim pull = Sub()
+                           Dim value = prop.GetValue(c)
+                           If pushing OrElse Equals(value, pushed) OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
+                           pushed = value
+                           b.WriteValue()
+                       End Sub
+            Dim changed = TypeDescriptor.GetEvents(c).Find(b.PropertyName & "Changed", False)
+            If changed IsNot Nothing Then changed.AddEventHandler(c, New EventHandler(Sub() pull())) Else AddHandler c.Invalidated, Sub() pull()
+            FindForms()
             WatchAll(TryCast(b.DataSource, BindingSource))
         End Sub
 
+        Private Shared Sub FindForms()
+            Array.ForEach(Application.OpenForms.Cast(Of Form)().ToArray(), AddressOf Found)
+        End Sub
+
         Private Shared Sub Found(f As Form)
-            If f Is Nothing OrElse Not IsNew(f) Then Return
+            If Not IsNew(f) Then Return
             WatchGrids(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
