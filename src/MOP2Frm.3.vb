@@ -13,7 +13,7 @@ Partial Public Class MOP2Frm
         ' Sales, Purchase Return and Cash Memo share this branch. Sales Return and Purchase use
         ' the branch further down, which differs only in how the summary row is settled and in
         ' which of cells 6 and 7 the cash and TittleHead ledger rows carry the amount.
-        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Then
+        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
             ' Both filters are built by pasting cell values into the expression. An item code
             ' containing a single quote makes the expression invalid and raises an error. No On
             ' Error handler is enabled yet at this point in the tick.

@@ -16,7 +16,7 @@ Partial Public Class MOP2Frm
         ' The two branches differ only in the final stage. Here the party ledger row takes the
         ' amount in Cells(6), and Sales and Cash Memo get the pending-payment fields. The other
         ' branch swaps the ledger columns and gives those fields to Purchase.
-        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Then
+        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
             ' Both filters are set before any INOUTText path runs. The unit conversion filter on
             ' item code and Cells(4) must be in place before Cells(17) or Cells(18) reads
             ' UnitConversionDataGridView.CurrentRow.

@@ -8,7 +8,7 @@ Partial Class MOP2Frm
     ''' enabled.
     ''' </summary>
     Private Sub BankTimer_Tick(sender As Object, e As EventArgs) Handles BankTimer.Tick
-        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Then
+        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
             MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
             MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and CunversionHead =" & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
             If MainTransaction.INOUTText.Text = "IN" Then

@@ -10,7 +10,7 @@ Partial Public Class MOP2Frm
     ''' </summary>
     Private Sub MixedTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MixedTimer.Tick
         'purchase and salse mode
-        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Then
+        If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
             ' This narrows the item master to the line's item code in Cells(1).
             MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
             ' This narrows the unit-conversion rows to this item and the unit named in Cells(4),

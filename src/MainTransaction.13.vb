@@ -44,7 +44,7 @@ Partial Public Class MainTransaction
         Dim mode As String = Me.Text.Replace("'", "''")
         MainBindingSource.Filter = "MPurInv = '" & vc & "'and MVoucherMode ='" & mode & "'"
         MainSingleBindingSource.Filter = "MSPurInv = '" & vc & "'and MSVoucherMode ='" & mode & "'"
-        LedgerMasterBindingSource.Filter = "LedVno = '" & vc & "' and LedVtype = '" & mode & "'"
+        LedgerMasterBindingSource.Filter = "LedVno = '" & vc & "' and LedVtype = '" & mode & "' and IsNull(LedNarration, '') <> 'ExtraAccounts'"
         LedgerMasterBindingSource1.Filter = "LedVno = '" & vc & "' and LedVtype = '" & mode & "' and LedNarration = 'ExtraAccounts'"
         If MainSingleDataGridView.CurrentRow Is Nothing Then Exit Sub
         With MainSingleDataGridView.CurrentRow

@@ -208,7 +208,7 @@ L0:
     End Sub
 
     Private Sub CalcBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalcBtn.Click
-        Calculator.ShowDialog()
+        Process.Start("calc")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -18,6 +18,8 @@ Module Program
                                               Forms.EmainFrm.Button1.PerformClick()
                                           End Sub
                     Forms.LogInFrm.LoginBtn.PerformClick()
+                Case Else
+                    SettingsChildren.Run(args(0), boxes)
             End Select
         End Using
         Environment.Exit(3)

@@ -33,7 +33,7 @@ Namespace Global.System.Data.OleDb
                 For Each part In _connectionString.Split(";"c)
                     Dim eq = part.IndexOf("="c)
                     If eq > 0 AndAlso String.Equals(part.Substring(0, eq).Trim(), "Data Source", StringComparison.OrdinalIgnoreCase) Then
-                        Return part.Substring(eq + 1).Trim().Trim(""""c, "'"c).Replace("\"c, "/"c)
+                        Return part.Substring(eq + 1).Trim().Trim(""""c, "'"c).Replace("|DataDirectory|", If(TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String), IO.Path.GetDirectoryName(GetType(OleDbConnection).Assembly.Location))).Replace("\"c, "/"c)
                     End If
                 Next
                 Return ""
