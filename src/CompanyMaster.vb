@@ -169,7 +169,7 @@ Public Class CompanyMaster
         If NewCompanyName.Text <> "" Then
             ' AllDialogs shows the copy progress and asks before overwriting an existing company
             ' file. With DoNothing, a cancel raises no exception.
-            My.Computer.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             ' End after this message quits the whole application at once, so the new company only
             ' appears in the lists on the next start.
             MsgBox("Successfully Created")
@@ -202,7 +202,7 @@ Public Class CompanyMaster
         ' The source name is taken from the combo box text, which can be typed as well as picked,
         ' so it must match a file in Data.
         If CompanyList.Text <> "" And CopyNewCompany.Text <> "" Then
-            My.Computer.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(maindatalink.Text, ToDataLink.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
             MsgBox("Successfully Created")
             End
         Else

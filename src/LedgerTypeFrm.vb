@@ -101,8 +101,7 @@ Public Class LedgerTypeFrm
 
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        ' This filters on the search box text, not on this box.
-        LedgerTypeMasterBindingSource.Filter = "ACGroup Like '%" & SearchText2.Text.Replace("'", "''") & "%'"
+        LedgerTypeMasterBindingSource.Filter = "ACGroup Like '%" & TextBox2.Text.Replace("'", "''") & "%'"
     End Sub
 
     Private Sub SearchText2_TextChanged(sender As Object, e As EventArgs) Handles SearchText2.TextChanged

@@ -140,7 +140,7 @@ l0:
             File.Delete(fileName)
         End If
         Dim writer As System.IO.StreamWriter
-        writer = My.Computer.FileSystem.OpenTextFileWriter("c:\ComTemp.txt", True)
+        writer = My.Computer.FileSystem.OpenTextFileWriter("c:\ComTemp.txt", False)
         writer.WriteLine(CompanyList.Text)
         writer.Close()
 
@@ -150,7 +150,7 @@ l0:
             File.Delete(fileName1)
         End If
         Dim writer1 As System.IO.StreamWriter
-        writer1 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbLocMode.txt", True)
+        writer1 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbLocMode.txt", False)
         writer1.WriteLine(LocType.Text)
         writer1.Close()
 
@@ -160,7 +160,7 @@ l0:
             File.Delete(fileName2)
         End If
         Dim writer2 As System.IO.StreamWriter
-        writer2 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbPath.txt", True)
+        writer2 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbPath.txt", False)
         writer2.WriteLine(CustomPathTXT.Text)
         writer2.Close()
 
@@ -221,7 +221,7 @@ l0:
             File.Delete(fileName1)
         End If
         Dim writer1 As System.IO.StreamWriter
-        writer1 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbLocMode.txt", True)
+        writer1 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbLocMode.txt", False)
         writer1.WriteLine(LocType.Text)
         writer1.Close()
 
@@ -231,7 +231,7 @@ l0:
             File.Delete(fileName2)
         End If
         Dim writer2 As System.IO.StreamWriter
-        writer2 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbPath.txt", True)
+        writer2 = My.Computer.FileSystem.OpenTextFileWriter("c:\DordaFenDbPath.txt", False)
         writer2.WriteLine(CustomPathTXT.Text)
         writer2.Close()
 
