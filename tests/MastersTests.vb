@@ -11,6 +11,9 @@ Public Class MastersTests
         For Each f As Form In {Forms.CategoryFrm, Forms.UnitFrm, Forms.ManufacturerFrm, Forms.RackMasterFrm, Forms.LedgerTypeFrm, Forms.DocumentsFrm, Forms.HedRptSecletorFrm, Forms.LedgerFrm, Forms.CompanyMaster, Forms.PdateFrm, Forms.MainTransaction}
             f.Dispose()
         Next
+        ' The company screen's tests choose other data folders: the next test's log-in finds the test company again.
+        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
+        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
     End Sub
 
     ' Opens a master window from its menu item or dashboard button. The ledger window asks whether a voucher is open,
