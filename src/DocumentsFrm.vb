@@ -113,6 +113,7 @@ Public Class DocumentsFrm
         Me.Validate()
         Me.AttachBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
+        Me.AttachTableAdapter.Fill(Me.RPDataDataSet.Attach)
         MsgBox("Saved")
 L0:
     End Sub

@@ -733,7 +733,6 @@ Partial Class MainTransaction
         '
         'RefreshTimer
         '
-        Me.RefreshTimer.Enabled = True
         Me.RefreshTimer.Interval = 1
         '
         'SavingTimer

@@ -54,6 +54,7 @@ Partial Public Class MainTransaction
         VcNoMain.Text = MainLastINVDataGridView.CurrentRow.Cells(2).Value + 1
         LedgerNamesMasterBindingSource.Filter = "LedgerType = 'EMPLOYEE'"
         EAPnl.Hide()
+        RefreshTimer.Enabled = True
     End Sub
 
     Private Sub MainDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MainDataGridView.CellEnter

@@ -5,9 +5,6 @@ Public Class ItemTests
 
     Private Shared Function OpenItems() As Global.RetailPlus.ItemFrm
         Start()
-        ' ItemFrm asks whether MainTransaction is open, which makes its hidden default instance; that one's refresh
-        ' timer runs its Load, which under Mono finds no current row in a grid of a form never shown (reported).
-        Forms.MainTransaction.RefreshTimer.Enabled = False
         Forms.Form1.ItemsHeadToolStripMenuItem.PerformClick()
         Pump()
         Return Forms.ItemFrm

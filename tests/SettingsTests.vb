@@ -157,9 +157,7 @@ Public Class SettingsTests
         reminders.Close()
     End Sub
 
-    ' Skipped until the hidden voucher screen that the attachment screen makes stops failing on its refresh timer
-    ' (that failure stops the test program's message loop) and a picture set in a bound PictureBox reaches its row.
-    <Fact(Skip:="a hidden MainTransaction's RefreshTimer fails; PictureBox image binding")>
+    <Fact>
     Public Sub ADocumentIsAttachedSavedDownloadedAndDeleted()
         Start()
         Dim picture = Path.Combine(Path.GetTempPath(), "s16-" & Guid.NewGuid().ToString("N") & ".bmp")
@@ -173,6 +171,7 @@ Public Class SettingsTests
             Try
                 docs.AtcVcnoTxt.Text = "S16-1"
                 docs.AttachVcTittle.Text = "Sales"
+                docs.SrchBtn.PerformClick()
                 AnswerFileDialog(picture)
                 docs.AttachBtn.PerformClick()
                 docs.SaveBtn.PerformClick()
@@ -185,8 +184,6 @@ Public Class SettingsTests
                 Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Attach WHERE AtcVcNo = 'S16-1'"))
             Finally
                 docs.Close()
-                ' The attachment screen asks whether a voucher screen is open, which makes a hidden one.
-                Forms.MainTransaction.Dispose()
             End Try
         End Using
     End Sub
@@ -256,10 +253,17 @@ Public Class SettingsTests
         Assert.Equal("Current Assets", ScalarOf(db, "SELECT LedgerType FROM LedgerNamesMaster WHERE LedgerName = 'S16 Old Asset'"))
     End Sub
 
-    <Fact(Skip:="the child run of Form1's closing returns without ending: not found yet")>
+    <Fact>
     Public Sub LeavingTheProgramAndRemoteSupportStartTheirToolsAndEndIt()
         Start()
+        ' Other tests point the program's data location at other folders; the children choose the test company's.
+        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
+        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
+        ' The backup tool's stand-in copies the Data folder beside the program into Backup there.
+        Dim backups = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "Backup"))
+        Dim before = backups.GetDirectories().Length
         Assert.Equal(0, Child("quit"))
+        Assert.True(WaitFor(Function() backups.GetDirectories().Length > before))
         Assert.Equal(0, Child("support"))
     End Sub
 End Class
