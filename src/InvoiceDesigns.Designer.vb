@@ -27,6 +27,7 @@ Partial Class InvoiceDesigns
         Me.Button4 = New System.Windows.Forms.Button()
         Me.FolderLabel = New System.Windows.Forms.Label()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
+        Me.OKBtn = New System.Windows.Forms.Button()
         Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
         Me.Panel2.SuspendLayout()
@@ -76,8 +77,20 @@ Partial Class InvoiceDesigns
         Me.ListBox1.Font = New System.Drawing.Font("Arial", 12.0!)
         Me.ListBox1.Location = New System.Drawing.Point(12, 85)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(376, 244)
+        Me.ListBox1.Size = New System.Drawing.Size(376, 204)
         Me.ListBox1.TabIndex = 0
+        '
+        'OKBtn
+        '
+        Me.OKBtn.BackColor = System.Drawing.Color.DarkSlateGray
+        Me.OKBtn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.OKBtn.ForeColor = System.Drawing.Color.White
+        Me.OKBtn.Location = New System.Drawing.Point(12, 298)
+        Me.OKBtn.Name = "OKBtn"
+        Me.OKBtn.Size = New System.Drawing.Size(376, 33)
+        Me.OKBtn.TabIndex = 2
+        Me.OKBtn.Text = "Use This Template"
+        Me.OKBtn.UseVisualStyleBackColor = False
         '
         'RectangleShape2
         '
@@ -99,11 +112,13 @@ Partial Class InvoiceDesigns
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AcceptButton = Me.OKBtn
         Me.CancelButton = Me.Button4
         Me.ClientSize = New System.Drawing.Size(400, 345)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.FolderLabel)
         Me.Controls.Add(Me.ListBox1)
+        Me.Controls.Add(Me.OKBtn)
         Me.Controls.Add(Me.ShapeContainer1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "InvoiceDesigns"
@@ -119,6 +134,7 @@ Partial Class InvoiceDesigns
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents FolderLabel As System.Windows.Forms.Label
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents OKBtn As System.Windows.Forms.Button
     Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
 End Class

@@ -25,13 +25,12 @@ Public Class InvoiceDesigns
     End Sub
 
     ''' <summary>
-    ''' Lists the templates, each time the kept dialog is shown, the way PurchasePrintFrm reads them:
-    ''' every file of CurrentDirectory\Templates\Invoices, by name without extension. A template
-    ''' copied into that folder shows in the print forms' template list. A missing folder leaves the
-    ''' list empty.
+    ''' Lists the templates, each time the kept dialog is shown, the way the print form that opened it
+    ''' reads them: every file of CurrentDirectory\Templates\Invoices (PmtRptPrintForm: \Templates\Vouchers),
+    ''' by name without extension. A missing folder leaves the list empty.
     ''' </summary>
     Private Sub InvoiceDesigns_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        Dim folder As String = String.Concat(Environment.CurrentDirectory, "\Templates\Invoices")
+        Dim folder As String = String.Concat(Environment.CurrentDirectory, If(TypeOf Form1.ActiveMdiChild Is PmtRptPrintForm, "\Templates\Vouchers", "\Templates\Invoices"))
         FolderLabel.Text = "Templates in " & folder
         ListBox1.Items.Clear()
         On Error GoTo L0
@@ -39,5 +38,16 @@ Public Class InvoiceDesigns
             ListBox1.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
         Next
 L0:
+    End Sub
+
+    ' The chosen template becomes the one of the print form that opened the dialog.
+    Private Sub OKBtn_Click(sender As Object, e As EventArgs) Handles OKBtn.Click, ListBox1.DoubleClick
+        If ListBox1.SelectedItem Is Nothing Then Exit Sub
+        If TypeOf Form1.ActiveMdiChild Is PmtRptPrintForm Then
+            PmtRptPrintForm.ComboBox2.Text = ListBox1.Text
+        Else
+            PurchasePrintFrm.ComboBox2.Text = ListBox1.Text
+        End If
+        Me.Close()
     End Sub
 End Class
