@@ -67,7 +67,7 @@ Partial Public Class MainTransaction
                     If ZeroValueVoucherTextBox.Text = "Reject" And Val(BillAmountNet.Text) <= 0 Then
                         MsgBox("Please Verify. Zero Value Voucher Not Allowed")
                     Else
-                        If ZeroValueVoucherTextBox.Text = "Allow" Then
+                        If ZeroValueVoucherTextBox.Text <> "Warn" Or Val(BillAmountNet.Text) > 0 Then
                             ' The amount-in-words scratch fields are cleared before the timer
                             ' rebuilds them, so words from an earlier voucher cannot carry over.
                             FullAmtTxt.Text = ""

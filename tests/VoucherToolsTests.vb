@@ -4,9 +4,10 @@ Imports System.Reflection
 ' The vouchers' helpers: the amount in words (Converter), the calculator, the invoice templates and batch numbers.
 Public Class VoucherToolsTests
     Implements IDisposable
+    Private Shared prepared As Boolean
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In {Forms.PurchasePrintFrm, Forms.MainTransaction, Forms.PaymentFrm2, Forms.BatchMaster, Forms.ItemFrm}
+        For Each f In {Forms.PurchasePrintFrm, Forms.MOP2Frm, Forms.MainTransaction, Forms.BatchMaster, Forms.ItemFrm}
             f.Dispose()
         Next
     End Sub
@@ -31,13 +32,28 @@ Public Class VoucherToolsTests
         End Using
     End Sub
 
-    ' A quotation's window from its menu item, with its number.
-    Private Shared Function OpenQuotation() As MainTransaction
+    ' An item priced 1234.75, through the program's own table.
+    Private Shared Sub Prepare()
         Start()
+        If prepared Then Return
+        prepared = True
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemUnit, ItemSalePrice, ItemCostPrice, ItemTaxPer, ItemPurchaseTaxPer, ItemMode) VALUES ('VtT1', 'VtT Item', 'Nos', 1234.75, 5, 0, 0, 'Stock')")
+    End Sub
+
+    ' A voucher window from its menu item, with its number and, for a quantity, a line of the item.
+    Private Shared Function Open(menu As ToolStripMenuItem, Optional qty As String = "") As MainTransaction
         Forms.MainTransaction.Dispose()
-        Forms.Form1.QuotationToolStripMenuItem1.PerformClick()
+        menu.PerformClick()
         Dim m = Forms.MainTransaction
         Assert.True(WaitFor(Function() m.Visible AndAlso Not m.RefreshTimer.Enabled AndAlso m.VcNoMain.Text <> ""), "voucher not loaded")
+        If qty = "" Then Return m
+        Dim g = m.MainDataGridView
+        m.SearchText2.Text = "VtT Item"
+        Key(m, Keys.Enter)
+        g.CurrentCell = g.CurrentRow.Cells(3)
+        g.BeginEdit(True)
+        g.EditingControl.Text = qty
+        g.EndEdit()
         Return m
     End Function
 
@@ -63,26 +79,27 @@ Public Class VoucherToolsTests
         Assert.Equal(asian, New Converter(amount, Converter.ConvertStyle.Asian).Convert())
     End Sub
 
-    ' A receipt's line gives the voucher its amount in words, with the currency names of the settings.
+    ' Saving a voucher writes its amount in words, with the currency names of the settings, and the payment keeps it.
     <Fact>
-    Public Sub ReceiptShowsItsAmountInWords()
-        Start()
-        Forms.PaymentFrm2.Dispose()
-        Forms.Form1.AmountReceiveReceiptToolStripMenuItem.PerformClick()
-        Dim f = Forms.PaymentFrm2
-        f.PayFromCombo.Text = "Cash"
-        f.LedgerCombo.Text = "Bank"
-        f.DescriptionTxt.Text = "VtT"
-        f.AmountTxt.Text = "1234567.50"
-        f.AddBtn.PerformClick()
-        Assert.True(WaitFor(Function() f.InWords.Text.EndsWith(" Only")), "no amount in words")
-        Assert.Equal("One Million Two Hundred Thirty Four Thousand Five Hundred Sixty Seven Dollars And Fifty Cents Only", f.InWords.Text)
+    Public Sub CashMemoShowsAndKeepsItsAmountInWords()
+        Prepare()
+        Dim m = Open(Forms.Form1.CashMemoToolStripMenuItem1, "2"), no = m.VcNoMain.Text
+        Using boxes As New MessageBoxes
+            m.SaveButn.PerformClick()
+            Assert.True(WaitFor(Function() m.InWords.Text <> ""), "no amount in words")
+            Forms.MOP2Frm.MOPCashBtn.PerformClick()
+            Forms.MOP2Frm.CashSaveBtn.PerformClick()
+            Assert.True(WaitFor(Function() Forms.PurchasePrintFrm.Visible), "print window not opened")
+            Assert.Equal("Two Thousand Four Hundred Sixty Nine Dollars And Fifty Cents Only", Scalar("SELECT MSInWords FROM MainSingle WHERE MSVoucherMode = 'Cash Memo' AND MSPurInv = " & no))
+            Assert.Empty(boxes.Texts)
+        End Using
     End Sub
 
     ' Ctrl+M in a voucher opens the calculator; 12 + 30 = gives 42.
     <Fact>
     Public Sub CalculatorOpensFromAVoucherAndAdds()
-        Dim m = OpenQuotation()
+        Prepare()
+        Dim m = Open(Forms.Form1.QuotationToolStripMenuItem1)
         Dim c = Forms.Calculator, result As String = Nothing
         WithDialog(c, Sub()
                           For Each b In {c.Button1, c.Button2, c.AddBtn, c.Button3, c.Button0, c.EqBtn}
@@ -98,20 +115,12 @@ Public Class VoucherToolsTests
     ' The print window's "more templates" lists the invoice templates; the one chosen becomes the print window's.
     <Fact>
     Public Sub MoreTemplatesListsTheInvoiceTemplatesAndTheChoiceReachesThePrintWindow()
-        Start()
-        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemUnit, ItemSalePrice, ItemCostPrice, ItemTaxPer, ItemPurchaseTaxPer, ItemMode) VALUES ('VtT1', 'VtT Item', 'Nos', 10, 5, 0, 0, 'Stock')")
-        Dim m = OpenQuotation()
+        Prepare()
         Dim folder = Path.Combine(Environment.CurrentDirectory, "Templates", "Invoices")
         File.Copy(Path.Combine(folder, "Default.rdlc"), Path.Combine(folder, "VtT Wide.rdlc"), True)
         Try
             Using boxes As New MessageBoxes
-                m.SearchText2.Text = "VtT Item"
-                Key(m, Keys.Enter)
-                Dim g = m.MainDataGridView
-                g.CurrentCell = g.CurrentRow.Cells(3)
-                g.BeginEdit(True)
-                g.EditingControl.Text = "1"
-                g.EndEdit()
+                Dim m = Open(Forms.Form1.QuotationToolStripMenuItem1, "1")
                 m.SaveButn.PerformClick()
                 Dim p = Forms.PurchasePrintFrm, d = Forms.InvoiceDesigns, listed As String() = Nothing
                 Assert.True(WaitFor(Function() p.Visible), "print window not opened")
@@ -134,19 +143,18 @@ Public Class VoucherToolsTests
     ' the same batch again is refused.
     <Fact>
     Public Sub BatchWithExpiryIsSavedForAnItemAndFoundAgain()
-        Start()
-        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemSalePrice) VALUES ('VtB1', 'VtT Batch Item', 10)")
+        Prepare()
         Forms.MainTransaction.RefreshTimer.Enabled = False
         Forms.Form1.ItemsHeadToolStripMenuItem.PerformClick()
         Pump()
         Dim i = Forms.ItemFrm, b = Forms.BatchMaster
-        i.SearchText2.Text = "VtT Batch Item"
+        i.SearchText2.Text = "VtT Item"
         ClickLink(i.LinkLabel3)
         Assert.True(b.Visible)
-        Assert.Equal("VtB1", b.SearchText2.Text)
+        Assert.Equal("VtT1", b.SearchText2.Text)
         b.ItemBtn.PerformClick()
         Key(i, Keys.Enter)
-        Assert.Equal({"VtT Batch Item", "VtB1"}, {b.ItemNameTxt.Text, b.ItemCodeTxt.Text})
+        Assert.Equal({"VtT Item", "VtT1"}, {b.ItemNameTxt.Text, b.ItemCodeTxt.Text})
         Using boxes As New MessageBoxes
             b.BatchNoTxt.Text = "VtT-B7"
             b.ExpiryDatePicker.Value = #6/30/2027#
@@ -154,8 +162,8 @@ Public Class VoucherToolsTests
             b.ItemSearchModeComboBox.Text = "By BatchNo"
             b.SearchText2.Text = "VtT-B7"
             Assert.Equal(1, b.BatchNoHeadDataGridView.RowCount)
-            Assert.Equal("VtB1", b.BatchNoHeadDataGridView.Rows(0).Cells(0).Value)
-            Assert.Equal("2027-06-30", Scalar("SELECT date(ExpiryDate) FROM BatchNoHead WHERE BatChCus2 = 'VtB1' AND BatchNo = 'VtT-B7'"))
+            Assert.Equal("VtT1", b.BatchNoHeadDataGridView.Rows(0).Cells(0).Value)
+            Assert.Equal("2027-06-30", Scalar("SELECT date(ExpiryDate) FROM BatchNoHead WHERE BatChCus2 = 'VtT1' AND BatchNo = 'VtT-B7'"))
             b.BatchNoTxt.Text = "VtT-B7"
             b.SaveBtn.PerformClick()
             Assert.True(WaitFor(Function() boxes.Texts.Count = 2))
