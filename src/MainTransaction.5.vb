@@ -13,6 +13,8 @@ Partial Public Class MainTransaction
     ''' runs.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles SavingTimer.Tick
+        ' Saves once inwordsseperatetimer has used up FullAmtTxt, so the header gets the amount in words.
+        If FullAmtTxt.Text <> "" Then Exit Sub
 
 
         ' Any other form title skips everything, including the ListBox1 step at the end, so the
