@@ -96,7 +96,7 @@ Public Class PaymentTests
         Assert.Equal(supplier + 80, Balance("PayT Supplier"))
     End Sub
 
-    <Fact(Skip:="Mono: a bound control keeps the last row's value when its list empties (the voucher number)")>
+    <Fact>
     Public Sub ContraFromTheDashboardMovesCashToBank()
         Prepare()
         Dim cash = Balance("Cash"), bank = Balance("Bank")
@@ -118,7 +118,7 @@ Public Class PaymentTests
         Assert.Equal(0D, CDec(Scalar("SELECT sum(LedDebit - LedCredit) FROM LedgerMaster WHERE LedVtype = 'Journal' AND LedVno = " & no)))
     End Sub
 
-    <Fact(Skip:="Mono: a bound control keeps the last row's value when its list empties (the voucher number)")>
+    <Fact>
     Public Sub EmptyVoucherAndOneHeadedOrIncompleteLinesAreRefused()
         Prepare()
         Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}
@@ -170,7 +170,7 @@ Public Class PaymentTests
         v.ViewReport.PerformClick()
     End Sub
 
-    <Fact(Skip:="Mono: a bound control keeps the last row's value when its list empties (the voucher number)")>
+    <Fact>
     Public Sub BillWiseSettlementAndVoucherSettingsTakeTheOpenVoucher()
         Prepare()
         Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}

@@ -109,7 +109,7 @@ Public Class VoucherTests
         Assert.False(Forms.PurchasePrintFrm.Visible)
     End Sub
 
-    <Fact(Skip:="Mono: a bound control in a hidden container writes nothing (InvTittleTextBox)")>
+    <Fact>
     Public Sub PurchaseOfTwoItemsThenSaleOfOnePostStockBalancesAndNumbers()
         Prepare()
         Dim stock1 = Stock("VT1"), stock2 = Stock("VT2"), supplier0 = Balance(Supplier), customer0 = Balance(Customer)
@@ -181,7 +181,7 @@ Public Class VoucherTests
 
     ' A sale with no lines, and with the item setting "Reject" a sale of more than the stock: neither is saved. The stock
     ' check counts the lines the table holds, so the line above stock is not the last one (the one still being added).
-    <Fact(Skip:="Mono: a DropDownList ComboBox raises no TextChanged, so TableSettingsForm's choice isn't saved")>
+    <Fact>
     Public Sub SaleWithNoLinesOrAboveStockIsRefused()
         Prepare()
         Using boxes As New MessageBoxes
@@ -337,7 +337,7 @@ Public Class VoucherTests
 
     ' A saved voucher, opened again by its number: printed again from its action strip, then deleted with its header
     ' and postings.
-    <Fact(Skip:="Mono: a bound control in a hidden container writes nothing (InvTittleTextBox)")>
+    <Fact(Skip:="Mono: Rows.RemoveAt moves the current cell onto the new row, which adds a row (the grid fix, GridFix.vb)")>
     Public Sub SavedVoucherIsRePrintedAndDeleted()
         Prepare()
         Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}

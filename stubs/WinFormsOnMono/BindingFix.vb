@@ -1,7 +1,9 @@
 ' Stands in for what Windows Forms on .NET does with data bindings and Mono's doesn't: a value set in a bound
 ' control (by code or by the user) reaches its row before EndEdit, BindingSource.AddNew makes the new row current,
 ' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
-' bindings filled, and controls that a shown form adds (InitializeComponent again) bind like the first ones.
+' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
+' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, and a list that becomes empty
+' empties its controls.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -43,22 +45,39 @@ Namespace Global.RetailPlus
             Dim b = TryCast(e.Element, Binding)
             If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
             Dim c = b.Control, prop = TypeDescriptor.GetProperties(c).Find(b.PropertyName, False)
-            Dim pushing As Boolean, pushed As Object = Nothing
+            Dim pushing As Boolean, pushed As Object = Nothing, row As DataRowView = Nothing
             b.FormattingEnabled = True
             AddHandler b.Format, Sub() pushing = True
             AddHandler b.BindingComplete, Sub(s, a)
                                               If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
                                               pushing = False
                                               pushed = prop.GetValue(c)
+                                              row = TryCast(b.BindingManagerBase.Current, DataRowView)
                                           End Sub
             Dim pull = Sub()
                            Dim value = prop.GetValue(c)
                            If pushing OrElse Equals(value, pushed) OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
                            pushed = value
+                           ' A control without a handle (in a hidden container) binds all the same.
+                           If Not c.IsHandleCreated Then GetType(Binding).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(b, True)
                            b.WriteValue()
                        End Sub
             Dim changed = TypeDescriptor.GetEvents(c).Find(b.PropertyName & "Changed", False)
             If changed IsNot Nothing Then changed.AddEventHandler(c, New EventHandler(Sub() pull())) Else AddHandler c.Invalidated, Sub() pull()
+            ' A DropDownList ComboBox changes its Text without telling.
+            If TypeOf c Is ComboBox Then AddHandler CType(c, ComboBox).SelectedIndexChanged, Sub() pull()
+            ' A list that becomes empty empties its controls (what can't be empty, a date, stays); but a filter keeps a row
+            ' changed and not yet saved, as .NET's filters it by its values before the edit, which Mono writes at once.
+            Dim emptied = Sub()
+                              If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count > 0 OrElse b.ControlUpdateMode = ControlUpdateMode.Never Then Return
+                              If row IsNot Nothing AndAlso row.Row.RowState = DataRowState.Modified Then Return
+                              pushing = True
+                              prop.SetValue(c, Nothing)
+                              pushing = False
+                              pushed = prop.GetValue(c)
+                          End Sub
+            Dim list = TryCast(b.DataSource, IBindingList)
+            If list IsNot Nothing AndAlso Not prop.PropertyType.IsValueType Then AddHandler list.ListChanged, Sub() emptied()
             FindForms()
             WatchAll(TryCast(b.DataSource, BindingSource))
         End Sub
