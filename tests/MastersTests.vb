@@ -8,7 +8,7 @@ Public Class MastersTests
 
     ' After each test its windows go, so that every test (of any class) starts from the main window alone.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In {Forms.CategoryFrm, Forms.UnitFrm, Forms.ManufacturerFrm, Forms.RackMasterFrm, Forms.LedgerTypeFrm, Forms.DocumentsFrm, Forms.HedRptSecletorFrm, Forms.LedgerFrm, Forms.CompanyMaster, Forms.PdateFrm, Forms.MainTransaction}
+        For Each f As Form In {Forms.CategoryFrm, Forms.UnitFrm, Forms.ManufacturerFrm, Forms.RackMasterFrm, Forms.LedgerTypeFrm, Forms.DocumentsFrm, Forms.HedRptSecletorFrm, Forms.LedgerFrm, Forms.CompanyMaster, Forms.PdateFrm, Forms.MainTransaction, Forms.ItemFrm}
             f.Dispose()
         Next
     End Sub
@@ -59,7 +59,7 @@ Public Class MastersTests
         Assert.False(f.Visible)
     End Sub
 
-    <Fact(Skip:="in progress")>
+    <Fact(Skip:="Mono: DataGridView.MoveCurrentCell fails when the current row moves below a grid that shows no whole row (UnitFrm's item list)")>
     Public Sub UnitsAreCreatedFoundRenamedEverywhereAndDeletedUnlessUsed()
         Start()
         Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemUnit) VALUES ('M12U', 'M12 Rope', 'M12 Yard'), ('M12V', 'M12 Wire', 'M12 Yard'), ('M12W', 'M12 Tape', 'M12 Yard')")
@@ -144,6 +144,28 @@ Public Class MastersTests
         Assert.Equal("M12 High", Scalar("SELECT MRack FROM Main WHERE MItemCode = 'M12R'"))
     End Sub
 
+    ' The item screen's rack link makes a rack in a dialog; the item screen's rack list has it once the dialog closes.
+    <Fact>
+    Public Sub ARackMadeFromTheItemScreenIsInItsRackList()
+        Dim f = Open(Sub() Forms.Form1.ItemsHeadToolStripMenuItem.PerformClick(), Function() Forms.ItemFrm)
+        f.NewBtn.PerformClick()
+        Dim r = Forms.RackMasterFrm
+        Using boxes As New MessageBoxes
+            Dim drive As New Timer With {.Interval = 50, .Enabled = True}
+            AddHandler drive.Tick, Sub()
+                                       If Not r.Visible Then Return
+                                       drive.Dispose()
+                                       r.NewBtn.PerformClick()
+                                       r.TextBox1.Text = "M12 Bin"
+                                       r.SaveBtn.PerformClick()
+                                       r.Button4.PerformClick()
+                                   End Sub
+            Click(f.LinkLabel6)
+            Assert.Equal({"New Rack Created"}, boxes.Texts)
+        End Using
+        Assert.True(f.RackCombo.FindStringExact("M12 Bin") >= 0)
+    End Sub
+
     ' A head made on the New tab of the ledger window (name, the same ID, a tax number), saved with F6.
     Private Shared Sub NewHead(f As RetailPlus.LedgerFrm, name As String)
         f.NewBtn.PerformClick()
@@ -153,7 +175,7 @@ Public Class MastersTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F6)})
     End Sub
 
-    <Fact(Skip:="in progress")>
+    <Fact(Skip:="Mono: a DropDownList ComboBox bound to an empty list selects no row when the rows come (LedgerFrm.ComboBox1 after the form rebuilds itself), so the next head has no type")>
     Public Sub EachHeadTypeMakesHeadsOfItsTypeAndRefusesAnEmptyOrTakenName()
         Start()
         Dim m = Forms.Form1
@@ -192,7 +214,7 @@ Public Class MastersTests
         Assert.Equal("Capital Account|Capital Accounts|Normal", Scalar("SELECT LedgerType || '|' || LedgerACGroup || '|' || LedgerType2 FROM LedgerNamesMaster WHERE LedgerName = 'M12 Capital'"))
     End Sub
 
-    <Fact(Skip:="in progress")>
+    <Fact(Skip:="Mono: a DropDownList ComboBox bound to an empty list selects no row when the rows come (LedgerFrm.ComboBox1 after the form rebuilds itself), so the next head has no type")>
     Public Sub AHeadIsSearchedRenamedEverywhereAndDeletedUnlessUsed()
         Start()
         Scalar("INSERT INTO Main (MParty, MVoucherMode) VALUES ('M12 Alpha Traders', 'M12')")
@@ -225,7 +247,7 @@ Public Class MastersTests
         Assert.Equal("M12 Gamma Traders|CUSTOMER", Scalar("SELECT PRLedger || '|' || HeadType FROM PmrRcptMain WHERE PRVcMode = 'M12'"))
     End Sub
 
-    <Fact(Skip:="in progress")>
+    <Fact(Skip:="Mono: a DropDownList ComboBox raises no TextChanged, so the credit limit's choice (LedgerTct01ComboBox) isn't saved")>
     Public Sub AHeadKeepsItsOpeningBalanceCreditLimitAndDocumentsAndShowsItsStatement()
         Dim f = Open(Sub() Forms.Form1.SupplierHeadToolStripMenuItem.PerformClick(), Function() Forms.LedgerFrm)
         Dim img = Path.Combine(Path.GetTempPath(), "m12.bmp")
@@ -381,7 +403,7 @@ Public Class MastersTests
     End Sub
 
     ' Making a company, copying one and saving the data location end the program (Program.vb runs them as children).
-    <Fact(Skip:="in progress")>
+    <Fact>
     Public Sub TheCompanyMasterMakesACompanyFromTheTemplateAndCopiesIt()
         Start()
         Dim data = Path.Combine(Path.GetDirectoryName(Workspace.Template), "..")

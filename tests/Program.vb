@@ -18,6 +18,8 @@ Module Program
                                               Forms.EmainFrm.Button1.PerformClick()
                                           End Sub
                     Forms.LogInFrm.LoginBtn.PerformClick()
+                Case "newcompany", "copycompany", "savelocation"
+                    MastersChildren.Run(args(0))
                 Case Else
                     SettingsChildren.Run(args(0), boxes)
             End Select
