@@ -183,7 +183,8 @@ Public Class MastersTests
         Dim types = {"SUPPLIER", "CUSTOMER", "EMPLOYEE", "INCOME", "EXPENSE", "CASH", "BANK"}
         Using boxes As New MessageBoxes
             For i = 0 To 6
-                Dim f = Open(Sub() menus(i).PerformClick(), Function() Forms.LedgerFrm)
+                Dim menu = menus(i)
+                Dim f = Open(Sub() menu.PerformClick(), Function() Forms.LedgerFrm)
                 Assert.Equal(types(i) & " HEAD", f.TittleHead.Text.ToUpper())
                 NewHead(f, "M12 " & types(i))
                 NewHead(f, "M12 Second " & types(i))
