@@ -16,11 +16,9 @@ Public Class MastersTests
         File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
     End Sub
 
-    ' Opens a master window from its menu item or dashboard button. The ledger window asks whether a voucher is open,
-    ' which makes MainTransaction's hidden instance; its refresh timer must not load a voucher nobody opened (reported).
+    ' Opens a master window from its menu item or dashboard button.
     Private Shared Function Open(Of T As Form)(click As Action, f As Func(Of T)) As T
         Start()
-        Forms.MainTransaction.RefreshTimer.Enabled = False
         click()
         Pump()
         Return f()
@@ -251,7 +249,7 @@ Public Class MastersTests
         Assert.Equal("M12 Gamma Traders|CUSTOMER", Scalar("SELECT PRLedger || '|' || HeadType FROM PmrRcptMain WHERE PRVcMode = 'M12'"))
     End Sub
 
-    <Fact(Skip:="Mono: a DropDownList ComboBox raises no TextChanged, so the credit limit's choice (LedgerTct01ComboBox) isn't saved")>
+    <Fact>
     Public Sub AHeadKeepsItsOpeningBalanceCreditLimitAndDocumentsAndShowsItsStatement()
         Dim f = Open(Sub() Forms.Form1.SupplierHeadToolStripMenuItem.PerformClick(), Function() Forms.LedgerFrm)
         Dim img = Path.Combine(Path.GetTempPath(), "m12.bmp")
@@ -317,7 +315,6 @@ Public Class MastersTests
     <Fact>
     Public Sub TheItemsTrackingListsItsVouchersByTypeAndOpensOne()
         Start()
-        Forms.MainTransaction.RefreshTimer.Enabled = False
         Scalar("INSERT INTO Main (MItemCode, MVoucherMode, MPurInv, MDate) VALUES ('M12T', 'Sales', 9012, '2024-01-02'), ('M12T', 'Purchase', 9011, '2024-01-01')")
         Dim p = Forms.PdateFrm
         p.MdiParent = Forms.Form1

@@ -1,6 +1,7 @@
 Public Class StartTests
     <Fact>
     Public Sub LoadingFrmListsTheCompaniesOfItsDataFolder()
+        Global.RetailPlus.BindingFix.Install()
         Dim folder = NewDataFolder("Beta", "Alpha")
         Dim frm As New RetailPlus.LoadingFrm()
         frm.Show()

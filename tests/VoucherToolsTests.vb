@@ -144,7 +144,6 @@ Public Class VoucherToolsTests
     <Fact>
     Public Sub BatchWithExpiryIsSavedForAnItemAndFoundAgain()
         Prepare()
-        Forms.MainTransaction.RefreshTimer.Enabled = False
         Forms.Form1.ItemsHeadToolStripMenuItem.PerformClick()
         Pump()
         Dim i = Forms.ItemFrm, b = Forms.BatchMaster
