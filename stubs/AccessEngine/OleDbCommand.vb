@@ -145,8 +145,9 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
             Dim command = Build()
             Try
-                Return New OleDbDataReader(command.ExecuteReader(behavior))
+                Return New OleDbDataReader(command, command.ExecuteReader(behavior), _connection.Readers)
             Catch ex As SqliteException
+                command.Dispose()
                 Throw New OleDbException(ex.Message, ex)
             End Try
         End Function

@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
 
         Private _connectionString As String = ""
         Friend Inner As SqliteConnection
+        Friend ReadOnly Readers As New List(Of OleDbDataReader)
 
         Public Sub New()
         End Sub
@@ -68,6 +69,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Close()
+            For Each reader In Readers.ToArray()
+                reader.Close()
+            Next
             If Inner IsNot Nothing Then Inner.Dispose()
             Inner = Nothing
         End Sub

@@ -10,9 +10,16 @@ Namespace Global.System.Data.OleDb
         Inherits DbDataReader
 
         Private ReadOnly _reader As SqliteDataReader
+        Private ReadOnly _command As SqliteCommand
+        Private ReadOnly _open As List(Of OleDbDataReader)
 
-        Friend Sub New(reader As SqliteDataReader)
+        ' The reader closes its command, and its connection closes it if the program doesn't, so that no SQLite
+        ' statement is left to the finalizer thread (freeing it there while the program works crashes Mono).
+        Friend Sub New(command As SqliteCommand, reader As SqliteDataReader, open As List(Of OleDbDataReader))
+            _command = command
             _reader = reader
+            _open = open
+            _open.Add(Me)
         End Sub
 
         ' The type a column's declared type stands for; Nothing for an expression or an unknown type.
@@ -110,6 +117,8 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Close()
             _reader.Close()
+            _command.Dispose()
+            _open.Remove(Me)
         End Sub
 
         Public Overrides Function Read() As Boolean
