@@ -176,7 +176,7 @@ Public Class MastersTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F6)})
     End Sub
 
-    <Fact(Skip:="Mono: a DropDownList ComboBox bound to an empty list selects no row when the rows come (LedgerFrm.ComboBox1 after the form rebuilds itself), so the next head has no type")>
+    <Fact>
     Public Sub EachHeadTypeMakesHeadsOfItsTypeAndRefusesAnEmptyOrTakenName()
         Start()
         Dim m = Forms.Form1
@@ -216,7 +216,7 @@ Public Class MastersTests
         Assert.Equal("Capital Account|Capital Accounts|Normal", Scalar("SELECT LedgerType || '|' || LedgerACGroup || '|' || LedgerType2 FROM LedgerNamesMaster WHERE LedgerName = 'M12 Capital'"))
     End Sub
 
-    <Fact(Skip:="Mono: a DropDownList ComboBox bound to an empty list selects no row when the rows come (LedgerFrm.ComboBox1 after the form rebuilds itself), so the next head has no type")>
+    <Fact>
     Public Sub AHeadIsSearchedRenamedEverywhereAndDeletedUnlessUsed()
         Start()
         Scalar("INSERT INTO Main (MParty, MVoucherMode) VALUES ('M12 Alpha Traders', 'M12')")

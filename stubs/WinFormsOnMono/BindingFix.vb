@@ -2,8 +2,8 @@
 ' control (by code or by the user) reaches its row before EndEdit, BindingSource.AddNew makes the new row current,
 ' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
 ' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
-' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, and a list that becomes empty
-' empties its controls.
+' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
+' empties its controls, and a list control shows its list's current row after the rows come.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -89,6 +89,7 @@ Namespace Global.RetailPlus
         Private Shared Sub Found(f As Form)
             If Not IsNew(f) Then Return
             WatchGrids(f)
+            WatchLists(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
             ' and grids would stay empty: the child re-inherits it when it joins the main window.
@@ -102,6 +103,7 @@ Namespace Global.RetailPlus
             If Not CType(sender, Control).Created Then Return
             Rebind(e.Control)
             WatchGrids(e.Control)
+            WatchLists(e.Control)
         End Sub
 
         Private Shared Sub Rebind(c As Control)
@@ -135,6 +137,28 @@ Namespace Global.RetailPlus
             AddHandler bs.PositionChanged, Sub() binding.SetValue(g, g.NewRowIndex >= 0 AndAlso bs.Position >= g.NewRowIndex)
             AddHandler g.MouseDown, Sub() binding.SetValue(g, False)
             AddHandler g.KeyDown, Sub() binding.SetValue(g, False)
+        End Sub
+
+        ' Mono's list control selects its list's current row only when the list has one row, so one bound while its list
+        ' is empty shows no row after the rows come: after every change of its list the current row is selected.
+        Private Shared Sub WatchLists(c As Control)
+            Dim lc = TryCast(c, ListControl), cm As CurrencyManager = Nothing
+            If lc IsNot Nothing AndAlso IsNew(lc) Then
+                Dim choose As ListChangedEventHandler = Sub()
+                                                            If lc.SelectedIndex = -1 AndAlso cm.Position >= 0 Then lc.SelectedIndex = cm.Position
+                                                        End Sub
+                Dim connect = Sub()
+                                  If cm IsNot Nothing Then RemoveHandler cm.ListChanged, choose
+                                  cm = If(lc.DataSource Is Nothing OrElse lc.BindingContext Is Nothing, Nothing, TryCast(lc.BindingContext(lc.DataSource), CurrencyManager))
+                                  If cm IsNot Nothing Then AddHandler cm.ListChanged, choose
+                              End Sub
+                AddHandler lc.DataSourceChanged, Sub() connect()
+                AddHandler lc.BindingContextChanged, Sub() connect()
+                connect()
+            End If
+            For Each child As Control In c.Controls
+                WatchLists(child)
+            Next
         End Sub
 
         ' Every BindingSource of the form (its designer's container) moves to the row that AddNew adds.
