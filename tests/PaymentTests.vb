@@ -133,7 +133,7 @@ Public Class PaymentTests
         End Using
     End Sub
 
-    <Fact(Skip:="Mono: DataGridView.Rows.RemoveAt on a bound grid leaves the data row")>
+    <Fact>
     Public Sub SavedVoucherIsBrowsedByNumberRePrintedAndDeleted()
         Prepare()
         Dim supplier = Balance("PayT Supplier")

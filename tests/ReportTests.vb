@@ -200,7 +200,7 @@ Public Class ReportTests
         f.Close()
     End Sub
 
-    <Fact(Skip:="Mono: the dashboard grids fail in DataGridView.MoveCurrentCell after the other tests' vouchers")>
+    <Fact>
     Public Sub DashboardShowsCashBankCustomersSuppliersAndStock()
         Vouchers()
         Dim m = Forms.MenueRetailFrm

@@ -26,7 +26,7 @@ Public Class SettingsTests
         Pump(200)
     End Sub
 
-    <Fact(Skip:="Mono: a grid that may add rows saves a blank pending row (UserAccountFrm)")>
+    <Fact>
     Public Sub ANewUserIsCreatedBlockedFromAScreenRenamedAndLogsInWithTheNewPassword()
         Start()
         Dashboard(Forms.MenueRetailFrm.UserAccounts)
@@ -230,7 +230,7 @@ Public Class SettingsTests
         End Using
     End Function
 
-    <Fact(Skip:="Mono: DataGridView.Rows.RemoveAt on a bound grid leaves the data row")>
+    <Fact>
     Public Sub ClearingTransactionsLeavesTheMastersAndEndsTheProgram()
         Dim db = CompanyCopy("S16Clear",
             "INSERT INTO Main (MParty, MItemName) VALUES ('S16 Party', 'S16 Item')",
@@ -242,7 +242,7 @@ Public Class SettingsTests
         Assert.Equal(1L, ScalarOf(db, "SELECT COUNT(*) FROM LedgerNamesMaster WHERE LedgerName = 'S16 Party'"))
     End Sub
 
-    <Fact(Skip:="Mono: AddNew on an empty filtered list throws IndexOutOfRange (UpdateDB.vb)")>
+    <Fact(Skip:="Mono: a bound control keeps the last row's value when its list empties (UpdateDB's LastInvVoucherModeTextBox)")>
     Public Sub ACompanyOfAnOlderVersionIsUpdatedAtLogIn()
         Dim db = CompanyCopy("S16Old",
             "UPDATE DBVer SET RPDBVersion = '7010117'",

@@ -20,6 +20,7 @@ Namespace Global.RetailPlus
             done = True
             TypeDescriptor.AddProvider(New BindingFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
             AddHandler Application.Idle, AddressOf FindForms
+            GridFix.Install()
         End Sub
 
         Private Sub New(parent As TypeDescriptionProvider)
