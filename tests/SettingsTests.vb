@@ -67,7 +67,11 @@ Public Class SettingsTests
                 Forms.Form1.UnitHeadToolStripMenuItem.PerformClick()
                 Assert.True(WaitFor(Function() boxes.Texts.Contains("User Permission Denied")))
             Finally
+                ' The log-in arms the dashboard's refresh again (past its once-only tick it never stops): what it began ends.
                 Forms.Form1.UserLabel.Text = "Admin"
+                Dim m = Forms.MenueRetailFrm
+                m.DashRefresh.Enabled = False
+                WaitFor(Function() {m.Cash, m.bank, m.customer, m.supplier, m.StockValTxt}.All(Function(t) t.Text <> "Loading"), 30)
                 Forms.UnitFrm.Close()
             End Try
         End Using

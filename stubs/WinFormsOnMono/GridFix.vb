@@ -26,14 +26,12 @@ Namespace Global.RetailPlus
         Private Shared ReadOnly hearsList As MethodInfo = GetType(BindingSource).GetMethod("IBindingListChangedHandler", flags)
         Private Shared ReadOnly lists As New ConditionalWeakTable(Of Object, Object)
         Private ReadOnly grid As DataGridView, moves As EventHandler, changes As ListChangedEventHandler
-        Private pending, removing As Boolean
+        Private pending, removing As Boolean, heardFrom As CurrencyManager
 
-        ' The grids of the open forms are looked at now and then, those of a form when a bound control joins it, and
-        ' those of a form or container that joins one of them (an MDI child, controls that a form makes again).
+        ' The grids of a form are looked at when a bound control joins it, and those of a form or container that joins
+        ' one of them (an MDI child, controls that a form makes again) when it joins.
         Public Shared Sub Install()
             TypeDescriptor.AddProvider(New GridFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
-            Dim look As New Timer With {.Interval = 200, .Enabled = True}
-            AddHandler look.Tick, Sub() Array.ForEach(Application.OpenForms.Cast(Of Control)().ToArray(), AddressOf Find)
         End Sub
 
         Private Sub New(parent As TypeDescriptionProvider)
@@ -140,6 +138,7 @@ Namespace Global.RetailPlus
         Private Sub Bound(sender As Object, e As DataGridViewBindingCompleteEventArgs)
             Dim cm = List()
             If cm Is Nothing Then Return
+            heardFrom = cm
             Replace(cm, positionHandlers, moves, New EventHandler(AddressOf Moved))
             Replace(cm, listHandlers, changes, New ListChangedEventHandler(AddressOf Changed))
         End Sub
@@ -162,13 +161,13 @@ Namespace Global.RetailPlus
         End Sub
 
         Private Sub Moved(sender As Object, e As EventArgs)
-            If sender IsNot List() Then Return
+            If sender IsNot heardFrom Then Return
             pending = CType(sender, CurrencyManager).Position >= Rows()
             If Not pending Then Shown(Sub() moves(sender, e))
         End Sub
 
         Private Sub Changed(sender As Object, e As ListChangedEventArgs)
-            If sender IsNot List() OrElse removing Then Return
+            If sender IsNot heardFrom OrElse removing Then Return
             Shown(Sub() changes(sender, e))
             If pending Then Moved(sender, e)
         End Sub
