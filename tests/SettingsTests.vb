@@ -215,6 +215,9 @@ Public Class SettingsTests
     ' A copy of the test company under another name, changed by the given SQL, for a child process to work on.
     Private Shared Function CompanyCopy(name As String, ParamArray sql() As String) As String
         Start()
+        ' The child finds the copy where the session's company is (another test may have pointed the data elsewhere).
+        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
+        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
         File.Copy(Path.Combine(Folder, Company & ".accdb"), Path.Combine(Folder, name & ".accdb"), True)
         Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Folder, name & ".accdb"))
             con.Open()
