@@ -1,7 +1,9 @@
 ' Stands in for what Windows Forms on .NET does with data bindings and Mono's doesn't: a value set in a bound
 ' control (by code or by the user) reaches its row before EndEdit, BindingSource.AddNew makes the new row current,
 ' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
-' bindings filled, and controls that a shown form adds (InitializeComponent again) bind like the first ones.
+' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
+' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
+' empties its controls, and a list control shows its list's current row after the rows come.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -44,22 +46,39 @@ Namespace Global.RetailPlus
             Dim b = TryCast(e.Element, Binding)
             If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing Then Return
             Dim c = b.Control, prop = TypeDescriptor.GetProperties(c).Find(b.PropertyName, False)
-            Dim pushing As Boolean, pushed As Object = Nothing
+            Dim pushing As Boolean, pushed As Object = Nothing, row As DataRowView = Nothing
             b.FormattingEnabled = True
             AddHandler b.Format, Sub() pushing = True
             AddHandler b.BindingComplete, Sub(s, a)
                                               If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
                                               pushing = False
                                               pushed = prop.GetValue(c)
+                                              row = TryCast(b.BindingManagerBase.Current, DataRowView)
                                           End Sub
             Dim pull = Sub()
                            Dim value = prop.GetValue(c)
                            If pushing OrElse Equals(value, pushed) OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
                            pushed = value
+                           ' A control without a handle (in a hidden container) binds all the same.
+                           If Not c.IsHandleCreated Then GetType(Binding).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(b, True)
                            b.WriteValue()
                        End Sub
             Dim changed = TypeDescriptor.GetEvents(c).Find(b.PropertyName & "Changed", False)
             If changed IsNot Nothing Then changed.AddEventHandler(c, New EventHandler(Sub() pull())) Else AddHandler c.Invalidated, Sub() pull()
+            ' A DropDownList ComboBox changes its Text without telling.
+            If TypeOf c Is ComboBox Then AddHandler CType(c, ComboBox).SelectedIndexChanged, Sub() pull()
+            ' A list that becomes empty empties its controls (what can't be empty, a date, stays); but a filter keeps a row
+            ' changed and not yet saved, as .NET's filters it by its values before the edit, which Mono writes at once.
+            Dim emptied = Sub()
+                              If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count > 0 OrElse b.ControlUpdateMode = ControlUpdateMode.Never Then Return
+                              If row IsNot Nothing AndAlso row.Row.RowState = DataRowState.Modified Then Return
+                              pushing = True
+                              prop.SetValue(c, Nothing)
+                              pushing = False
+                              pushed = prop.GetValue(c)
+                          End Sub
+            Dim list = TryCast(b.DataSource, IBindingList)
+            If list IsNot Nothing AndAlso Not prop.PropertyType.IsValueType Then AddHandler list.ListChanged, Sub() emptied()
             FindForms()
             WatchAll(TryCast(b.DataSource, BindingSource))
         End Sub
@@ -71,6 +90,7 @@ Namespace Global.RetailPlus
         Private Shared Sub Found(f As Form)
             If Not IsNew(f) Then Return
             WatchGrids(f)
+            WatchLists(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
             ' and grids would stay empty: the child re-inherits it when it joins the main window.
@@ -84,6 +104,7 @@ Namespace Global.RetailPlus
             If Not CType(sender, Control).Created Then Return
             Rebind(e.Control)
             WatchGrids(e.Control)
+            WatchLists(e.Control)
         End Sub
 
         Private Shared Sub Rebind(c As Control)
@@ -117,6 +138,28 @@ Namespace Global.RetailPlus
             AddHandler bs.PositionChanged, Sub() binding.SetValue(g, g.NewRowIndex >= 0 AndAlso bs.Position >= g.NewRowIndex)
             AddHandler g.MouseDown, Sub() binding.SetValue(g, False)
             AddHandler g.KeyDown, Sub() binding.SetValue(g, False)
+        End Sub
+
+        ' Mono's list control selects its list's current row only when the list has one row, so one bound while its list
+        ' is empty shows no row after the rows come: after every change of its list the current row is selected.
+        Private Shared Sub WatchLists(c As Control)
+            Dim lc = TryCast(c, ListControl), cm As CurrencyManager = Nothing
+            If lc IsNot Nothing AndAlso IsNew(lc) Then
+                Dim choose As ListChangedEventHandler = Sub()
+                                                            If lc.SelectedIndex = -1 AndAlso cm.Position >= 0 Then lc.SelectedIndex = cm.Position
+                                                        End Sub
+                Dim connect = Sub()
+                                  If cm IsNot Nothing Then RemoveHandler cm.ListChanged, choose
+                                  cm = If(lc.DataSource Is Nothing OrElse lc.BindingContext Is Nothing, Nothing, TryCast(lc.BindingContext(lc.DataSource), CurrencyManager))
+                                  If cm IsNot Nothing Then AddHandler cm.ListChanged, choose
+                              End Sub
+                AddHandler lc.DataSourceChanged, Sub() connect()
+                AddHandler lc.BindingContextChanged, Sub() connect()
+                connect()
+            End If
+            For Each child As Control In c.Controls
+                WatchLists(child)
+            Next
         End Sub
 
         ' Every BindingSource of the form (its designer's container) moves to the row that AddNew adds.
