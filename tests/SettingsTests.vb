@@ -246,7 +246,7 @@ Public Class SettingsTests
         Assert.Equal(1L, ScalarOf(db, "SELECT COUNT(*) FROM LedgerNamesMaster WHERE LedgerName = 'S16 Party'"))
     End Sub
 
-    <Fact(Skip:="Mono: a bound control keeps the last row's value when its list empties (UpdateDB's LastInvVoucherModeTextBox)")>
+    <Fact>
     Public Sub ACompanyOfAnOlderVersionIsUpdatedAtLogIn()
         Dim db = CompanyCopy("S16Old",
             "UPDATE DBVer SET RPDBVersion = '7010117'",
