@@ -26,7 +26,7 @@ Public Class SettingsTests
         Pump(200)
     End Sub
 
-    <Fact(Skip:="Mono: a grid that may add rows saves a blank pending row (UserAccountFrm)")>
+    <Fact>
     Public Sub ANewUserIsCreatedBlockedFromAScreenRenamedAndLogsInWithTheNewPassword()
         Start()
         Dashboard(Forms.MenueRetailFrm.UserAccounts)
@@ -67,7 +67,11 @@ Public Class SettingsTests
                 Forms.Form1.UnitHeadToolStripMenuItem.PerformClick()
                 Assert.True(WaitFor(Function() boxes.Texts.Contains("User Permission Denied")))
             Finally
+                ' The log-in arms the dashboard's refresh again (past its once-only tick it never stops): what it began ends.
                 Forms.Form1.UserLabel.Text = "Admin"
+                Dim m = Forms.MenueRetailFrm
+                m.DashRefresh.Enabled = False
+                WaitFor(Function() {m.Cash, m.bank, m.customer, m.supplier, m.StockValTxt}.All(Function(t) t.Text <> "Loading"), 30)
                 Forms.UnitFrm.Close()
             End Try
         End Using
@@ -208,6 +212,9 @@ Public Class SettingsTests
     ' A copy of the test company under another name, changed by the given SQL, for a child process to work on.
     Private Shared Function CompanyCopy(name As String, ParamArray sql() As String) As String
         Start()
+        ' The child finds the copy where the session's company is (another test may have pointed the data elsewhere).
+        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
+        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
         File.Copy(Path.Combine(Folder, Company & ".accdb"), Path.Combine(Folder, name & ".accdb"), True)
         Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Folder, name & ".accdb"))
             con.Open()
@@ -227,7 +234,7 @@ Public Class SettingsTests
         End Using
     End Function
 
-    <Fact(Skip:="Mono: DataGridView.Rows.RemoveAt on a bound grid leaves the data row")>
+    <Fact>
     Public Sub ClearingTransactionsLeavesTheMastersAndEndsTheProgram()
         Dim db = CompanyCopy("S16Clear",
             "INSERT INTO Main (MParty, MItemName) VALUES ('S16 Party', 'S16 Item')",
@@ -239,7 +246,7 @@ Public Class SettingsTests
         Assert.Equal(1L, ScalarOf(db, "SELECT COUNT(*) FROM LedgerNamesMaster WHERE LedgerName = 'S16 Party'"))
     End Sub
 
-    <Fact(Skip:="Mono: AddNew on an empty filtered list throws IndexOutOfRange (UpdateDB.vb)")>
+    <Fact>
     Public Sub ACompanyOfAnOlderVersionIsUpdatedAtLogIn()
         Dim db = CompanyCopy("S16Old",
             "UPDATE DBVer SET RPDBVersion = '7010117'",
