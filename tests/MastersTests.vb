@@ -60,7 +60,7 @@ Public Class MastersTests
         Assert.False(f.Visible)
     End Sub
 
-    <Fact(Skip:="Mono: DataGridView.MoveCurrentCell fails when the current row moves below a grid that shows no whole row (UnitFrm's item list)")>
+    <Fact>
     Public Sub UnitsAreCreatedFoundRenamedEverywhereAndDeletedUnlessUsed()
         Start()
         Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemUnit) VALUES ('M12U', 'M12 Rope', 'M12 Yard'), ('M12V', 'M12 Wire', 'M12 Yard'), ('M12W', 'M12 Tape', 'M12 Yard')")

@@ -337,7 +337,7 @@ Public Class VoucherTests
 
     ' A saved voucher, opened again by its number: printed again from its action strip, then deleted with its header
     ' and postings.
-    <Fact(Skip:="Mono: Rows.RemoveAt moves the current cell onto the new row, which adds a row (the grid fix, GridFix.vb)")>
+    <Fact>
     Public Sub SavedVoucherIsRePrintedAndDeleted()
         Prepare()
         Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}
