@@ -140,7 +140,7 @@ Public Class ItemTests
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM ItemMaster WHERE ItemCode = 'I12E'"))
     End Sub
 
-    <Fact(Skip:="in some full runs the last of the four unit conversion rows that the item screen adds is lost before saving (Mono grid, GridFix.vb): not found yet")>
+    <Fact(Skip:="when an earlier test left a unit-conversion item first in ItemMaster, the edit tab's ItemConversionTextBox1 misses its row's value after the refill, so SaveBtn's AddNew re-filters the conversions and drops the pending 4th row: not mended yet")>
     Public Sub AnItemKeepsItsImageAndItsUnitConversions()
         Start()
         Scalar("INSERT INTO UnitMaster (UnitName) SELECT 'Unit Conversion' WHERE NOT EXISTS (SELECT 1 FROM UnitMaster WHERE UnitName = 'Unit Conversion')")
