@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Items: the item master (ItemFrm) opened from the main window's menu or the dashboard, driven as a user does.
 Public Class ItemTests
 
@@ -24,24 +22,6 @@ Public Class ItemTests
     Private Shared Sub Choose(f As Global.RetailPlus.ItemFrm, name As String)
         f.HomeBtn.PerformClick()
         f.SearchText2.Text = name
-    End Sub
-
-    Private Shared Sub ClickLink(l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
-
-    ' Answers the next file dialog (Mono's own window) with a file name, as a user types it and presses Open.
-    Private Shared Sub AnswerFileDialog(fileName As String)
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim poll As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler poll.Tick, Sub()
-                                  Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
-                                  If f Is Nothing Then Return
-                                  poll.Dispose()
-                                  Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
-                                  CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = fileName
-                                  CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
-                              End Sub
     End Sub
 
     ' Runs an action that opens a dialog, closes the dialog once it shows and tells whether it was modal.

@@ -24,10 +24,6 @@ Public Class MastersTests
         Return f()
     End Function
 
-    Private Shared Sub Click(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
     <Fact>
     Public Sub CategoriesAreCreatedFoundRenamedEverywhereAndDeletedUnlessUsed()
         Start()
@@ -161,7 +157,7 @@ Public Class MastersTests
                                        r.SaveBtn.PerformClick()
                                        r.Button4.PerformClick()
                                    End Sub
-            Click(f.LinkLabel6)
+            ClickLink(f.LinkLabel6)
             Assert.Equal({"New Rack Created"}, boxes.Texts)
         End Using
         Assert.True(f.RackCombo.FindStringExact("M12 Bin") >= 0)
@@ -333,26 +329,12 @@ Public Class MastersTests
         Assert.Equal(2, p.MainDataGridView.RowCount)
     End Sub
 
-    ' Answers the next file dialog (Mono's own window) with a file name, as a user types it and presses Open.
-    Private Shared Sub AnswerFileDialog(fileName As String)
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim poll As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler poll.Tick, Sub()
-                                  Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
-                                  If f Is Nothing Then Return
-                                  poll.Dispose()
-                                  Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
-                                  CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = fileName
-                                  CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
-                              End Sub
-    End Sub
-
     <Fact>
     Public Sub LedgerTypesAreSearchedAddedAndDeletedButNotTwiceOrTheDefaults()
         Dim f = Open(Sub() Forms.Form1.LedgersToolStripMenuItem.PerformClick(), Function() Forms.LedgerFrm)
         Using boxes As New MessageBoxes
             For Each name In {"M12 Loans", "M12 Grants", "M12 Loans", "M12 Empty"}
-                Click(f.LinkLabel1)
+                ClickLink(f.LinkLabel1)
                 Dim t = Forms.LedgerTypeFrm
                 t.NewBtn.PerformClick()
                 t.TextBox2.Text = name
@@ -361,7 +343,7 @@ Public Class MastersTests
                 t.Button4.PerformClick()
             Next
             Assert.Equal(2, f.RPDataDataSet.Tables("LedgerTypeMaster").Select("ACGroup LIKE 'M12*'").Length)
-            Click(f.LinkLabel1)
+            ClickLink(f.LinkLabel1)
             Dim g = Forms.LedgerTypeFrm
             g.SearchText2.Text = "M12 Gr"
             Assert.Equal(1, g.LedgerTypeMasterDataGridView.RowCount)
@@ -390,7 +372,7 @@ Public Class MastersTests
         frm = New RetailPlus.LoadingFrm()
         frm.Show()
         Assert.True(WaitFor(Function() frm.CompanyList.Text = "M12 North"))
-        Click(frm.LinkLabel2)
+        ClickLink(frm.LinkLabel2)
         Assert.True(frm.Panel1.Visible)
         Assert.False(frm.LoginBtn.Enabled)
         frm.LocType.Text = "Default"
@@ -440,7 +422,7 @@ Public Class MastersTests
                                        c.Button1.PerformClick()
                                        c.Button4.PerformClick()
                                    End Sub
-            Click(Forms.LoadingFrm.LinkLabel1)
+            ClickLink(Forms.LoadingFrm.LinkLabel1)
             Assert.Equal({"Please Enter New Company Name", "Pleas Fill Compleatly."}, boxes.Texts)
         End Using
     End Sub
@@ -466,11 +448,11 @@ Friend Module MastersChildren
                                    c.Button1.PerformClick()
                                End Sub
         If job = "savelocation" Then
-            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.LoadingFrm.LinkLabel2, {New LinkLabelLinkClickedEventArgs(Forms.LoadingFrm.LinkLabel2.Links(0))})
+            ClickLink(Forms.LoadingFrm.LinkLabel2)
             Forms.LoadingFrm.LocType.Text = "Custom"
             Forms.LoadingFrm.SaveLocBtn.PerformClick()
         Else
-            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.LoadingFrm.LinkLabel1, {New LinkLabelLinkClickedEventArgs(Forms.LoadingFrm.LinkLabel1.Links(0))})
+            ClickLink(Forms.LoadingFrm.LinkLabel1)
         End If
     End Sub
 End Module

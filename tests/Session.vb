@@ -70,4 +70,23 @@ Friend Module Session
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    ' Clicks a link as a user does (LinkLabel has no PerformClick).
+    Public Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ' Answers the next file dialog (Mono's own window) with a file name, as a user types it and presses Open or Save.
+    Public Sub AnswerFileDialog(fileName As String)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim poll As New Timer With {.Interval = 50, .Enabled = True}
+        AddHandler poll.Tick, Sub()
+                                  Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
+                                  If f Is Nothing Then Return
+                                  poll.Dispose()
+                                  Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
+                                  CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = fileName
+                                  CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
+                              End Sub
+    End Sub
 End Module

@@ -5,20 +5,6 @@ Imports System.Reflection
 ' administrative tools, each driven from the main window's menus or the dashboard as a user does.
 Public Class SettingsTests
 
-    ' Answers the next file dialog (Mono's own window) with a file name, as a user types it and presses Open or Save.
-    Private Shared Sub AnswerFileDialog(fileName As String)
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim poll As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler poll.Tick, Sub()
-                                  Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm")
-                                  If f Is Nothing Then Return
-                                  poll.Dispose()
-                                  Dim owner = f.GetType().GetField("owner", flags).GetValue(f)
-                                  CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = fileName
-                                  CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
-                              End Sub
-    End Sub
-
     ' Opens a screen from the dashboard's Settings buttons, as a user does.
     Private Shared Sub Dashboard(button As Button)
         Forms.MenueRetailFrm.Button4.PerformClick()

@@ -61,16 +61,12 @@ Public Class VoucherTests
 
     ' The party, chosen as a user does: the link opens the heads of the voucher's side, searched by name, then OK.
     Private Shared Sub Party(m As RetailPlus.MainTransaction, name As String)
-        Click(m.LinkLabel1)
+        ClickLink(m.LinkLabel1)
         Assert.True(WaitFor(Function() Forms.LedgerFrm.Visible))
         Forms.LedgerFrm.ItemSearchModeComboBox.Text = "Search By Name"
         Forms.LedgerFrm.SearchText2.Text = name
         Forms.LedgerFrm.OKbtn.PerformClick()
         Assert.Equal(name, m.PartyMain.Text)
-    End Sub
-
-    Private Shared Sub Click(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     ' A line: the item searched by name and added with Enter, then its quantity and (when given) its cost typed in.

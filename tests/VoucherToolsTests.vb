@@ -16,10 +16,6 @@ Public Class VoucherToolsTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
     End Sub
 
-    Private Shared Sub ClickLink(l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
-
     ' Runs a step that shows a dialog, driving the dialog by a timer while it is open.
     Private Shared Sub WithDialog(dialog As Form, drive As Action, show As Action)
         Using t As New Timer With {.Interval = 100, .Enabled = True}
