@@ -12,8 +12,7 @@ Public Class MastersTests
             f.Dispose()
         Next
         ' The company screen's tests choose other data folders: the next test's log-in finds the test company again.
-        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
-        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
+        UseDataFolder(Folder)
     End Sub
 
     ' Opens a master window from its menu item or dashboard button.

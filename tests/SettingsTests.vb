@@ -199,8 +199,7 @@ Public Class SettingsTests
     Private Shared Function CompanyCopy(name As String, ParamArray sql() As String) As String
         Start()
         ' The child finds the copy where the session's company is (another test may have pointed the data elsewhere).
-        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
-        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
+        UseDataFolder(Folder)
         File.Copy(Path.Combine(Folder, Company & ".accdb"), Path.Combine(Folder, name & ".accdb"), True)
         Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Folder, name & ".accdb"))
             con.Open()
@@ -250,8 +249,7 @@ Public Class SettingsTests
     Public Sub LeavingTheProgramAndRemoteSupportStartTheirToolsAndEndIt()
         Start()
         ' Other tests point the program's data location at other folders; the children choose the test company's.
-        File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
-        File.WriteAllText("c:/DordaFenDbPath.txt", Folder & vbCrLf)
+        UseDataFolder(Folder)
         ' The backup tool's stand-in copies the Data folder beside the program into Backup there.
         Dim backups = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "Backup"))
         Dim before = backups.GetDirectories().Length

@@ -11,9 +11,14 @@ Public Module Workspace
         For Each name In companies
             File.Copy(Template, Path.Combine(folder, name & ".accdb"))
         Next
+        UseDataFolder(folder)
+        Return folder
+    End Function
+
+    ' Points the program's data location ("Custom") at a folder.
+    Public Sub UseDataFolder(folder As String)
         Directory.CreateDirectory("c:")
         File.WriteAllText("c:/DordaFenDbLocMode.txt", "Custom" & vbCrLf)
         File.WriteAllText("c:/DordaFenDbPath.txt", folder & vbCrLf)
-        Return folder
-    End Function
+    End Sub
 End Module
