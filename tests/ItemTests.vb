@@ -120,12 +120,15 @@ Public Class ItemTests
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM ItemMaster WHERE ItemCode = 'I12E'"))
     End Sub
 
-    <Fact(Skip:="when an earlier test left a unit-conversion item first in ItemMaster, the edit tab's ItemConversionTextBox1 misses its row's value after the refill, so SaveBtn's AddNew re-filters the conversions and drops the pending 4th row: not mended yet")>
+    <Fact>
     Public Sub AnItemKeepsItsImageAndItsUnitConversions()
         Start()
-        Scalar("INSERT INTO UnitMaster (UnitName) SELECT 'Unit Conversion' WHERE NOT EXISTS (SELECT 1 FROM UnitMaster WHERE UnitName = 'Unit Conversion')")
+        Scalar("INSERT INTO UnitMaster (UnitName) VALUES ('I12 Box'), ('Unit Conversion')")
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName) VALUES ('I12J', 'I12 Jam')")
         Dim f = OpenItems()
         f.RefreshBtn.PerformClick()
+        ' The edit tab, once seen, follows the new item's unit (the two unit lists share one list).
+        f.EditBtn.PerformClick()
         Dim img = IO.Path.Combine(IO.Path.GetTempPath(), "i12.bmp")
         Using b As New Bitmap(8, 8)
             b.Save(img)

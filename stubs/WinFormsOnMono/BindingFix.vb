@@ -3,7 +3,8 @@
 ' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
 ' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
 ' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
-' empties its controls, and a list control shows its list's current row after the rows come.
+' empties its controls, a list control shows its list's current row after the rows come, and AddNew doesn't show
+' again the row that it leaves.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -48,7 +49,13 @@ Namespace Global.RetailPlus
             Dim c = b.Control, prop = TypeDescriptor.GetProperties(c).Find(b.PropertyName, False)
             Dim pushing As Boolean, pushed As Object = Nothing, row As DataRowView = Nothing
             b.FormattingEnabled = True
-            AddHandler b.Format, Sub() pushing = True
+            ' Mono's AddNew ends the current row's edit and shows that row again before the new one, which .NET doesn't:
+            ' a control that changed there would run its handlers on the row being left. That push leaves the control as it is.
+            AddHandler b.Format, Sub(s, a)
+                                     pushing = True
+                                     If row IsNot Nothing AndAlso row Is b.BindingManagerBase.Current AndAlso Not Equals(a.Value, prop.GetValue(c)) AndAlso
+                                        New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "AddNew") Then a.Value = prop.GetValue(c)
+                                 End Sub
             AddHandler b.BindingComplete, Sub(s, a)
                                               If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
                                               pushing = False
