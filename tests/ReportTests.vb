@@ -200,7 +200,7 @@ Public Class ReportTests
         f.Close()
     End Sub
 
-    <Fact(Skip:="passes alone and with the report tests; in the full run an earlier test's state leaves the dashboard's figure windows open (not found yet)")>
+    <Fact>
     Public Sub DashboardShowsCashBankCustomersSuppliersAndStock()
         Vouchers()
         Dim m = Forms.MenueRetailFrm

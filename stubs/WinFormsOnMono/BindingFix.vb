@@ -3,8 +3,8 @@
 ' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
 ' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
 ' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
-' empties its controls, a list control shows its list's current row after the rows come, and AddNew doesn't show
-' again the row that it leaves.
+' empties its controls, a list control shows its list's current row after the rows come, AddNew doesn't show
+' again the row that it leaves, and a window's Close that a modal window kept back is done.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -23,6 +23,8 @@ Namespace Global.RetailPlus
             done = True
             TypeDescriptor.AddProvider(New BindingFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
             AddHandler Application.Idle, AddressOf FindForms
+            AddHandler closer.Tick, AddressOf CloseDropped
+            closer.Start()
             GridFix.Install()
         End Sub
 
@@ -88,6 +90,18 @@ Namespace Global.RetailPlus
             If list IsNot Nothing AndAlso Not prop.PropertyType.IsValueType Then AddHandler list.ListChanged, Sub() emptied()
             FindForms()
             WatchAll(TryCast(b.DataSource, BindingSource))
+        End Sub
+
+        ' Mono drops the Close of a form that a modal window disables (.NET closes it): an MDI child whose Close was
+        ' dropped is closed again once it is enabled and no modal window is active.
+        Private Shared ReadOnly closer As New Timer With {.Interval = 100}
+        Private Shared Sub CloseDropped(sender As Object, e As EventArgs)
+            Dim active = Form.ActiveForm
+            If active IsNot Nothing AndAlso active.Modal Then Return
+            Dim closed = GetType(Form).GetField("closed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.IsMdiChild AndAlso x.Enabled AndAlso CBool(closed.GetValue(x))).ToArray()
+                f.Close()
+            Next
         End Sub
 
         Private Shared Sub FindForms()
