@@ -25,7 +25,6 @@ Namespace Global.RetailPlus
             AddHandler Application.Idle, AddressOf FindForms
             AddHandler closer.Tick, AddressOf CloseDropped
             closer.Start()
-            GridFix.Install()
         End Sub
 
         Private Sub New(parent As TypeDescriptionProvider)
@@ -35,6 +34,8 @@ Namespace Global.RetailPlus
         Public Overrides Function GetTypeDescriptor(objectType As Type, instance As Object) As ICustomTypeDescriptor
             Dim c = TryCast(instance, Control)
             If c IsNot Nothing Then
+                RemoveHandler c.DataBindings.CollectionChanged, AddressOf GridFix.BindingAdded
+                AddHandler c.DataBindings.CollectionChanged, AddressOf GridFix.BindingAdded
                 RemoveHandler c.DataBindings.CollectionChanged, AddressOf Added
                 AddHandler c.DataBindings.CollectionChanged, AddressOf Added
             End If

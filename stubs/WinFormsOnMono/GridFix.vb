@@ -10,7 +10,6 @@ Imports System.Reflection
 
 Namespace Global.RetailPlus
     Public NotInheritable Class GridFix
-        Inherits TypeDescriptionProvider
 
         Private Shared ReadOnly watched As New ConditionalWeakTable(Of DataGridView, GridFix)
         Private Shared ReadOnly flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -28,28 +27,9 @@ Namespace Global.RetailPlus
         Private ReadOnly grid As DataGridView, moves As EventHandler, changes As ListChangedEventHandler
         Private pending, removing As Boolean, heardFrom As CurrencyManager
 
-        ' The grids of a form are looked at when a bound control joins it, and those of a form or container that joins
-        ' one of them (an MDI child, controls that a form makes again) when it joins.
-        Public Shared Sub Install()
-            TypeDescriptor.AddProvider(New GridFix(TypeDescriptor.GetProvider(GetType(Control))), GetType(Control))
-        End Sub
-
-        Private Sub New(parent As TypeDescriptionProvider)
-            MyBase.New(parent)
-        End Sub
-
-        ' Mono's Binding reads its control's properties through TypeDescriptor, so every bound control is seen here
-        ' and the lists of its bindings are looked at when a binding joins it.
-        Public Overrides Function GetTypeDescriptor(objectType As Type, instance As Object) As ICustomTypeDescriptor
-            Dim c = TryCast(instance, Control)
-            If c IsNot Nothing Then
-                RemoveHandler c.DataBindings.CollectionChanged, AddressOf BindingAdded
-                AddHandler c.DataBindings.CollectionChanged, AddressOf BindingAdded
-            End If
-            Return MyBase.GetTypeDescriptor(objectType, instance)
-        End Function
-
-        Private Shared Sub BindingAdded(sender As Object, e As CollectionChangeEventArgs)
+        ' The grids of a form are looked at when a bound control joins it (BindingFix hands on every binding added), and
+        ' those of a form or container that joins one of them (an MDI child, controls that a form makes again) when it joins.
+        Friend Shared Sub BindingAdded(sender As Object, e As CollectionChangeEventArgs)
             Dim b = TryCast(e.Element, Binding)
             If b Is Nothing Then Return
             WatchLists(TryCast(b.DataSource, BindingSource))
