@@ -27,14 +27,10 @@ Public Class ItemTests
     ' Runs an action that opens a dialog, closes the dialog once it shows and tells whether it was modal.
     Private Shared Function Dialog(open As Action, dlg As Form) As Boolean
         Dim modal As Boolean
-        Dim poll As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler poll.Tick, Sub()
-                                  If Not dlg.Visible Then Return
-                                  poll.Dispose()
-                                  modal = dlg.Modal
-                                  dlg.Close()
-                              End Sub
-        open()
+        WithDialog(dlg, Sub()
+                            modal = dlg.Modal
+                            dlg.Close()
+                        End Sub, open)
         Return modal
     End Function
 

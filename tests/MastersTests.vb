@@ -147,16 +147,12 @@ Public Class MastersTests
         f.NewBtn.PerformClick()
         Dim r = Forms.RackMasterFrm
         Using boxes As New MessageBoxes
-            Dim drive As New Timer With {.Interval = 50, .Enabled = True}
-            AddHandler drive.Tick, Sub()
-                                       If Not r.Visible Then Return
-                                       drive.Dispose()
-                                       r.NewBtn.PerformClick()
-                                       r.TextBox1.Text = "M12 Bin"
-                                       r.SaveBtn.PerformClick()
-                                       r.Button4.PerformClick()
-                                   End Sub
-            ClickLink(f.LinkLabel6)
+            WithDialog(r, Sub()
+                              r.NewBtn.PerformClick()
+                              r.TextBox1.Text = "M12 Bin"
+                              r.SaveBtn.PerformClick()
+                              r.Button4.PerformClick()
+                          End Sub, Sub() ClickLink(f.LinkLabel6))
             Assert.Equal({"New Rack Created"}, boxes.Texts)
         End Using
         Assert.True(f.RackCombo.FindStringExact("M12 Bin") >= 0)
@@ -267,16 +263,12 @@ Public Class MastersTests
             f.Button7.PerformClick()
             f.SearchText2.Text = "M12 Delta"
             Dim docs = Forms.DocumentsFrm
-            Dim attach As New Timer With {.Interval = 50, .Enabled = True}
-            AddHandler attach.Tick, Sub()
-                                        If Not docs.Visible Then Return
-                                        attach.Dispose()
-                                        AnswerFileDialog(img)
-                                        docs.AttachBtn.PerformClick()
-                                        docs.SaveBtn.PerformClick()
-                                        docs.Button3.PerformClick()
-                                    End Sub
-            f.AttachBtn.PerformClick()
+            WithDialog(docs, Sub()
+                                 AnswerFileDialog(img)
+                                 docs.AttachBtn.PerformClick()
+                                 docs.SaveBtn.PerformClick()
+                                 docs.Button3.PerformClick()
+                             End Sub, Sub() f.AttachBtn.PerformClick())
             Assert.Equal({"Please Fill Compleatly", "Saved", "Saved"}, boxes.Texts)
         End Using
         Assert.Equal("Opening|0|750|M12 Delta Supplies|Opening : M12 brought forward", Scalar("SELECT LedVtype || '|' || LedDebit || '|' || LedCredit || '|' || LedName || '|' || LedNarration FROM LedgerMaster WHERE LedName = 'M12 Delta Supplies'"))
@@ -409,19 +401,15 @@ Public Class MastersTests
         Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data"))
         Dim c = Forms.CompanyMaster
         Using boxes As New MessageBoxes
-            Dim drive As New Timer With {.Interval = 50, .Enabled = True}
-            AddHandler drive.Tick, Sub()
-                                       If Not c.Visible Then Return
-                                       drive.Dispose()
-                                       c.NewBtn.PerformClick()
-                                       c.NewCompanyName.Text = " .-_"
-                                       c.LoginBtn.PerformClick()
-                                       c.EditBtn.PerformClick()
-                                       c.CopyNewCompany.Text = "M12 Copy"
-                                       c.Button1.PerformClick()
-                                       c.Button4.PerformClick()
-                                   End Sub
-            ClickLink(Forms.LoadingFrm.LinkLabel1)
+            WithDialog(c, Sub()
+                              c.NewBtn.PerformClick()
+                              c.NewCompanyName.Text = " .-_"
+                              c.LoginBtn.PerformClick()
+                              c.EditBtn.PerformClick()
+                              c.CopyNewCompany.Text = "M12 Copy"
+                              c.Button1.PerformClick()
+                              c.Button4.PerformClick()
+                          End Sub, Sub() ClickLink(Forms.LoadingFrm.LinkLabel1))
             Assert.Equal({"Please Enter New Company Name", "Pleas Fill Compleatly."}, boxes.Texts)
         End Using
     End Sub

@@ -71,6 +71,18 @@ Friend Module Session
         End Using
     End Function
 
+    ' Runs a step that shows a dialog, driving the dialog by a timer while it is open.
+    Public Sub WithDialog(dialog As Form, drive As Action, show As Action)
+        Using t As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler t.Tick, Sub()
+                                   If Not dialog.Visible Then Return
+                                   t.Stop()
+                                   drive()
+                               End Sub
+            show()
+        End Using
+    End Sub
+
     ' Clicks a link as a user does (LinkLabel has no PerformClick).
     Public Sub ClickLink(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})

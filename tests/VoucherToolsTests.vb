@@ -16,18 +16,6 @@ Public Class VoucherToolsTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
     End Sub
 
-    ' Runs a step that shows a dialog, driving the dialog by a timer while it is open.
-    Private Shared Sub WithDialog(dialog As Form, drive As Action, show As Action)
-        Using t As New Timer With {.Interval = 100, .Enabled = True}
-            AddHandler t.Tick, Sub()
-                                   If Not dialog.Visible Then Return
-                                   t.Stop()
-                                   drive()
-                               End Sub
-            show()
-        End Using
-    End Sub
-
     ' An item priced 1234.75, through the program's own table.
     Private Shared Sub Prepare()
         Start()
