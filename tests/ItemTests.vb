@@ -167,4 +167,27 @@ Public Class ItemTests
         Assert.Equal("I12K", Forms.PdateFrm.TextBox3.Text)
         Forms.PdateFrm.Close()
     End Sub
+
+    ' Opened from a bill, the item screen closes once a new item is saved, and the bill's item list has the new item.
+    <Fact>
+    Public Sub ANewItemSavedFromABillClosesTheItemScreenAndReachesTheBill()
+        Start()
+        Forms.MainTransaction.Dispose()
+        Forms.Form1.SalesPOSBillingToolStripMenuItem.PerformClick()
+        Dim m = Forms.MainTransaction
+        Try
+            Assert.True(WaitFor(Function() m.Visible AndAlso Not m.RefreshTimer.Enabled AndAlso m.VcNoMain.Text <> ""), "voucher not loaded")
+            m.Button12.PerformClick()
+            Dim f = Forms.ItemFrm
+            Assert.True(f.Visible)
+            Using boxes As New MessageBoxes
+                NewItem(f, "I27 Fig", "I27F")
+                Assert.Equal({"Saved"}, boxes.Texts)
+            End Using
+            Assert.True(f.IsDisposed)
+            Assert.Equal(1, m.RPDataDataSet.Tables("ItemMaster").Select("ItemCode = 'I27F'").Length)
+        Finally
+            m.Dispose()
+        End Try
+    End Sub
 End Class

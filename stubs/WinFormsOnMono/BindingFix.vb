@@ -4,7 +4,8 @@
 ' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
 ' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
 ' empties its controls, a list control shows its list's current row after the rows come, AddNew doesn't show
-' again the row that it leaves, and a window's Close that a modal window kept back is done.
+' again the row that it leaves, a window's Close that a modal window kept back is done, and a closing window validates
+' only its focused control.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
@@ -105,6 +106,18 @@ Namespace Global.RetailPlus
             Next
         End Sub
 
+        ' Mono validates every control of a form that closes and keeps the form open when one fails (a bound box whose
+        ' empty text is no number, never entered), where .NET validates only the control that has the focus.
+        Private Shared Sub CloseValidated(sender As Object, e As CancelEventArgs)
+            If Not e.Cancel Then Return
+            Dim c As Control = CType(sender, Form), focused As New CancelEventArgs
+            Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+                c = CType(c, ContainerControl).ActiveControl
+            Loop
+            If c IsNot sender AndAlso c.CausesValidation Then GetType(Control).GetMethod("FireValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {focused})
+            e.Cancel = focused.Cancel
+        End Sub
+
         Private Shared Sub FindForms()
             Array.ForEach(Application.OpenForms.Cast(Of Form)().ToArray(), AddressOf Found)
         End Sub
@@ -114,6 +127,7 @@ Namespace Global.RetailPlus
             WatchGrids(f)
             WatchLists(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
+            AddHandler f.Closing, AddressOf CloseValidated
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
             ' and grids would stay empty: the child re-inherits it when it joins the main window.
             If f.IsMdiContainer Then AddHandler f.Controls.OfType(Of MdiClient)().First().ControlAdded, AddressOf ControlAdded
