@@ -63,6 +63,14 @@ Partial Public Class TouchForm
         Me.Close()
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        TextBox1.Text = Val(TextBox1.Text) - 1
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        TextBox1.Text = Val(TextBox1.Text) + 1
+    End Sub
+
     Private Sub CategoryNameTextBox_TextChanged(sender As Object, e As EventArgs) Handles CategoryNameTextBox.TextChanged, CategoryMasterDataGridView.CellClick, CategoryMasterDataGridView.CellContentClick
         ItemMasterBindingSource.Filter = "ItemCategory = '" & CategoryNameTextBox.Text.Replace("'", "''") & "'"
     End Sub

@@ -416,4 +416,24 @@ Public Class VoucherTests
             Scalar("UPDATE MainLastINV SET PrintPreviewOnSave = 'Show Print Preview After Save'" & where)
         End Try
     End Sub
+
+    ' The touch screen's "+" and "-" raise and lower the quantity that Add puts on the voucher.
+    <Fact>
+    Public Sub TouchScreenPlusAndMinusSetTheQuantity()
+        Prepare()
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem"))
+            m.TouchButton.PerformClick()
+            Dim t = Forms.TouchForm
+            t.ItemSearchModeComboBox.SelectedItem = "Item Code Search"
+            t.SearchText2.Text = "VT1"
+            For Each b In {t.Button3, t.Button3, t.Button3, t.Button2}
+                b.PerformClick()
+            Next
+            Assert.Equal("3", t.TextBox1.Text)
+            t.Button1.PerformClick()
+            Assert.True(WaitFor(Function() m.MainDataGridView.RowCount = 1 AndAlso Val(m.BillAmountNet.Text) = 45))
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
 End Class
