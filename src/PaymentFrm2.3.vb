@@ -116,6 +116,18 @@ handler:
             BillAmountNet.Text = String.Format("{0:n5}", CDbl(BillAmountNet.Text))
             BillAmountNet.Text = BillAmountNet.Text.Replace(",", String.Empty)
         End If
+        ' The amount in words is made again from the new total, as AddBtn does.
+        LoadLetterTxt.Text = ""
+        MajorTxt.Text = ""
+        MinorTxt.Text = ""
+        InWordsMajorTxt.Text = ""
+        InWordsMinor.Text = ""
+        InWords.Text = ""
+        LenTextBox.Text = ""
+        finddot.Text = ""
+        RightTextBox.Text = ""
+        FullAmtTxt.Text = BillAmountNet.Text
+        inwordsseperatetimer.Enabled = True
 donttotalwithout:
         FormStrip.Visible = False
     End Sub

@@ -196,4 +196,22 @@ Public Class PaymentTests
             Assert.Equal({"Please Re-Open The Voucher.", "Please Re-Open The Voucher."}, boxes.Texts)
         End Using
     End Sub
+
+    ' "Remove Selected Row" writes the new total in words, as adding a line does.
+    <Fact>
+    Public Sub RemovingALineWritesTheNewTotalInWords()
+        Prepare()
+        Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}
+            Dim f = Open(Sub() Forms.Form1.AmountReceiveReceiptToolStripMenuItem.PerformClick())
+            AddLine(f, "Cash", "PayT Customer", "77")
+            AddLine(f, "Cash", "PayT Customer", "650.50")
+            Assert.True(WaitFor(Function() f.InWords.Text = "Seven Hundred Twenty Seven Dollars And Fifty Cents Only"), f.InWords.Text)
+            f.MenueBtn.PerformClick()
+            f.Button8.PerformClick()
+            Assert.Equal("77.00", f.BillAmountNet.Text)
+            Assert.True(WaitFor(Function() f.InWords.Text = "Seventy Seven Dollars Only"), f.InWords.Text)
+            f.Button2.PerformClick()
+            Assert.Equal({"Do You Want To Close This Voucher ?"}, boxes.Texts)
+        End Using
+    End Sub
 End Class
