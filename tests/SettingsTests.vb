@@ -257,6 +257,87 @@ Public Class SettingsTests
         Assert.True(WaitFor(Function() backups.GetDirectories().Length > before))
         Assert.Equal(0, Child("support"))
     End Sub
+
+    <Fact>
+    Public Sub APermissionBoxShowsAllowTickedAndAClickStoresBlock()
+        Start()
+        Scalar("INSERT INTO UserSingle (SingUserName, SingUserPass, SingUserRol) VALUES ('S24Clerk', 's24pw', 'User')")
+        Scalar("INSERT INTO UserPermissions (UserName, PerVoucher, PerView, PerNew, PerEdit, PerDelete, PerDateEdit, PerPrint, PerSettings) VALUES ('S24Clerk', 'Purchase', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow', 'Allow')")
+        Dashboard(Forms.MenueRetailFrm.UserAccounts)
+        Dim users = Forms.UserAccountFrm
+        Using boxes As New MessageBoxes
+            Try
+                users.ListBox1.SelectedIndex = users.ListBox1.FindStringExact("S24Clerk")
+                Dim g = users.UserPermissionsDataGridView
+                Dim view = g.Rows(0).Cells(2)
+                Assert.Equal(Of Object)(True, view.FormattedValue)
+                ' A click on the box, as the mouse gives it to the grid.
+                Dim r = g.GetCellDisplayRectangle(2, 0, False)
+                Dim press As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+                For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                    GetType(DataGridView).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
+                Next
+                Assert.Equal(Of Object)(False, view.FormattedValue)
+                users.ViewReport.PerformClick()
+                Assert.Equal({"Updated"}, boxes.Texts)
+                Assert.Equal("Block", Scalar("SELECT PerView FROM UserPermissions WHERE UserName = 'S24Clerk'"))
+            Finally
+                users.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AReminderStatusChangedInTheGridIsSaved()
+        Start()
+        ' Not the first reminder of the list as it is filled (Mono's list begins an edit of that one).
+        Scalar("INSERT INTO Diary (DiaryDate, Diarycus1, DiaryTxt, Diarycus2) VALUES ('2020-01-01 00:00:00', 'S24 Head', 'S24 hidden', 'Hide')")
+        Scalar("INSERT INTO Diary (DiaryDate, Diarycus1, DiaryTxt, Diarycus2) VALUES ('2020-01-01 00:00:00', 'S24 Head', 'S24 status', 'Show')")
+        Dashboard(Forms.MenueRetailFrm.Button17)
+        Dim reminders = Forms.ReminderFrm
+        Using boxes As New MessageBoxes
+            Try
+                reminders.ComboBox1.Text = "Search By Date"
+                reminders.SearchBtn.PerformClick()
+                Dim g = reminders.DiaryDataGridView
+                g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "S24 status").Cells(3)
+                g.BeginEdit(True)
+                CType(g.EditingControl, ComboBox).SelectedItem = "Hide"
+                ' The edit ends as the grid is left.
+                g.EndEdit()
+                reminders.SaveBtn.PerformClick()
+                Assert.Equal({"Saved"}, boxes.Texts)
+                Assert.Equal("Hide", Scalar("SELECT Diarycus2 FROM Diary WHERE DiaryTxt = 'S24 status'"))
+            Finally
+                reminders.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatIsNoPictureGivesTheCodesMessageAndTheWindowGoesOn()
+        Start()
+        Dim notes = Path.Combine(Path.GetTempPath(), "s24-" & Guid.NewGuid().ToString("N") & ".txt")
+        File.WriteAllText(notes, "not a picture")
+        Dashboard(Forms.MenueRetailFrm.AttachDocBtn)
+        Dim docs = Forms.DocumentsFrm
+        Using boxes As New MessageBoxes
+            Try
+                docs.AtcVcnoTxt.Text = "S24-1"
+                docs.SrchBtn.PerformClick()
+                AnswerFileDialog(notes)
+                docs.AttachBtn.PerformClick()
+                Assert.Single(boxes.Texts)
+                ' The new row has no picture: its cell shows the null image, and the window draws it and goes on.
+                Assert.Equal("S24-1", docs.AttachDataGridView.CurrentRow.Cells(2).Value)
+                Assert.Null(docs.AttachDataGridView1.CurrentRow.Cells(0).FormattedValue)
+                docs.Refresh()
+                Assert.True(docs.Visible)
+            Finally
+                docs.Close()
+            End Try
+        End Using
+    End Sub
 End Class
 
 ' The settings jobs that end the program (End), as a child process runs them (Session.Child): the company is chosen

@@ -16,6 +16,14 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             Dock = DockStyle.Fill
         End Sub
 
+        ' Mono's windows of a form's controls don't keep the controls' order once the form is shown, which can leave this
+        ' full-form window above siblings (they were neither drawn nor clickable): once shown it goes under them all, as
+        ' its place last in its parent's controls puts it on .NET.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible AndAlso IsHandleCreated Then Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("SetZOrder", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Static).Invoke(Nothing, {Handle, IntPtr.Zero, False, True})
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             For Each s In Shapes
                 s.Draw(e.Graphics)

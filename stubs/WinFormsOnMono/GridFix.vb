@@ -81,6 +81,7 @@ Namespace Global.RetailPlus
             If g IsNot Nothing AndAlso Not watched.TryGetValue(g, x) Then
                 x = New GridFix(g)
                 watched.Add(g, x)
+                CellFix.Watch(g)
                 AddHandler g.DataBindingComplete, AddressOf x.Bound
                 AddHandler g.Rows.CollectionChanged, AddressOf x.Removed
                 AddHandler g.Scroll, Sub() x.Shown()
