@@ -14,6 +14,9 @@ Namespace Global.RetailPlus
                 If column.TrueValue IsNot Nothing OrElse column.FalseValue IsNot Nothing Then column.CellTemplate = New CheckCell With {.TrueValue = column.TrueValue, .FalseValue = column.FalseValue}
             Next
             AddHandler g.CellFormatting, AddressOf NullImage
+            ' Mono's grid writes an edited cell into a row that isn't in edit at once: a reminder's status that took its row out
+            ' of the filtered list took it out of the grid in the midst of EndEdit, whose combo box cell then threw. The
+            ' row's edit ends as on .NET with the list's (another row, EndEdit) or when the grid is left.
             Dim edited As IEditableObject = Nothing
             AddHandler g.CellBeginEdit, Sub()
                                             edited = TryCast(g.CurrentRow.DataBoundItem, IEditableObject)
