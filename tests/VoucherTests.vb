@@ -41,6 +41,24 @@ Public Class VoucherTests
         Return Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")).GetFiles().Length
     End Function
 
+    ' The printed text of the PDFs written since a time (read with pdftotext, which CUPS brings), lines and spaces as
+    ' single spaces.
+    Private Shared Function Printed(since As Date) As String
+        Dim text = ""
+        For Each pdf In New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")).GetFiles().Where(Function(f) f.LastWriteTimeUtc >= since.AddSeconds(-1))
+            Dim read = ""
+            WaitFor(Function()
+                        Using p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                            read = p.StandardOutput.ReadToEnd()
+                            p.WaitForExit()
+                            Return p.ExitCode = 0 AndAlso read <> ""
+                        End Using
+                    End Function)
+            text &= read
+        Next
+        Return System.Text.RegularExpressions.Regex.Replace(text, "\s+", " ")
+    End Function
+
     ' After each test its windows go, so that every test (of any class) starts from the main window alone.
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In {Forms.PurchasePrintFrm, Forms.MOP2Frm, Forms.TouchForm, Forms.MainTransaction}
@@ -403,12 +421,13 @@ Public Class VoucherTests
         Scalar("UPDATE MainLastINV SET PrintPreviewOnSave = 'Quick Invoice Roll Print 1', DefaultPrinter = 'PDF'" & where)
         Try
             Using boxes As New MessageBoxes
-                Dim m = Open(Menu("CashMemoToolStripMenuItem1")), no = CInt(m.VcNoMain.Text), before = Pdfs()
+                Dim m = Open(Menu("CashMemoToolStripMenuItem1")), no = CInt(m.VcNoMain.Text), before = Pdfs(), since = Date.UtcNow
                 AddLine(m, "VchT Item One", 1)
                 m.SaveButn.PerformClick()
                 Assert.True(WaitFor(Function() Forms.MOP2Frm.Visible), "no payment window")
                 Forms.MOP2Frm.CashSaveBtn.PerformClick()
                 Assert.True(WaitFor(Function() Pdfs() > before, 30), "no receipt printed")
+                Assert.Contains("VchT Item One 1.000 15.000 15.000", Printed(since))
                 Assert.True(WaitFor(Function() Not Forms.QuickPrintFrm.Visible AndAlso m.VcNoMain.Text = (no + 1).ToString()))
                 Assert.Empty(boxes.Texts)
             End Using
@@ -416,4 +435,5 @@ Public Class VoucherTests
             Scalar("UPDATE MainLastINV SET PrintPreviewOnSave = 'Show Print Preview After Save'" & where)
         End Try
     End Sub
+
 End Class

@@ -113,6 +113,7 @@ Namespace Global.RetailPlus
             If Not IsNew(f) Then Return
             WatchGrids(f)
             WatchLists(f)
+            PrintFix.Watch(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
             ' and grids would stay empty: the child re-inherits it when it joins the main window.
@@ -127,6 +128,7 @@ Namespace Global.RetailPlus
             Rebind(e.Control)
             WatchGrids(e.Control)
             WatchLists(e.Control)
+            PrintFix.Watch(e.Control)
         End Sub
 
         Private Shared Sub Rebind(c As Control)
