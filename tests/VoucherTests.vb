@@ -436,4 +436,23 @@ Public Class VoucherTests
         End Try
     End Sub
 
+    ' A sale of two items, printed from the print window: the printed invoice holds each item line with its quantity and amount.
+    <Fact>
+    Public Sub PrintedInvoiceHoldsEveryItemLine()
+        Prepare()
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem"))
+            AddLine(m, "VchT Item One", 2)
+            AddLine(m, "VchT Item Two", 3)
+            Pay(m, Function(p) p.MOPCashBtn, Function(p) p.CashSaveBtn)
+            Assert.True(WaitFor(Function() Not Forms.PurchasePrintFrm.Timer1.Enabled), "no preview")
+            Dim since = Date.UtcNow
+            PrintInvoice()
+            Dim text = Printed(since)
+            Assert.Contains("MItemName: VchT Item One MQty: 2 MUnit: Nos MPrate: 10 MSrate: 15 MWhRate: 15 MAmt: 30 ", text)
+            Assert.Contains("MItemName: VchT Item Two MQty: 3 MUnit: Nos MPrate: 20 MSrate: 30 MWhRate: 30 MAmt: 90 ", text)
+            Assert.Contains("InvoiceTittle: Sales ", text)
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
 End Class

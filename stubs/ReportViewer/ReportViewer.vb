@@ -137,6 +137,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Function PrintDialog() As DialogResult
             Using dlg As New System.Windows.Forms.PrintDialog(), doc As New PrintDocument()
                 dlg.Document = doc
+                RetailPlus.PrintFix.Watch(doc)
                 Dim result = dlg.ShowDialog(Me)
                 If result = DialogResult.OK Then
                     printed = 0
@@ -147,29 +148,39 @@ Namespace Global.Microsoft.Reporting.WinForms
             End Using
         End Function
 
-        ' Prints the shown rows as lines of text in columns: each source's name, its column names, then its rows.
+        ' Prints the shown rows as lines of text: each source's name, then each of its rows as the names and values of
+        ' its non-empty columns, wrapped onto as many lines (and pages) as they take.
         Private Sub PrintRows(sender As Object, e As PrintPageEventArgs)
-            Dim lines As New List(Of String())
-            For Each s In shown
-                lines.Add({s.Key})
-                lines.Add(s.Value.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
-                For Each r As DataRow In s.Value.Rows
-                    lines.Add(r.ItemArray.Select(Function(v) Convert.ToString(v)).ToArray())
-                Next
-                lines.Add({""})
-            Next
             Using mono As New Font(FontFamily.GenericMonospace, 8)
                 Dim h = mono.GetHeight(e.Graphics)
-                Dim chars = CInt(10 * e.MarginBounds.Width / e.Graphics.MeasureString("0000000000", mono).Width)
+                Dim chars = Math.Max(20, CInt(10 * e.MarginBounds.Width / e.Graphics.MeasureString("0000000000", mono).Width))
+                Dim lines As New List(Of String)
+                For Each s In shown
+                    lines.Add(s.Key)
+                    For Each r As DataRow In s.Value.Rows
+                        Dim line = ""
+                        For Each c As DataColumn In s.Value.Columns
+                            Dim value = Convert.ToString(r(c)).Replace(vbCr, "").Replace(vbLf, " ")
+                            If value = "" Then Continue For
+                            If line.Trim() <> "" AndAlso line.Length + 2 + c.ColumnName.Length + 2 + value.Length > chars Then lines.Add(line) : line = "    "
+                            line &= If(line.Trim() = "", "", "  ") & c.ColumnName & ": " & value
+                            While line.Length > chars
+                                lines.Add(line.Substring(0, chars))
+                                line = "    " & line.Substring(chars)
+                            End While
+                        Next
+                        lines.Add(line)
+                    Next
+                    lines.Add("")
+                Next
                 Dim y As Single = e.MarginBounds.Top
                 While printed < lines.Count AndAlso y + h <= e.MarginBounds.Bottom
-                    Dim n = Math.Max(1, chars \ lines(printed).Length)
-                    e.Graphics.DrawString(String.Concat(lines(printed).Select(Function(c) Strings.Left(c, n - 1).PadRight(n))), mono, Brushes.Black, e.MarginBounds.Left, y)
+                    e.Graphics.DrawString(lines(printed), mono, Brushes.Black, e.MarginBounds.Left, y)
                     y += h
                     printed += 1
                 End While
+                e.HasMorePages = printed < lines.Count
             End Using
-            e.HasMorePages = printed < lines.Count
         End Sub
 
     End Class
