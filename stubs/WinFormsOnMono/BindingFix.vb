@@ -126,6 +126,7 @@ Namespace Global.RetailPlus
             If Not IsNew(f) Then Return
             WatchGrids(f)
             WatchLists(f)
+            PrintFix.Watch(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             AddHandler f.Closing, AddressOf CloseValidated
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
@@ -141,6 +142,7 @@ Namespace Global.RetailPlus
             Rebind(e.Control)
             WatchGrids(e.Control)
             WatchLists(e.Control)
+            PrintFix.Watch(e.Control)
         End Sub
 
         Private Shared Sub Rebind(c As Control)
