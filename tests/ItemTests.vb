@@ -167,4 +167,30 @@ Public Class ItemTests
         Assert.Equal("I12K", Forms.PdateFrm.TextBox3.Text)
         Forms.PdateFrm.Close()
     End Sub
+
+    ' Each of the four conversion rows of a new item is clicked and filled, and all four are saved.
+    <Fact>
+    Public Sub EachUnitConversionRowIsClickedAndFilled()
+        Start()
+        Scalar("INSERT INTO UnitMaster (UnitName) SELECT 'Unit Conversion' WHERE NOT EXISTS (SELECT 1 FROM UnitMaster WHERE UnitName = 'Unit Conversion')")
+        Dim f = OpenItems()
+        f.RefreshBtn.PerformClick()
+        Using boxes As New MessageBoxes
+            f.NewBtn.PerformClick()
+            f.ItemNameText.Text = "I12 Melon"
+            f.ItemCodeTxt.Text = "I12M"
+            f.ComboBox1.Text = "Unit Conversion"
+            ClickLink(f.LinkLabel1)
+            Dim g = f.UnitConversionDataGridView
+            For i = 0 To 3
+                g.CurrentCell = g.Rows(i).Cells(2)
+                g.BeginEdit(True)
+                g.EditingControl.Text = (4 - i).ToString()
+                g.EndEdit()
+            Next
+            f.SaveBtn.PerformClick()
+            Assert.Equal({"Saved"}, boxes.Texts)
+        End Using
+        Assert.Equal("BIG BOX 4,BOX 3,PACK 2,PCS 1", Scalar("SELECT group_concat(CunversionHead || ' ' || CAST(ConvQty AS INTEGER)) FROM (SELECT * FROM UnitConversion WHERE UnitConvItemCode = 'I12M' ORDER BY ID)"))
+    End Sub
 End Class

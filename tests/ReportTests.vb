@@ -307,4 +307,21 @@ Public Class ReportTests
         Assert.Equal("0.00", Forms.NetProfitFrm.NetProfitTXT.Text)
         Forms.NetProfitFrm.Close()
     End Sub
+
+    ' After SEARCH fills the account review again head by head, a row other than the current one is clicked.
+    <Fact>
+    Public Sub AccountReviewRowsAreClickedAfterASearch()
+        Vouchers()
+        Forms.MenueRetailFrm.Button7.PerformClick()
+        Dim f = Forms.AccRptSmart, g = f.HeadAllRptDataGridView
+        Assert.True(WaitFor(Function() Not f.Timer1.Enabled And Not f.nextingtimer.Enabled))
+        f.LrdSrchTxt.Text = ""
+        f.ComboBox1.Text = "ALL"
+        f.SearchBtn.PerformClick()
+        Assert.True(WaitFor(Function() Not f.nextingtimer.Enabled, 30))
+        Assert.True(g.CurrentRow.Index > 0)
+        g.CurrentCell = g.Rows(0).Cells(0)
+        Assert.Equal(0, f.HeadAllRptBindingSource.Position)
+        f.Close()
+    End Sub
 End Class

@@ -416,4 +416,28 @@ Public Class VoucherTests
             Scalar("UPDATE MainLastINV SET PrintPreviewOnSave = 'Show Print Preview After Save'" & where)
         End Try
     End Sub
+
+    ' Earlier lines of a new bill are clicked and edited (quantity, price); F10 removes the line just added; the party
+    ' chosen last. The bill saves each line with its own values and its party, and no empty line.
+    <Fact>
+    Public Sub EarlierLinesOfANewBillAreClickedAndEdited()
+        Prepare()
+        Dim empty = Scalar("SELECT count(*) FROM Main WHERE MItemCode IS NULL"), no As String
+        Using boxes As New MessageBoxes
+            Dim m = Open(Sub() Forms.Form1.SalesPOSBillingToolStripMenuItem.PerformClick())
+            no = m.VcNoMain.Text
+            AddLine(m, "VchT Item One", 1)
+            AddLine(m, "VchT Item Two", 1)
+            m.MainDataGridView.CurrentCell = m.MainDataGridView.Rows(0).Cells(3)
+            Type(m, 3, 4)
+            Type(m, 6, 12)
+            AddLine(m, "VchT Item Two", 9)
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.F10)})
+            Party(m, Customer)
+            Pay(m, Function(p) p.MOPCreditMenueBtn, Function(p) p.CreditSaveBtn2)
+            Assert.Empty(boxes.Texts)
+        End Using
+        Assert.Equal("VT1 4 12 " & Customer & "|VT2 1 30 " & Customer, Scalar("SELECT group_concat(MItemCode || ' ' || CAST(MQty AS INTEGER) || ' ' || CAST(MSrate AS INTEGER) || ' ' || MParty, '|') FROM (SELECT * FROM Main WHERE MVoucherMode = 'Sales' AND MPurInv = " & no & " ORDER BY ID)"))
+        Assert.Equal(empty, Scalar("SELECT count(*) FROM Main WHERE MItemCode IS NULL"))
+    End Sub
 End Class

@@ -195,10 +195,10 @@ Namespace Global.RetailPlus
                 AddHandler source.AddingNew, Sub() adding = True
                 AddHandler source.ListChanged, Sub(s, a)
                                                    ' Mono's DataView tells once more of a row that AddNew added when it
-                                                   ' commits it: a grid would show it twice, the second time blank.
+                                                   ' commits it (GridFix keeps that from the grids).
                                                    Dim again = a.ListChangedType = ListChangedType.ItemAdded AndAlso source.Count = count
                                                    count = source.Count
-                                                   If again Then source.ResetBindings(False) : Return
+                                                   If again Then Return
                                                    If Not adding OrElse a.ListChangedType <> ListChangedType.ItemAdded Then Return
                                                    adding = False
                                                    ' Into an empty list Mono moves the position before a grid has the row,

@@ -146,9 +146,15 @@ Namespace Global.RetailPlus
             If Not pending Then Shown(Sub() moves(sender, e))
         End Sub
 
+        ' Mono's DataView tells once more of a row that AddNew added when it commits it (.NET's doesn't): the grid, which
+        ' has the row already, isn't told again. A current row that leaves the list hands the current cell to the row
+        ' after it, and where that is the new row, Mono takes it for a row the user began (it adds one to the list): as
+        ' on .NET, the row before it takes the current cell then.
         Private Sub Changed(sender As Object, e As ListChangedEventArgs)
             If sender IsNot heardFrom OrElse removing Then Return
-            Shown(Sub() changes(sender, e))
+            Dim c = grid.CurrentCell
+            If e.ListChangedType = ListChangedType.ItemDeleted AndAlso c IsNot Nothing AndAlso c.RowIndex = e.NewIndex AndAlso e.NewIndex > 0 AndAlso grid.NewRowIndex = e.NewIndex + 1 Then Shown(Sub() grid.CurrentCell = grid(c.ColumnIndex, e.NewIndex - 1))
+            If e.ListChangedType <> ListChangedType.ItemAdded OrElse Rows() < heardFrom.Count Then Shown(Sub() changes(sender, e))
             If pending Then Moved(sender, e)
         End Sub
 
