@@ -60,10 +60,17 @@ Namespace Global.RetailPlus
                                         New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.Name = "AddNew") Then a.Value = prop.GetValue(c)
                                  End Sub
             AddHandler b.BindingComplete, Sub(s, a)
-                                              If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
+                                              If a.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then
+                                                  If a.BindingCompleteState <> BindingCompleteState.Success Then pushed = Nothing
+                                                  Return
+                                              End If
                                               pushing = False
                                               pushed = prop.GetValue(c)
                                               row = TryCast(b.BindingManagerBase.Current, DataRowView)
+                                              Dim m = TryCast(b.BindingManagerBase, CurrencyManager)
+                                              If m Is Nothing OrElse Not IsNew(m) Then Return
+                                              AddHandler m.CurrentChanged, Sub() BeginEdit(m)
+                                              BeginEdit(m)
                                           End Sub
             Dim pull = Sub()
                            Dim value = prop.GetValue(c)
@@ -77,13 +84,25 @@ Namespace Global.RetailPlus
             If changed IsNot Nothing Then changed.AddEventHandler(c, New EventHandler(Sub() pull())) Else AddHandler c.Invalidated, Sub() pull()
             ' A DropDownList ComboBox changes its Text without telling.
             If TypeOf c Is ComboBox Then AddHandler CType(c, ComboBox).SelectedIndexChanged, Sub() pull()
-            ' A list that becomes empty empties its controls (what can't be empty, a date, stays); but a filter keeps a row
-            ' changed and not yet saved, as .NET's filters it by its values before the edit, which Mono writes at once.
+            ' Mono's binding writes its control's value at each validation, changed or not, and cancels the validation when it
+            ' can't parse it (the blank of an empty number), which holds the focus and the Close of a window (Mono validates
+            ' every control of a window that closes). .NET's writes a changed value only: one that didn't reach the row.
+            RemoveHandler c.Validating, CType([Delegate].CreateDelegate(GetType(CancelEventHandler), b, "ControlValidatingHandler"), CancelEventHandler)
+            AddHandler c.Validating, Sub(s, a)
+                                         If b.DataSourceUpdateMode = DataSourceUpdateMode.Never OrElse Equals(prop.GetValue(c), pushed) Then Return
+                                         pull()
+                                         a.Cancel = Not Equals(prop.GetValue(c), pushed)
+                                     End Sub
+            ' A list that becomes empty empties its controls (what can't be empty, a date, stays). Mono's list control moves its
+            ' own list to the first row when it shows none, which .NET's doesn't: a choice in another control of that list stays.
             Dim emptied = Sub()
                               If b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Count > 0 OrElse b.ControlUpdateMode = ControlUpdateMode.Never Then Return
-                              If row IsNot Nothing AndAlso row.Row.RowState = DataRowState.Modified Then Return
+                              Dim manager = GetType(ListControl).GetField("data_manager", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                              Dim held = If(TypeOf c Is ListControl, manager.GetValue(c), Nothing)
                               pushing = True
+                              If held IsNot Nothing Then manager.SetValue(c, Nothing)
                               prop.SetValue(c, Nothing)
+                              If held IsNot Nothing Then manager.SetValue(c, held)
                               pushing = False
                               pushed = prop.GetValue(c)
                           End Sub
@@ -103,6 +122,12 @@ Namespace Global.RetailPlus
             For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.IsMdiChild AndAlso x.Enabled AndAlso CBool(closed.GetValue(x))).ToArray()
                 f.Close()
             Next
+        End Sub
+
+        ' .NET's CurrencyManager begins an edit of its current row each time it changes (Mono's only of its first), so that a
+        ' value written into the row waits in that edit, out of the row's filter, sort and other controls, until it ends.
+        Private Shared Sub BeginEdit(m As CurrencyManager)
+            If m.Position >= 0 AndAlso m.Position < m.Count Then TryCast(m.Current, IEditableObject)?.BeginEdit()
         End Sub
 
         Private Shared Sub FindForms()
