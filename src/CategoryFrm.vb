@@ -146,9 +146,10 @@ Public Class CategoryFrm
         Me.Cursor = Cursors.WaitCursor
 
         ' The old names are copied into plain boxes first, so every row is compared against a
-        ' fixed value while the bound boxes move with the cursor.
-        TextBox1.Text = CategoryNameTextBox2.Text
+        ' fixed value while the bound boxes move with the cursor. TextBox4 comes first: TextBox1's
+        ' TextChanged filters the category list, which shows the edited name in the bound boxes.
         TextBox4.Text = CategoryNameTextBox3.Text
+        TextBox1.Text = CategoryNameTextBox2.Text
 
         ' The loop bound is the grid row count plus 50. For 10 rows it is 60, giving 59 moves.
         ' MoveNext on the last row stays put, so the extra passes only recheck that row.
