@@ -167,4 +167,48 @@ Public Class ItemTests
         Assert.Equal("I12K", Forms.PdateFrm.TextBox3.Text)
         Forms.PdateFrm.Close()
     End Sub
+
+    ' An item found by a search and edited through the keyboard is saved as typed (the edited row stays in the search).
+    <Fact>
+    Public Sub AnItemFoundByASearchIsSavedAsTyped()
+        Start()
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemSalePrice) VALUES ('I22A', 'I22 Choc Bar', 10), ('I22B', 'I22 Choc Milk', 20)")
+        Dim f = OpenItems()
+        f.RefreshBtn.PerformClick()
+        Using boxes As New MessageBoxes
+            Typ(f.SearchText2, "I22 Choc")
+            f.ItemMasterDataGridView.CurrentCell = f.ItemMasterDataGridView.Rows(1).Cells(0)
+            f.EditBtn.PerformClick()
+            Typ(f.ItemNameTextBox1, "I22 Cocoa Drink")
+            Typ(f.ItemSalePriceTextBox1, "25")
+            f.Button1.PerformClick()
+            Assert.Equal({"Updated"}, boxes.Texts)
+        End Using
+        Assert.Equal("I22 Choc Bar,I22 Cocoa Drink", Scalar("SELECT group_concat(ItemName) FROM (SELECT ItemName FROM ItemMaster WHERE ItemCode LIKE 'I22%' ORDER BY ItemCode)"))
+        Assert.Equal(25.0, CDbl(Scalar("SELECT ItemSalePrice FROM ItemMaster WHERE ItemCode = 'I22B'")))
+    End Sub
+
+    ' The New tab's unit, category and manufacturer, chosen before the item's name and code are typed, are saved as chosen
+    ' (the code's leaving empties the item list, and with it the edit tab's boxes, which share those lists).
+    <Fact>
+    Public Sub ANewItemKeepsTheChoicesMadeBeforeItsCodeIsTyped()
+        Start()
+        Scalar("INSERT INTO UnitMaster (UnitName) VALUES ('I22 Nos'), ('I22 Kg')")
+        Scalar("INSERT INTO CategoryMaster (CategoryName) VALUES ('I22 Drinks'), ('I22 Snacks')")
+        Scalar("INSERT INTO ManufacturerMaster (ManufactName) VALUES ('I22 Nestle'), ('I22 Amul')")
+        Dim f = OpenItems()
+        f.RefreshBtn.PerformClick()
+        Using boxes As New MessageBoxes
+            f.NewBtn.PerformClick()
+            f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact("I22 Kg")
+            f.ComboBox3.SelectedIndex = f.ComboBox3.FindStringExact("I22 Snacks")
+            f.ManufactCombo.SelectedIndex = f.ManufactCombo.FindStringExact("I22 Amul")
+            Typ(f.ItemNameText, "I22 Rice Cake")
+            Typ(f.ItemCodeTxt, "I22R")
+            Typ(f.SaleTxt, "50")
+            f.SaveBtn.PerformClick()
+            Assert.Equal({"Saved"}, boxes.Texts)
+        End Using
+        Assert.Equal("I22 Kg|I22 Snacks|I22 Amul", Scalar("SELECT ItemUnit || '|' || ItemCategory || '|' || ItemManufactureer FROM ItemMaster WHERE ItemCode = 'I22R'"))
+    End Sub
 End Class

@@ -413,6 +413,26 @@ Public Class MastersTests
             Assert.Equal({"Please Enter New Company Name", "Pleas Fill Compleatly."}, boxes.Texts)
         End Using
     End Sub
+
+    ' A category renamed through the keyboard is renamed in its items and vouchers too.
+    <Fact>
+    Public Sub ACategoryRenamedAsTypedIsRenamedInItsItemsAndVouchers()
+        Start()
+        Scalar("INSERT INTO CategoryMaster (CategoryName) VALUES ('M22 Sweets')")
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemCategory) VALUES ('M22T', 'M22 Toffee', 'M22 Sweets')")
+        Scalar("INSERT INTO Main (MItemCode, MCategory, MVoucherMode) VALUES ('M22T', 'M22 Sweets', 'M22')")
+        Dim f = Open(Sub() Forms.Form1.CategoryHeadToolStripMenuItem.PerformClick(), Function() Forms.CategoryFrm)
+        Using boxes As New MessageBoxes
+            f.ComboBox1.Text = "M22 Sweets"
+            f.EditBtn.PerformClick()
+            Typ(f.CategoryNameTextBox1, "M22 Candy")
+            f.Button1.PerformClick()
+            Assert.Equal({"Updated"}, boxes.Texts)
+        End Using
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM CategoryMaster WHERE CategoryName = 'M22 Candy'"))
+        Assert.Equal("M22 Candy", Scalar("SELECT ItemCategory FROM ItemMaster WHERE ItemCode = 'M22T'"))
+        Assert.Equal("M22 Candy", Scalar("SELECT MCategory FROM Main WHERE MItemCode = 'M22T'"))
+    End Sub
 End Class
 
 ' The company master's and the data location's jobs, which end with End: run by Program.Main in a child process.

@@ -83,6 +83,15 @@ Friend Module Session
         End Using
     End Sub
 
+    ' Types into a box as a user does: the box takes the focus and its text is selected, the keys replace it one at a
+    ' time, and Tab moves the focus on (which validates the box).
+    Public Sub Typ(box As Control, text As String)
+        box.Focus()
+        CType(box, TextBoxBase).SelectAll()
+        SendKeys.SendWait(text & "{TAB}")
+        Pump()
+    End Sub
+
     ' Clicks a link as a user does (LinkLabel has no PerformClick).
     Public Sub ClickLink(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})

@@ -153,4 +153,39 @@ Public Class VoucherToolsTests
             Assert.Equal({"New Batch Created", "This Batch Already Exist"}, boxes.Texts)
         End Using
     End Sub
+
+    ' Head Creation > Batch And Expiry: "Select Item", an item picked in the item list and Enter hand the item back to the
+    ' batch window (the item list closes), where a batch with its expiry is made for it.
+    <Fact>
+    Public Sub ABatchIsMadeForAnItemPickedWithEnter()
+        Start()
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName) VALUES ('V22A', 'V22 Aspirin')")
+        Forms.ItemFrm.Dispose()
+        Dim setting = Forms.Form1.CusTxt04TextBox.Text
+        Forms.Form1.CusTxt04TextBox.Text = "Enable"
+        Try
+            Forms.Form1.BatchExpiryToolStripMenuItem.PerformClick()
+            Dim b = Forms.BatchMaster
+            b.ItemBtn.PerformClick()
+            Pump()
+            Dim i = Forms.ItemFrm
+            Typ(i.SearchText2, "V22 Aspirin")
+            i.ItemMasterDataGridView.Focus()
+            i.ItemMasterDataGridView.CurrentCell = i.ItemMasterDataGridView.Rows(0).Cells(1)
+            SendKeys.SendWait("{ENTER}")
+            Pump()
+            Assert.True(i.IsDisposed, "the item list stays open")
+            Assert.Equal({"V22 Aspirin", "V22A"}, {b.ItemNameTxt.Text, b.ItemCodeTxt.Text})
+            Using boxes As New MessageBoxes
+                Typ(b.BatchNoTxt, "V22-B1")
+                b.ExpiryDatePicker.Value = #3/31/2028#
+                b.SaveBtn.PerformClick()
+                Assert.True(WaitFor(Function() boxes.Texts.Count = 1))
+                Assert.Equal({"New Batch Created"}, boxes.Texts)
+            End Using
+        Finally
+            Forms.Form1.CusTxt04TextBox.Text = setting
+        End Try
+        Assert.Equal("2028-03-31", Scalar("SELECT date(ExpiryDate) FROM BatchNoHead WHERE BatChCus2 = 'V22A' AND BatChCus1 = 'V22 Aspirin' AND BatchNo = 'V22-B1'"))
+    End Sub
 End Class

@@ -1,10 +1,12 @@
 ' Stands in for what Windows Forms on .NET does with data bindings and Mono's doesn't: a value set in a bound
-' control (by code or by the user) reaches its row before EndEdit, BindingSource.AddNew makes the new row current,
-' a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
+' control (by code or by the user) reaches its row before EndEdit, in the edit that .NET begins on the current row,
+' a binding writes at validation only a value that hasn't reached its row, BindingSource.AddNew makes the new row
+' current, a NULL that a control can't show (a date in a DateTimePicker) leaves that control as it is and the other
 ' bindings filled, controls that a shown form adds (InitializeComponent again) bind like the first ones, a control in
 ' a hidden container binds too, a DropDownList ComboBox's choice reaches its row, a list that becomes empty
-' empties its controls, a list control shows its list's current row after the rows come, AddNew doesn't show
-' again the row that it leaves, and a window's Close that a modal window kept back is done.
+' empties its controls (a list control leaves its list where it is), a list control shows its list's current row
+' after the rows come, AddNew doesn't show again the row that it leaves, and a window's Close that a modal window
+' kept back is done.
 Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
