@@ -177,14 +177,14 @@ L0:
 
 
             FormStrip.Visible = False
-            BillWiseRpt.MdiParent = Form1
+            BillSettleFrm.MdiParent = Form1
             ' On first show, the settlement form's Load runs before the fields below are set.
-            BillWiseRpt.Show()
-            BillWiseRpt.SetVcTxt.Text = TittleHead.Text
-            BillWiseRpt.SetVcNoTxt.Text = VcNoMain.Text
+            BillSettleFrm.Show()
+            BillSettleFrm.SetVcTxt.Text = TittleHead.Text
+            BillSettleFrm.SetVcNoTxt.Text = VcNoMain.Text
             ' The settlement form gets the net amount as displayed, so the totals must already be
             ' worked out.
-            BillWiseRpt.RcptAmt.Text = BillAmountNet.Text
+            BillSettleFrm.RcptAmt.Text = BillAmountNet.Text
         Else
             FormStrip.Visible = False
             MsgBox("Bill Wise Settlement allowes    Sales Return, Purchase Return, Receipt, Payment, And Journal")

@@ -429,13 +429,13 @@ L0:
 
         ' On first show, BillSettleFrm's Load runs before the voucher type, number and amount are
         ' set below, so Load cannot see them.
-        BillWiseRpt.MdiParent = Form1
-        BillWiseRpt.Show()
-        BillWiseRpt.SetVcTxt.Text = HedderLabel.Text
-        BillWiseRpt.SetVcNoTxt.Text = VCNoTxt.Text
+        BillSettleFrm.MdiParent = Form1
+        BillSettleFrm.Show()
+        BillSettleFrm.SetVcTxt.Text = HedderLabel.Text
+        BillSettleFrm.SetVcNoTxt.Text = VCNoTxt.Text
 
         ' Passes the net total as it stands in BillAmountNet.
-        BillWiseRpt.RcptAmt.Text = BillAmountNet.Text
+        BillSettleFrm.RcptAmt.Text = BillAmountNet.Text
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

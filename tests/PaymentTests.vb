@@ -178,8 +178,8 @@ Public Class PaymentTests
             AddLine(f, "Bank", "Cash", "5")
             f.MenueBtn.PerformClick()
             f.BllSettleBtn.PerformClick()
-            Assert.Equal({"Contra", f.VCNoTxt.Text, "5.00"}, {Forms.BillWiseRpt.SetVcTxt.Text, Forms.BillWiseRpt.SetVcNoTxt.Text, Forms.BillWiseRpt.RcptAmt.Text})
-            Forms.BillWiseRpt.Button4.PerformClick()
+            Assert.Equal({"Contra", f.VCNoTxt.Text, "5.00"}, {Forms.BillSettleFrm.SetVcTxt.Text, Forms.BillSettleFrm.SetVcNoTxt.Text, Forms.BillSettleFrm.RcptAmt.Text})
+            Forms.BillSettleFrm.Button4.PerformClick()
             ' Print page after saving: "No" keeps the voucher window, emptied for the next number.
             SetPrintAfterSave(f, "No")
             Try
@@ -194,6 +194,69 @@ Public Class PaymentTests
                 SetPrintAfterSave(Open(Sub() Forms.Form1.DepositToAccountContraToolStripMenuItem.PerformClick()), "Yes")
             End Try
             Assert.Equal({"Please Re-Open The Voucher.", "Please Re-Open The Voucher."}, boxes.Texts)
+        End Using
+    End Sub
+
+    ' A control that a user sees and reaches: shown, and inside each of its containers up to its window.
+    Private Shared Function InReach(c As Control) As Boolean
+        Dim r = c.RectangleToScreen(c.ClientRectangle), p = c.Parent
+        Do While c.Visible AndAlso p IsNot Nothing
+            If Not p.RectangleToScreen(p.ClientRectangle).Contains(r) Then Return False
+            If TypeOf p Is Form Then Return True
+            p = p.Parent
+        Loop
+        Return False
+    End Function
+
+    ' A credit sale to the customer, then a receipt from the customer settles part of it (Bill Wise Settlement in the
+    ' receipt's menu, the party chosen in the settlement window); an amount above the bill's balance is refused, and
+    ' the settlement is deleted again in the window opened anew.
+    <Fact>
+    Public Sub ReceiptSettlesPartOfACreditSaleBillWiseAndTheSettlementIsDeleted()
+        Prepare()
+        Dim ds As New RetailPlus.RPDataDataSet(), ta As New RetailPlus.RPDataDataSetTableAdapters.LedgerMasterTableAdapter()
+        ta.Connection.ConnectionString = Forms.LoadingFrm.DataLinkFilal.Text
+        For Each side In {"PayT Customer|Sales|500|0", "Sales|PayT Customer|0|500"}
+            Dim p = side.Split("|"c), r = ds.Tables("LedgerMaster").NewRow()
+            r("LedName") = p(0) : r("LedCusTxt01") = p(1) : r("LedDate") = Today : r("LedVtype") = "Sales" : r("LedVno") = 9231
+            r("LedDebit") = p(2) : r("LedCredit") = p(3) : r("SettleStaus") = "Non-Settled"
+            ds.Tables("LedgerMaster").Rows.Add(r)
+        Next
+        ta.Update(ds)
+        Const Sale As String = " FROM LedgerMaster WHERE LedName = 'PayT Customer' AND LedVtype = 'Sales' AND LedVno = 9231"
+        Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}
+            Dim f = Open(Sub() Forms.Form1.AmountReceiveReceiptToolStripMenuItem.PerformClick())
+            AddLine(f, "Cash", "PayT Customer", "1000")
+            Dim settle = Function()
+                             f.MenueBtn.PerformClick()
+                             f.BllSettleBtn.PerformClick()
+                             Dim w = Forms.BillSettleFrm
+                             Assert.All({w.LedgerTxt, w.LedgerMasterDataGridView, w.BVSettlementDataGridView, w.AmtTxt, w.Button1, w.Button2}, Sub(c) Assert.True(InReach(c), c.Name & " out of reach"))
+                             Assert.True(WaitFor(Function() Not w.Timer1.Enabled))
+                             w.LedgerTxt.SelectedIndex = w.LedgerTxt.FindStringExact("PayT Customer")
+                             Assert.True(WaitFor(Function() Not w.Timer1.Enabled))
+                             Dim bill = w.LedgerMasterDataGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(x) x.Cells(2).Value & "" = "Sales" AndAlso x.Cells(4).Value & "" = "9231")
+                             w.LedgerMasterDataGridView.CurrentCell = bill.Cells(0)
+                             Return w
+                         End Function
+            Dim b = settle()
+            Assert.Equal({"Receipt", f.VCNoTxt.Text, "1000.00"}, {b.SetVcTxt.Text, b.SetVcNoTxt.Text, b.RcptAmt.Text})
+            b.AmtTxt.Text = "150"
+            b.Button1.PerformClick()
+            Assert.Equal("Partially Settled 350", Scalar("SELECT SettleStaus || ' ' || BalanceAmt" & Sale))
+            Assert.Equal("Receipt " & f.VCNoTxt.Text & " PayT Customer 150", Scalar("SELECT SetVc || ' ' || SetVcNo || ' ' || Party || ' ' || Amount FROM BVSettlement WHERE VcTyped = 'Sales' AND VcNo = 9231"))
+            b.AmtTxt.Text = "400"
+            b.Button1.PerformClick()
+            Assert.Equal(1L, Scalar("SELECT count(*) FROM BVSettlement WHERE VcTyped = 'Sales' AND VcNo = 9231"))
+            b.Button4.PerformClick()
+            b = settle()
+            b.BVSettlementDataGridView.CurrentCell = b.BVSettlementDataGridView.Rows(0).Cells(1)
+            b.Button2.PerformClick()
+            Assert.Equal(0L, Scalar("SELECT count(*) FROM BVSettlement WHERE VcTyped = 'Sales' AND VcNo = 9231"))
+            Assert.Equal(" 500", Scalar("SELECT SettleStaus || ' ' || BalanceAmt" & Sale))
+            b.Button4.PerformClick()
+            f.Button2.PerformClick()
+            Assert.Equal({"Please verify the value", "Do You Want To Close This Voucher ?"}, boxes.Texts)
         End Using
     End Sub
 End Class
