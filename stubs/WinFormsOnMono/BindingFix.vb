@@ -110,13 +110,35 @@ Namespace Global.RetailPlus
         ' empty text is no number, never entered), where .NET validates only the control that has the focus.
         Private Shared Sub CloseValidated(sender As Object, e As CancelEventArgs)
             If Not e.Cancel Then Return
-            Dim c As Control = CType(sender, Form), focused As New CancelEventArgs
+            e.Cancel = FocusedInvalid(CType(sender, Form), Nothing)
+        End Sub
+
+        ' .NET's Button.PerformClick validates the form's focused control before the click, as a real click does when
+        ' it takes the focus; Mono's doesn't (nor does its Validate), so a grid's row was still in edit when the click's
+        ' handler saved its table. A button's click handlers hear first that the focused control is validated.
+        Private Shared ReadOnly clickEvent As Object = GetType(Control).GetField("ClickEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Private Shared Sub WatchButtons(c As Control)
+            If TypeOf c Is Button AndAlso IsNew(c) Then
+                Dim events = CType(GetType(Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(c), EventHandlerList)
+                Dim theirs = events(clickEvent)
+                events.RemoveHandler(clickEvent, theirs)
+                events.AddHandler(clickEvent, New EventHandler(Sub(s, a) If CType(s, Control).CausesValidation AndAlso CType(s, Control).FindForm() IsNot Nothing Then FocusedInvalid(CType(s, Control).FindForm(), s)))
+                events.AddHandler(clickEvent, theirs)
+            End If
+            For Each child As Control In c.Controls
+                WatchButtons(child)
+            Next
+        End Sub
+
+        ' A form's focused control (not the form, nor the clicked button) is validated; True where it fails.
+        Private Shared Function FocusedInvalid(f As Form, clicked As Object) As Boolean
+            Dim c As Control = f, focused As New CancelEventArgs
             Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
                 c = CType(c, ContainerControl).ActiveControl
             Loop
-            If c IsNot sender AndAlso c.CausesValidation Then GetType(Control).GetMethod("FireValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {focused})
-            e.Cancel = focused.Cancel
-        End Sub
+            If c IsNot f AndAlso c IsNot clicked AndAlso c.CausesValidation Then GetType(Control).GetMethod("FireValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {focused})
+            Return focused.Cancel
+        End Function
 
         Private Shared Sub FindForms()
             Array.ForEach(Application.OpenForms.Cast(Of Form)().ToArray(), AddressOf Found)
@@ -129,6 +151,8 @@ Namespace Global.RetailPlus
             PrintFix.Watch(f)
             AddHandler f.ControlAdded, AddressOf ControlAdded
             AddHandler f.Closing, AddressOf CloseValidated
+            WatchButtons(f)
+            AddHandler f.Load, Sub() WatchButtons(f)
             ' Mono hands an MDI child its main window's BindingContext without telling its controls, so its list boxes
             ' and grids would stay empty: the child re-inherits it when it joins the main window.
             If f.IsMdiContainer Then AddHandler f.Controls.OfType(Of MdiClient)().First().ControlAdded, AddressOf ControlAdded
@@ -142,6 +166,7 @@ Namespace Global.RetailPlus
             Rebind(e.Control)
             WatchGrids(e.Control)
             WatchLists(e.Control)
+            WatchButtons(e.Control)
             PrintFix.Watch(e.Control)
         End Sub
 

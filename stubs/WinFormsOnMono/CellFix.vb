@@ -1,7 +1,7 @@
 ' Stands in for what the cells of the DataGridView of Windows Forms on .NET do and Mono's don't: a check box column's
 ' TrueValue and FalseValue are what its boxes show as ticked or not and what a click stores, an empty image (DBNull) shows
 ' the cell style's null image, and the bound row whose cell the user edits stays in edit (as .NET's CurrencyManager keeps
-' its current row) until its list ends the edit or the grid is left, so that a value that takes the row out of a
+' its current row) until its list ends the edit or the grid is validated or left, so that a value that takes the row out of a
 ' filtered list takes it out after the cell's edit, not in its midst.
 Imports System.ComponentModel
 
@@ -16,16 +16,18 @@ Namespace Global.RetailPlus
             AddHandler g.CellFormatting, AddressOf NullImage
             ' Mono's grid writes an edited cell into a row that isn't in edit at once: a reminder's status that took its row out
             ' of the filtered list took it out of the grid in the midst of EndEdit, whose combo box cell then threw. The
-            ' row's edit ends as on .NET with the list's (another row, EndEdit) or when the grid is left.
+            ' row's edit ends as on .NET with the list's (another row, EndEdit) or when the grid is validated or left.
             Dim edited As IEditableObject = Nothing
             AddHandler g.CellBeginEdit, Sub()
                                             edited = TryCast(g.CurrentRow.DataBoundItem, IEditableObject)
                                             If edited IsNot Nothing Then edited.BeginEdit()
                                         End Sub
-            AddHandler g.Leave, Sub()
-                                    If edited IsNot Nothing Then edited.EndEdit()
-                                    edited = Nothing
-                                End Sub
+            Dim ended = Sub()
+                            If edited IsNot Nothing Then edited.EndEdit()
+                            edited = Nothing
+                        End Sub
+            AddHandler g.Leave, Sub() ended()
+            AddHandler g.Validating, Sub() ended()
         End Sub
 
         ' Mono turns an empty value into an image through the image converter, which throws.
