@@ -38,9 +38,10 @@ Partial Public Class MainTransaction
 
     ''' <summary>
     ''' Shows the voucher of this number and type: its lines, header, postings and extra accounts.
+    ''' A text that is no number (empty too) matches no voucher.
     ''' </summary>
     Private Sub VcNoMain_TextChanged(sender As Object, e As EventArgs) Handles VcNoMain.TextChanged
-        Dim vc As String = VcNoMain.Text.Replace("'", "''")
+        Dim vc As String = If(Integer.TryParse(VcNoMain.Text, Nothing), VcNoMain.Text, "-1")
         Dim mode As String = Me.Text.Replace("'", "''")
         MainBindingSource.Filter = "MPurInv = '" & vc & "'and MVoucherMode ='" & mode & "'"
         MainSingleBindingSource.Filter = "MSPurInv = '" & vc & "'and MSVoucherMode ='" & mode & "'"

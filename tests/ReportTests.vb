@@ -23,7 +23,7 @@ Public Class ReportTests
     Shared Sub Bill(d As Date, vc As String, no As Integer, party As String, qtyIn As Double, qtyOut As Double, rate As Double, tax As Double, profit As Double)
         Dim amount = (qtyIn + qtyOut) * rate
         Add("Main", "MDate", d, "MVoucherMode", vc, "MPurInv", no, "MParty", party, "MItemCode", "RPI1", "MItemName", "RpWidget", "MQty", qtyIn + qtyOut, "MQtyIn", qtyIn, "MQtyOut", qtyOut, "MPrate", 10, "MAmt", amount, "MTax", tax, "MTotalAmt", amount + tax, "MProfit", profit)
-        Add("MainSingle", "MSDate", d, "MSVoucherMode", vc, "MSPurInv", no, "MSParty", party, "MSTottal", amount, "MSTaxTotal", tax, "MSSTaxAmt", tax, "MSBillDiscount", 0, "MSNetAmt", amount + tax, "MSInvProfit", profit)
+        Add("MainSingle", "MSDate", d, "MSTime", d, "MSVoucherMode", vc, "MSPurInv", no, "MSParty", party, "MSTottal", amount, "MSTaxTotal", tax, "MSSTaxAmt", tax, "MSBillDiscount", 0, "MSNetAmt", amount + tax, "MSInvProfit", profit)
     End Sub
 
     Shared Sub Vouchers()
@@ -187,6 +187,26 @@ Public Class ReportTests
         f.Button3.PerformClick()
         Assert.Equal("902", f.DataGridView1.Rows(0).Cells(4).Value & "")
         f.Button5.PerformClick()
+    End Sub
+
+    ' A sale opened while the account review is open takes its number, empty when no statement row was opened: no
+    ' voucher is shown and the program goes on; a number typed afterwards shows its voucher, an emptied box none again.
+    <Fact>
+    Public Sub AnEmptyVoucherNumberShowsNoVoucherAndATypedOneItsVoucher()
+        Vouchers()
+        Forms.MenueRetailFrm.Button7.PerformClick()
+        Dim f = Forms.AccRptSmart
+        Assert.True(WaitFor(Function() Not f.Timer1.Enabled And Not f.nextingtimer.Enabled))
+        Forms.Form1.SalesPOSBillingToolStripMenuItem.PerformClick()
+        Dim m = Forms.MainTransaction
+        Assert.True(WaitFor(Function() m.Visible AndAlso Not m.RefreshTimer.Enabled))
+        Assert.Equal("", m.VcNoMain.Text)
+        Assert.Equal(0, m.MainBindingSource.Count)
+        m.VcNoMain.Text = "902"
+        Assert.Equal({1, "RpCustomer"}, {m.MainBindingSource.Count, m.PartyMain.Text})
+        m.VcNoMain.Text = ""
+        Assert.Equal(0, m.MainBindingSource.Count)
+        m.Dispose() : f.Close()
     End Sub
 
     <Fact>
