@@ -211,12 +211,14 @@ Err:
         MainBindingSource.Filter = "MPurInv = '" & Me.INVTxt.Text.Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text.Replace("'", "''") & "'"
         MainSingleBindingSource.Filter = "MSPurInv = '" & Me.INVTxt.Text.Replace("'", "''") & "'and MSVoucherMode ='" & MainTransaction.Text.Replace("'", "''") & "'"
         MainLastINVBindingSource.Filter = "LastInvVoucherMode = '" & MainTransaction.Text.Replace("'", "''") & "'"
+        ' When no voucher matches (Open Cash Drawer on the first voucher of a type), the amounts
+        ' are left as they are.
+        If MainSingleBindingSource.Count = 0 Then Exit Sub
 
         If Form1.DecimalPlTextBox.Text = "2" Then
             ' Formats to the set number of decimals and then strips grouping commas. For example,
-            ' 1234.5 becomes "1,234.50" and then "1234.50". Each box must hold a number, because
-            ' CDbl throws on empty or non-numeric text. Decimal settings other than 2 to 5 leave
-            ' the text unchanged.
+            ' 1234.5 becomes "1,234.50" and then "1234.50". Decimal settings other than 2 to 5
+            ' leave the text unchanged.
             MSSGrossAmtTextBox.Text = String.Format("{0:n2}", CDbl(MSSGrossAmtTextBox.Text))
             MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(",", String.Empty)
             MSSDiscountAmtTextBox.Text = String.Format("{0:n2}", CDbl(MSSDiscountAmtTextBox.Text))

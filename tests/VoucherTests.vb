@@ -436,6 +436,23 @@ Public Class VoucherTests
         End Try
     End Sub
 
+    ' Menu > Open Cash Drawer on a type's first voucher (number 1; no voucher 0 is ever saved) prints the cash-drawer slip
+    ' to the receipt printer (PDF), and the program goes on.
+    <Fact>
+    Public Sub OpenCashDrawerOnTheFirstVoucherOfATypePrintsTheSlip()
+        Prepare()
+        Scalar("UPDATE MainLastINV SET DefaultPrinter = 'PDF' WHERE LastInvVoucherMode = 'Quotation'")
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("QuotationToolStripMenuItem1")), before = Pdfs(), since = Date.UtcNow
+            m.VcNoMain.Text = "1"
+            m.Button1.PerformClick()
+            m.OpenCashBtn.PerformClick()
+            Assert.True(WaitFor(Function() Pdfs() > before, 30), "no slip printed")
+            Assert.Contains("Cash Box Opened User : Admin", Printed(since))
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
+
     ' The touch screen's "+" and "-" raise and lower the quantity that Add puts on the voucher.
     <Fact>
     Public Sub TouchScreenPlusAndMinusSetTheQuantity()
