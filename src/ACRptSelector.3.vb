@@ -167,10 +167,10 @@ L4:
                 End If
             End If
             ' This check runs after every ledger, not only when a group ends, and after the branch
-            ' above. When COU1 matches INT1 and COU3 matches INT3, all three timers stop,
-            ' including NEXT1 or NEXT2 if the branch above had just started one.
+            ' above. When COU1 matches INT1, COU2 matches INT2 and COU3 matches INT3, all three
+            ' timers stop, including NEXT1 or NEXT2 if the branch above had just started one.
             If COU1.Text = INT1.Text Then
-                If COU3.Text = INT3.Text Then
+                If COU3.Text = INT3.Text And COU2.Text = INT2.Text Then
                     NEXT1.Enabled = False
                     NEXT2.Enabled = False
                     NEXT3.Enabled = False
@@ -252,6 +252,7 @@ L5:
                     End If
                     ' As at L0, an out-of-range index for L1 is skipped, and NEXT1 is still
                     ' started.
+                    grptotal.Text = "0"
                     On Error GoTo L6
                     L1.SelectedIndex = L1.SelectedIndex + 1
 L6:
@@ -299,6 +300,7 @@ L6:
                         PNLfrm2.TBDataGridView.CurrentRow.DefaultCellStyle.ForeColor = Color.Black
                         grptotal.Text = "0"
                     End If
+                    grptotal.Text = "0"
                     NEXT3.Enabled = False
                     On Error GoTo L7
                     L2.SelectedIndex = L2.SelectedIndex + 1
@@ -307,7 +309,7 @@ L7:
                 End If
             End If
             If COU1.Text = INT1.Text Then
-                If COU3.Text = INT3.Text Then
+                If COU3.Text = INT3.Text And COU2.Text = INT2.Text Then
                     NEXT1.Enabled = False
                     NEXT2.Enabled = False
                     NEXT3.Enabled = False
@@ -441,7 +443,7 @@ L10:
                 End If
             End If
             If COU1.Text = INT1.Text Then
-                If COU3.Text = INT3.Text Then
+                If COU3.Text = INT3.Text And COU2.Text = INT2.Text Then
                     NEXT1.Enabled = False
                     NEXT2.Enabled = False
                     NEXT3.Enabled = False
