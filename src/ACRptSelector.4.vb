@@ -76,6 +76,7 @@ L0:
         ' If there is no current row or a cell cannot be calculated, control jumps to L0. The
         ' count check still runs, so the pass keeps moving forward.
         On Error GoTo L0
+        ItemMasterDataGridView.CurrentRow.Cells(7).Value = 0
         ' The selling rate in cell 6 is the rate in cell 4 raised by the percentage in cell 5. For
         ' example, 200 with 10 gives 200 * 10 / 100 + 200 = 220. Cell 7 is then that rate times
         ' the quantity, for example 5 * 220 = 1100.
@@ -134,6 +135,7 @@ L0:
         indextext.Text = Val(indextext.Text) + 1
 
         On Error GoTo L0
+        ItemMasterDataGridView.CurrentRow.Cells(7).Value = 0
         ItemMasterDataGridView.CurrentRow.Cells(6).Value = ((ItemMasterDataGridView.CurrentRow.Cells(4).Value * ItemMasterDataGridView.CurrentRow.Cells(5).Value) / 100) + ItemMasterDataGridView.CurrentRow.Cells(4).Value  'for ditribution
         ItemMasterDataGridView.CurrentRow.Cells(3).Value = Val(AvlQtyTxt.Text)
         ItemMasterDataGridView.CurrentRow.Cells(7).Value = ItemMasterDataGridView.CurrentRow.Cells(3).Value * ItemMasterDataGridView.CurrentRow.Cells(6).Value  '  for total stock vale
