@@ -14,7 +14,7 @@ Partial Public Class AccRptSmart
             headlist.SelectedIndex = headlist.SelectedIndex + 1
             ' The date is compared as quoted text, so NewTo must use the same date layout as
             ' LedDate.
-            LedgerMasterBindingSource.Filter = "LedDate <= '" & NewTo.Text & "'and LedName ='" & headlist.Text & "'"
+            LedgerMasterBindingSource.Filter = "LedDate <= '" & NewTo.Text & "'and LedName ='" & headlist.Text.Replace("'", "''") & "'"
 
             Dim debitsum As String = 0
             ' The totals cover only rows left visible by the filter above; column 6 holds the
@@ -97,6 +97,7 @@ Partial Public Class AccRptSmart
     ''' name.
     ''' </summary>
     Private Sub HeadAllRptDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles HeadAllRptDataGridView.DoubleClick
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         VcName.Text = HeadAllRptDataGridView.CurrentRow.Cells(0).Value
         ' The detail form opens inside the main window, and its combo box is filled only after
@@ -134,6 +135,7 @@ Partial Public Class AccRptSmart
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Rebuilds every control from scratch and reruns Load, so all tables are refilled and any
         ' rows already listed are gone.
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         AccRptSmart_Load(e, e)
@@ -141,6 +143,13 @@ Partial Public Class AccRptSmart
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0
         RectangleShape2.Top = 0
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
     Private Sub AccRptSmart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
