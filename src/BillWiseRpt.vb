@@ -423,7 +423,7 @@ L0:
 
         End If
 L0:
-        Me.BVSettlementBindingSource1.Filter = "SetVcNo = '" & Val(SetVcNoTxt.Text) & "'"
+        Me.BVSettlementBindingSource1.Filter = "SetVcNo = '" & Val(SetVcNoTxt.Text) & "'and SetVc ='" & Me.SetVcTxt.Text & "'"
         Dim dbcrdebittotal As String = 0
 
         For i As Integer = 0 To Me.DataGridView1.RowCount - 1
