@@ -1,7 +1,6 @@
 Public Class COH2
     Private Sub AllHeadFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Sets the current user's short date pattern to dd/MM/yyyy, which NewTo.Text (Short
-        ' format) follows when it is placed in the filter below.
+        ' Sets the current user's short date pattern to dd/MM/yyyy.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         RptGenTimeTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         CompanyTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -29,9 +28,9 @@ Public Class COH2
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
         If headlist.Items.Count > 0 Then
             headlist.SelectedIndex = headlist.SelectedIndex + 1
-            ' The date is compared as text from NewTo. Quotes in the name are doubled so the
-            ' filter expression still parses.
-            LedgerMasterBindingSource.Filter = "LedDate <= '" & NewTo.Text & "'and LedName ='" & headlist.Text.Replace("'", "''") & "'"
+            ' The date from NewTo is written as an invariant date literal. Quotes in the name are
+            ' doubled so the filter expression still parses.
+            LedgerMasterBindingSource.Filter = "LedDate <= #" & NewTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedName ='" & headlist.Text.Replace("'", "''") & "'"
             Dim tot As String = 0
             Dim kk As Integer
             For kk = 0 To LedgerMasterDataGridView.RowCount - 1
@@ -48,18 +47,23 @@ Public Class COH2
             baltxt.Text = Val(debittxt.Text) - Val(credittxt.Text)
             ' Only accounts whose balance text is not exactly "0" get a report row.
             If Not baltxt.Text = "0" Then
-                ' An error while adding the row jumps to nn, and that account is left out of the
+                ' An error while adding the row cancels it, and that account is left out of the
                 ' report.
-                On Error GoTo nn
-                HeadAllRptBindingSource.AddNew()
-                HeadAllRptDataGridView.CurrentRow.Cells(0).Value = headlist.Text
-                HeadAllRptDataGridView.CurrentRow.Cells(1).Value = LedgerTypeTextBox.Text
-                HeadAllRptDataGridView.CurrentRow.Cells(2).Value = baltxt.Text
-nn:
+                Try
+                    HeadAllRptBindingSource.AddNew()
+                    HeadAllRptDataGridView.CurrentRow.Cells(0).Value = headlist.Text
+                    HeadAllRptDataGridView.CurrentRow.Cells(1).Value = LedgerTypeTextBox.Text
+                    HeadAllRptDataGridView.CurrentRow.Cells(2).Value = baltxt.Text
+                Catch ex As Exception
+                    HeadAllRptBindingSource.CancelEdit()
+                End Try
             End If
             listintextext.Text = headlist.SelectedIndex + 1
+        Else
+            listintextext.Text = "0"
+        End If
             ' Both values are 1-based text, so they match after the last account has been
-            ' processed.
+            ' processed, or are both "0" when there are no accounts.
             If listcounttxt.Text = listintextext.Text Then
                 nextingtimer.Enabled = False
                 Dim tot3 As String = 0
@@ -95,7 +99,6 @@ nn:
                 End If
                 Me.Close()
             End If
-        End If
     End Sub
 
     Private Sub headlist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles headlist.SelectedIndexChanged
@@ -119,6 +122,7 @@ nn:
     End Sub
 
     Private Sub HeadAllRptDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles HeadAllRptDataGridView.DoubleClick
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         VcName.Text = HeadAllRptDataGridView.CurrentRow.Cells(0).Value
         HedRptSecletorFrm.MdiParent = Form1
