@@ -38,8 +38,8 @@ Public Class CahshONBank2
             headlist.SelectedIndex = headlist.SelectedIndex + 1
 
             ' Names are quoted with single quotes doubled so an apostrophe cannot break the
-            ' filter. The date is compared as the text of NewTo's short-date format.
-            LedgerMasterBindingSource.Filter = "LedDate <= '" + NewTo.Text + "'and LedName ='" + headlist.Text.Replace("'", "''") + "'"
+            ' filter. NewTo's date is passed to the filter as an invariant date literal.
+            LedgerMasterBindingSource.Filter = "LedDate <= #" + NewTo.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "# and LedName ='" + headlist.Text.Replace("'", "''") + "'"
 
             Dim ans As String
             ' Starting from "0" makes an account with no matching rows show a debit of 0.
@@ -138,6 +138,16 @@ L0:
 
             End If
 
+        Else
+            nextingtimer.Enabled = False
+            Tottal.Text = "0"
+            Form1.UserPermissionsBindingSource.Filter = "UserName = '" + Form1.UserLabel.Text.Replace("'", "''") + "'and PerVoucher ='Dash Board'"
+            If Form1.PerViewTextBox.Text = "Block" Then
+                MenueRetailFrm.bank.Text = "Hidden"
+            Else
+                MenueRetailFrm.bank.Text = Tottal.Text
+            End If
+            Me.Close()
 
         End If
 
