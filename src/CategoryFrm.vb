@@ -47,11 +47,12 @@ Public Class CategoryFrm
 
         ' TextBox1_TextChanged filters the category list to the typed name, so the bound box shows
         ' a matching row only when that name already exists.
-        If CategoryNameTextBox.Text = TextBox1.Text Then
+        If String.Compare(CategoryNameTextBox.Text, TextBox1.Text, True) = 0 Then
             MsgBox("This Category already exist.")
 
             ' Rebuilding the controls and reloading the data resets the filters, bindings and tabs
             ' left over from this attempt.
+            DisposeOldControls()
             Me.Controls.Clear()
             Me.InitializeComponent()
             CategoryFrm_Load(e, e)
@@ -68,9 +69,17 @@ Public Class CategoryFrm
         MsgBox("Saved")
         TextBox1.Enabled = False
         SaveBtn.Enabled = False
+        DisposeOldControls()
         Me.Controls.Clear()
         Me.InitializeComponent()
         CategoryFrm_Load(e, e)
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -191,6 +200,7 @@ Public Class CategoryFrm
 
         MsgBox("Updated")
 
+        DisposeOldControls()
         Me.Controls.Clear()
         Me.InitializeComponent()
         CategoryFrm_Load(e, e)
@@ -235,11 +245,14 @@ Public Class CategoryFrm
             Me.CategoryMasterBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             MsgBox("Deleted")
+            DisposeOldControls()
             Me.Controls.Clear()
             Me.InitializeComponent()
             CategoryFrm_Load(e, e)
         Else
             MsgBox("This Category Asinged Another Vouchers. Can't Delete.")
+            ItemMasterBindingSource.RemoveFilter()
+            MainBindingSource1.RemoveFilter()
 
         End If
     End Sub
