@@ -35,8 +35,7 @@ Public Class DayBookFrm
     End Sub
 
     Private Sub DayBookFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' The Short-format pickers' Text feeds the range header and the row filters below, so this
-        ' date format shapes both.
+        ' The Short-format pickers' Text feeds the range header, so this date format shapes it.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         ' Connection strings must be set before any Fill below.
         Me.PmrRcptMainTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -65,16 +64,15 @@ Public Class DayBookFrm
         Me.Validate()
         Me.ReportTittleTblBindingSource.EndEdit()
         Me.ReportTittleTblTableAdapter.Update(Me.RPDataDataSet)
-        ' DateTimePicker3 is never set in code, so its Value is the time the form was built, not
-        ' the click time.
-        RPTGenTimeDateTimePicker.Value = DateTimePicker3.Value
+        ' The generation time is the click time.
+        RPTGenTimeDateTimePicker.Value = DateTime.Now
         Me.Validate()
         Me.RptGenTimeTblBindingSource.EndEdit()
         Me.RptGenTimeTblTableAdapter.Update(Me.RPDataDataSet)
-        ' Both ends of the range are inclusive, and MSDate is compared against the picker Text as
-        ' a quoted literal.
-        MainSingleBindingSource.Filter = "MSDate >= '" + DateTimePicker1.Text + "'and MSDate <='" + DateTimePicker2.Text + "'"
-        PmrRcptMainBindingSource.Filter = "PRDate >= '" + DateTimePicker1.Text + "'and PRDate <='" + DateTimePicker2.Text + "'"
+        ' Both ends of the range are inclusive, and MSDate is compared against the picker dates as
+        ' invariant date literals.
+        MainSingleBindingSource.Filter = "MSDate >= #" + DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "# and MSDate <= #" + DateTimePicker2.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "#"
+        PmrRcptMainBindingSource.Filter = "PRDate >= #" + DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "# and PRDate <= #" + DateTimePicker2.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) + "#"
         ' Column 0 is the date column in both grids, so rows come out in date order.
         MainSingleDataGridView.Sort(MainSingleDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         PmrRcptMainDataGridView.Sort(PmrRcptMainDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
