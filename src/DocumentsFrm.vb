@@ -84,6 +84,8 @@ Public Class DocumentsFrm
                 imgName = f.FileName
                 Dim objImage As New Bitmap(imgName)
                 PictureBox1.Image = objImage
+            Else
+                Exit Sub
             End If
             f = Nothing
 
@@ -91,8 +93,10 @@ Public Class DocumentsFrm
 
             imgName = " " 'clear the variable
             MessageBox.Show(ex.Message.ToString)
+            Exit Sub
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString)
+            Exit Sub
         End Try
         ' AddNew makes the new row current, so the cells below go into it. Cells 2, 3 and 4 are
         ' AtcVcNo, AtcVcTittle and AtcHead by the designer column order; reordering the grid
@@ -122,10 +126,14 @@ L0:
         On Error GoTo L0
         ' On an empty list RemoveCurrent raises an error, which the handler above swallows.
         AttachBindingSource.RemoveCurrent()
+        On Error GoTo L1
         Me.Validate()
         Me.AttachBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
         MsgBox("Deleted")
+        Exit Sub
+L1:
+        MsgBox(Err.Description)
 L0:
     End Sub
 
@@ -134,6 +142,7 @@ L0:
         Dim f As FileDialog = New SaveFileDialog
         f.Filter = "Image File (*.jpg;*.bmp;*.gif)|*.jpg;*.bmp;*.gif"
         Dim anyImage As Image = AtcAttachPictureBox.Image
+        If anyImage Is Nothing Then Exit Sub
 
         If f.ShowDialog() = DialogResult.OK Then
             anyImage.Save(f.FileName)
@@ -152,7 +161,7 @@ L0:
     Private Sub SrchBtn_Click(sender As Object, e As EventArgs) Handles SrchBtn.Click
         ' Empty fields give '%', which matches every row. The head value comes from HeadCombo, not
         ' AttachHead.
-        AttachBindingSource.Filter = "AtcVcNo Like '%" & AtcVcnoTxt.Text & " 'and AtcVcTittle Like '%" & AttachVcTittle.Text & "'and AtcHead Like '%" & HeadCombo.Text & "%'"
+        AttachBindingSource.Filter = "AtcVcNo Like '%" & AtcVcnoTxt.Text & "'and AtcVcTittle Like '%" & AttachVcTittle.Text & "'and AtcHead Like '%" & HeadCombo.Text & "%'"
 
     End Sub
 
