@@ -31,11 +31,12 @@ Partial Public Class Form1
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
+            .FileName = MenueRetailFrm.BackupLink.Text
 
         End With
         ' The return value is only kept in backrest. The application exits right after this, so it
         ' never waits for the backup tool.
-        backrest = System.Diagnostics.Process.Start(MenueRetailFrm.BackupLink.Text)
+        backrest = System.Diagnostics.Process.Start(startl)
         End
     End Sub
 
