@@ -247,7 +247,7 @@ vvd:
         ' Cells 1 and 2 are the voucher type and number. The type decides which form opens and its
         ' IN/OUT mode. The opening row's "Opening" matches no branch, so nothing opens.
         VcName.Text = LedgerReportDataGridView.CurrentRow.Cells(1).Value
-        VCNo.Text = LedgerReportDataGridView.CurrentRow.Cells(2).Value
+        VCNo.Text = Convert.ToString(LedgerReportDataGridView.CurrentRow.Cells(2).Value)
 
         If VcName.Text = "Sales" Or VcName.Text = "Purchase Return" Or VcName.Text = "Stock Adjustment(Stock Out)" Or VcName.Text = "Delivery Note" Or VcName.Text = "JobCard" Then
             Me.Cursor = Cursors.WaitCursor
