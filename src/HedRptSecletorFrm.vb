@@ -25,8 +25,8 @@ Public Class HedRptSecletorFrm
     End Sub
 
     Private Sub HedRptSecletorFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The filters below compare LedDate against picker Text, so they depend on this short-date
-        ' format.
+        ' The report period text and the opening row take picker Text, so they depend on this
+        ' short-date format.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         ' Connections must be set before the Fill calls below.
         Me.ReportFromAndToTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -76,8 +76,8 @@ Public Class HedRptSecletorFrm
 
                 ' Apostrophes in the ledger name are doubled so they cannot end the filter
                 ' literal.
-                RetailPlus.HeadReportFrm2.LedgerMasterBindingSource.Filter = "LedDate >= '" & OldFrom.Text & "'and LedDate <='" & OldTo.Text & "'and LedName ='" & ComboBox1.Text.Replace("'", "''") & "'"
-                RetailPlus.HeadReportFrm2.LedgerMasterBindingSource1.Filter = "LedDate >= '" & NewFrom.Text & "'and LedDate <='" & NewTo.Text & "'and LedName ='" & ComboBox1.Text.Replace("'", "''") & "'"
+                RetailPlus.HeadReportFrm2.LedgerMasterBindingSource.Filter = "LedDate >= #" & OldFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedDate <= #" & OldTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedName ='" & ComboBox1.Text.Replace("'", "''") & "'"
+                RetailPlus.HeadReportFrm2.LedgerMasterBindingSource1.Filter = "LedDate >= #" & NewFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedDate <= #" & NewTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedName ='" & ComboBox1.Text.Replace("'", "''") & "'"
                 RetailPlus.HeadReportFrm2.TextBox1.Text = ComboBox1.Text
                 RetailPlus.HeadReportFrm2.MdiParent = RetailPlus.Form1
                 RetailPlus.HeadReportFrm2.Width = RetailPlus.Form1.Width - 75
@@ -105,7 +105,7 @@ Public Class HedRptSecletorFrm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         DateTimePicker4.Value = DateTimePicker1.Value.AddDays(-1)
-            LedgerMasterBindingSource.Filter = "LedDate <= '" & DateTimePicker4.Text & "'and LedName = '" & ComboBox1.Text.Replace("'", "''") & "'"
+            LedgerMasterBindingSource.Filter = "LedDate <= #" & DateTimePicker4.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and LedName = '" & ComboBox1.Text.Replace("'", "''") & "'"
 
             Dim i As Integer
             Dim A As String
