@@ -171,6 +171,7 @@ Partial Class ItemFrm
                 SaveBtn.Enabled = False
 
                 AddImageBtn.Enabled = False
+                DisposeOldControls()
                 Me.Controls.Clear()
                 Me.InitializeComponent()
 
@@ -281,6 +282,7 @@ Partial Class ItemFrm
                 MsgBox("This item code already exist.")
 
                 ItemCodeTxt.Text = ""
+                DisposeOldControls()
                 Me.Controls.Clear()
                 InitializeComponent()
 
@@ -510,8 +512,11 @@ Partial Class ItemFrm
             xyz.Parameters.AddWithValue("BatChCus1", mbname)
             x = xyz.ExecuteNonQuery
 
-        Catch
-
+        Catch ex As Exception
+            abc.Close()
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         abc.Close()
 
@@ -525,8 +530,11 @@ Partial Class ItemFrm
             xyz2.Parameters.AddWithValue("BatChCus2", mbcode)
             Dim x2 As Integer = xyz2.ExecuteNonQuery
 
-        Catch
-
+        Catch ex As Exception
+            abc2.Close()
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         abc2.Close()
 
@@ -544,6 +552,7 @@ Partial Class ItemFrm
         Me.UnitConversionTableAdapter.Update(Me.RPDataDataSet)
 
         MsgBox("Updated")
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
 
@@ -554,6 +563,13 @@ Partial Class ItemFrm
         RectangleShape2.Left = 0
         RectangleShape2.Top = 0
         Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -643,6 +659,7 @@ Partial Class ItemFrm
             Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             MsgBox("Deleted")
 
+            DisposeOldControls()
             Me.Controls.Clear()
             InitializeComponent()
 
