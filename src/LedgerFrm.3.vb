@@ -49,6 +49,7 @@ Partial Public Class LedgerFrm
                 ' The form is torn down and rebuilt to reset every binding and filter.
                 ' InitializeComponent restores the designer size, so the background shape is
                 ' stretched again afterwards.
+                DisposeOldControls()
                 Me.Controls.Clear()
                 InitializeComponent()
                 LedgerFrm_Load(e, e)
@@ -75,22 +76,22 @@ Partial Public Class LedgerFrm
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         ' On any screen but plain "Ledger", the list is limited to the chosen ledger type.
         If TittleHead.Text <> "Ledger" Then
-            Me.LedgerNamesMasterBindingSource.Filter = "LedgerName = " + "'" + TextBox1.Text + "'"
-            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerType = " + "'" + LedgerTypeCombo.Text + "'" + "and LedgerName Like " + "'%" + TextBox1.Text + "%'"
+            Me.LedgerNamesMasterBindingSource.Filter = "LedgerName = " + "'" + TextBox1.Text.Replace("'", "''") + "'"
+            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerType = " + "'" + LedgerTypeCombo.Text + "'" + "and LedgerName Like " + "'%" + TextBox1.Text.Replace("'", "''") + "%'"
         Else
-            Me.LedgerNamesMasterBindingSource.Filter = "LedgerName = " + "'" + TextBox1.Text + "'"
-            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerName Like " + "'%" + TextBox1.Text + "%'"
+            Me.LedgerNamesMasterBindingSource.Filter = "LedgerName = " + "'" + TextBox1.Text.Replace("'", "''") + "'"
+            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerName Like " + "'%" + TextBox1.Text.Replace("'", "''") + "%'"
         End If
     End Sub
 
     Private Sub TextBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox2.TextChanged
         If TittleHead.Text <> "Ledger" Then
-            Me.LedgerNamesMasterBindingSource.Filter = "LedgerID = " + "'" + TextBox2.Text + "'"
-            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerType = " + "'" + LedgerTypeCombo.Text + "'" + "and LedgerID =" + "'" + TextBox2.Text + "'"
+            Me.LedgerNamesMasterBindingSource.Filter = "LedgerID = " + "'" + TextBox2.Text.Replace("'", "''") + "'"
+            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerType = " + "'" + LedgerTypeCombo.Text + "'" + "and LedgerID =" + "'" + TextBox2.Text.Replace("'", "''") + "'"
 
         Else
-            Me.LedgerNamesMasterBindingSource.Filter = "LedgerID = " + "'" + TextBox2.Text + "'"
-            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerID =" + "'" + TextBox2.Text + "'"
+            Me.LedgerNamesMasterBindingSource.Filter = "LedgerID = " + "'" + TextBox2.Text.Replace("'", "''") + "'"
+            Me.LedgerNamesMasterBindingSource1.Filter = "LedgerID =" + "'" + TextBox2.Text.Replace("'", "''") + "'"
         End If
     End Sub
 
@@ -102,6 +103,7 @@ Partial Public Class LedgerFrm
                 TextBox1.Text = ""
                 TextBox2.Text = ""
                 MsgBox("This Ledger Name Already Exist")
+                DisposeOldControls()
                 Me.Controls.Clear()
                 InitializeComponent()
                 LedgerFrm_Load(e, e)
@@ -117,6 +119,7 @@ Partial Public Class LedgerFrm
                 TextBox1.Text = ""
                 TextBox2.Text = ""
                 MsgBox("This LedgerID Already Exist")
+                DisposeOldControls()
                 Me.Controls.Clear()
                 InitializeComponent()
                 LedgerFrm_Load(e, e)
@@ -275,30 +278,34 @@ Partial Public Class LedgerFrm
         ' would swap the old and new values.
         Dim MSconnection As New OleDbConnection(LoadingFrm.DataLinkFilal.Text + ";Persist Security Info=True")
         Dim MScommand As OleDbCommand = New OleDbCommand _
-        ("Update MainSingle Set MSTaxNo=@a where MSTaxNo=@b", MSconnection)
+        ("Update MainSingle Set MSTaxNo=@a where MSTaxNo=@b and MSParty=@c", MSconnection)
         Dim MSrecordAffected As Integer
         Try
             MSconnection.Open()
 
             MScommand.Parameters.AddWithValue("MSTaxNo", MSTaxNo)
             MScommand.Parameters.AddWithValue("MSTaxNo", WhereTaxNo)
+            MScommand.Parameters.AddWithValue("MSParty", LedgerNameTextBox2.Text)
             MSrecordAffected = MScommand.ExecuteNonQuery
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         MSconnection.Close()
 
 
         Dim MAconnection As New OleDbConnection(LoadingFrm.DataLinkFilal.Text + ";Persist Security Info=True")
         Dim MCommand As OleDbCommand = New OleDbCommand _
-        ("Update Main Set MTaxNo=@a where MTaxNo=@b", MAconnection)
+        ("Update Main Set MTaxNo=@a where MTaxNo=@b and MParty=@c", MAconnection)
         Dim maRecordAffected As Integer
         Try
             MAconnection.Open()
 
             MCommand.Parameters.AddWithValue("MTaxNo", MSTaxNo)
             MCommand.Parameters.AddWithValue("MTaxNo", WhereTaxNo)
+            MCommand.Parameters.AddWithValue("MParty", LedgerNameTextBox2.Text)
             maRecordAffected = MCommand.ExecuteNonQuery
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         MAconnection.Close()
 
@@ -327,6 +334,7 @@ Partial Public Class LedgerFrm
 
         MsgBox("Updated")
 
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         LedgerFrm_Load(e, e)
@@ -357,10 +365,10 @@ Partial Public Class LedgerFrm
 
         ' A head is deleted only when no ledger, main, single-voucher or payment/receipt row uses
         ' its name. These filters make the grid row counts show those uses.
-        LedgerMasterBindingSource.Filter = "LedName = " + "'" + LedgerNameTextBox3.Text + "'"
-        Me.MainBindingSource.Filter = "MParty = " + "'" + LedgerNameTextBox3.Text + "'"
-        Me.MainSingleBindingSource.Filter = "MSParty = " + "'" + LedgerNameTextBox3.Text + "'"
-        Me.PmrRcptMainBindingSource.Filter = "PRLedger = " + "'" + LedgerNameTextBox3.Text + "'"
+        LedgerMasterBindingSource.Filter = "LedName = " + "'" + LedgerNameTextBox3.Text.Replace("'", "''") + "'"
+        Me.MainBindingSource.Filter = "MParty = " + "'" + LedgerNameTextBox3.Text.Replace("'", "''") + "'"
+        Me.MainSingleBindingSource.Filter = "MSParty = " + "'" + LedgerNameTextBox3.Text.Replace("'", "''") + "'"
+        Me.PmrRcptMainBindingSource.Filter = "PRLedger = " + "'" + LedgerNameTextBox3.Text.Replace("'", "''") + "'" + " or PRSource = " + "'" + LedgerNameTextBox3.Text.Replace("'", "''") + "'"
 
         If LedgerMasterDataGridView.RowCount = "0" And MainDataGridView.RowCount = "0" And MainSingleDataGridView.RowCount = 0 And PmrRcptMainDataGridView.RowCount = "0" Then
 
@@ -370,6 +378,7 @@ Partial Public Class LedgerFrm
             Me.LedgerNamesMasterBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             MsgBox("Deleted")
+            DisposeOldControls()
             Me.Controls.Clear()
             InitializeComponent()
             LedgerFrm_Load(e, e)
@@ -418,7 +427,7 @@ Partial Public Class LedgerFrm
 
 
     Private Sub LedgerNameTextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LedgerNameTextBox4.TextChanged
-        LedgerMasterBindingSource1.Filter = "LedName = " + "'" + LedgerNameTextBox4.Text + "'" + "and LedVtype =" + "'Opening'"
+        LedgerMasterBindingSource1.Filter = "LedName = " + "'" + LedgerNameTextBox4.Text.Replace("'", "''") + "'" + "and LedVtype =" + "'Opening'"
     End Sub
 
     Private Sub LedgerNameLabel4_Click(sender As System.Object, e As System.EventArgs)
@@ -427,8 +436,7 @@ Partial Public Class LedgerFrm
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
 
-        ' Any error jumps to the end of the method with no message, so a failed save leaves no
-        ' notice.
+        ' Any error jumps to the end of the method, where its message is shown.
         On Error GoTo Line1
 
 
@@ -461,6 +469,7 @@ Partial Public Class LedgerFrm
         End If
 Exit Sub
 Line1:
+        MsgBox(Err.Description)
     End Sub
 
     Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs) Handles Button3.Click
@@ -603,7 +612,7 @@ Line1:
 
         ' On the list page while the transaction screen is open, Enter picks the current row. Cell
         ' 1 of the grid is taken as the party name.
-        If MainTransaction.Visible = True And e.KeyCode = Keys.Enter And TabPage1.Visible = True Then
+        If MainTransaction.Visible = True And e.KeyCode = Keys.Enter And TabPage1.Visible = True And LedgerNamesMasterDataGridView.CurrentRow IsNot Nothing Then
             If TittleHead.Text = "Customer Head" Or TittleHead.Text = "Supplier Head" Then
                 MainTransaction.PartyMain.Text = LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value
                 MainTransaction.TaxNoTXT.Text = LedTaxNoTextBox1.Text
@@ -629,4 +638,10 @@ Line1:
         End If
     End Sub
 
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
+    End Sub
 End Class
