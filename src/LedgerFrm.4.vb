@@ -63,6 +63,7 @@ Partial Public Class LedgerFrm
             MsgBox("This Head Already Exist")
             ' This rebuilds the whole form: the controls are cleared and recreated, then Load runs
             ' again. Every unsaved entry is discarded and the data is refilled.
+            DisposeOldControls()
             Me.Controls.Clear()
             InitializeComponent()
             LedgerFrm_Load(e, e)
@@ -76,6 +77,7 @@ Partial Public Class LedgerFrm
             LedgerNameTextBox1.Text = ""
             LedgerIDTextBox1.Text = ""
             MsgBox("This ID Already Exist")
+            DisposeOldControls()
             Me.Controls.Clear()
             InitializeComponent()
             LedgerFrm_Load(e, e)
@@ -88,6 +90,7 @@ Partial Public Class LedgerFrm
     Private Sub AttachBtn_Click(sender As Object, e As EventArgs) Handles AttachBtn.Click
         ' Cells(1) is the head name. A row must be selected: CurrentRow is Nothing when the grid
         ' is empty.
+        If LedgerNamesMasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         DocumentsFrm.AttachHead.Text = LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value
         DocumentsFrm.AttachVcTittle.Text = TittleHead.Text
         ' Voucher number "0" and the locked fields tie the attachment to the head itself rather
@@ -109,6 +112,7 @@ Partial Public Class LedgerFrm
         MsgBox("Saved")
         ' The form is rebuilt after saving so the lists and filters are reloaded from the
         ' database.
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         LedgerFrm_Load(e, e)
@@ -201,6 +205,7 @@ Partial Public Class LedgerFrm
     End Sub
 
     Private Sub OKbtn_Click(sender As Object, e As EventArgs) Handles OKbtn.Click
+        If LedgerNamesMasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         ' Picking a customer or supplier fills the transaction's party, tax number and discount.
         ' Employees fill only the employee field.
         If TittleHead.Text = "Customer Head" Or TittleHead.Text = "Supplier Head" Then
@@ -318,6 +323,7 @@ Partial Public Class LedgerFrm
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         ' These default heads cannot be edited. The same list is checked in DeleteBtn_Click, so
         ' both must be kept in step.
+        If LedgerNamesMasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         If LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Supplier>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Customer>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Employee>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Cash" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Bank" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Other Income" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Other Expenses" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Sales" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Sales Return" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Purchase" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Purchase Return" Then
             MsgBox("Its Default. Cant Edit")
         Else
@@ -330,6 +336,7 @@ Partial Public Class LedgerFrm
     Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         ' These are the same protected heads as in EditBtn_Click. Deletion only opens the delete
         ' tab, index 3.
+        If LedgerNamesMasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         If LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Supplier>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Customer>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "<Employee>" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Cash" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Bank" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Other Income" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Other Expenses" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Sales" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Sales Return" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Purchase" Or LedgerNamesMasterDataGridView.CurrentRow.Cells(1).Value = "Purchase Return" Then
             MsgBox("Its Default. Cant Delete")
         Else
