@@ -21,9 +21,9 @@ Public Class LedgerTypeFrm
     End Sub
 
     Private Sub SaveBtn_Click(sender As Object, e As EventArgs) Handles SaveBtn.Click
-        ' Only the group on the binding source's current row is compared here, not every saved
-        ' group.
-        If TextBox2.Text = ACGroupTextBox.Text Then
+        ' Every group in the loaded table is compared here, not only the binding source's current
+        ' row.
+        If Me.RPDataDataSet.LedgerTypeMaster.Select("ACGroup = '" & TextBox2.Text.Replace("'", "''") & "'").Length > 0 Then
             MsgBox("Duplicate Entry")
         Else
             If TextBox2.Text = "" Or UnderCombo.Text = "" Then
@@ -41,11 +41,8 @@ Public Class LedgerTypeFrm
                 Me.LedgerTypeMasterBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
                 MsgBox("Saved")
-                ' The form's controls are rebuilt and reloaded before LedgerFrm refills its group
-                ' lists, so its lists include the new group.
-                Controls.Clear()
-                InitializeComponent()
-                LedgerTypeFrm_Load(e, e)
+                ' LedgerFrm refills its group lists from the database, so its lists include the
+                ' new group.
                 LedgerFrm.LedgerTypeMasterTableAdapter.Fill((LedgerFrm.RPDataDataSet.LedgerTypeMaster))
                 LedgerFrm.ACGroupMasterTableAdapter.Fill(LedgerFrm.RPDataDataSet.ACGroupMaster)
                 Me.Close()
