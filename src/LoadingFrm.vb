@@ -195,10 +195,10 @@ l0:
     End Sub
 
     ''' <summary>
-    ''' KeyPreview is on, so Enter anywhere on the form calls the login handler directly.
+    ''' KeyPreview is on, so Enter anywhere on the form calls the login handler directly while login is enabled.
     ''' </summary>
     Private Sub LoadingFrm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso LoginBtn.Enabled Then
 
             LoginBtn_Click(sender, e)
         End If
