@@ -367,11 +367,12 @@ Partial Public Class LogInFrm
         ' Variables allocation.
         Dim myProcess As New Process()
         With myProcessInfo
+            .FileName = RemoteSupportLink.Text
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        myProcess = Process.Start(RemoteSupportLink.Text)
+        myProcess = Process.Start(myProcessInfo)
         End
     End Sub
 
