@@ -337,6 +337,7 @@ Partial Public Class MOP2Frm
     Private Sub MOP2Frm_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' F6 saves whichever panel is visible. The menu handlers always show exactly one panel, so
         ' only one save handler runs.
+        If Panel3.Enabled Then
         If e.KeyCode = Keys.F6 And CashPannel.Visible = True Then
             Call CashSaveBtn_Click(sender, e)
         End If
@@ -348,6 +349,7 @@ Partial Public Class MOP2Frm
         End If
         If e.KeyCode = Keys.F6 And MixPanel.Visible = True Then
             Call MOPMixButton_Click(sender, e)
+        End If
         End If
 
         ' Alt+C, Alt+R, Alt+B and Alt+M switch panels the same way as the menu buttons.
@@ -365,7 +367,7 @@ Partial Public Class MOP2Frm
             Call MopMixedButton_Click(sender, e)
         End If
         ' Escape closes through the same path as Button5.
-        If e.KeyCode = Keys.Escape Then
+        If e.KeyCode = Keys.Escape And Button5.Enabled Then
             Call Button5_Click(sender, e)
 
         End If
