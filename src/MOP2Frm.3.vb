@@ -14,22 +14,21 @@ Partial Public Class MOP2Frm
         ' the branch further down, which differs only in how the summary row is settled and in
         ' which of cells 6 and 7 the cash and TittleHead ledger rows carry the amount.
         If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
-            ' Both filters are built by pasting cell values into the expression. An item code
-            ' containing a single quote makes the expression invalid and raises an error. No On
+            ' Both filters are built by pasting cell values into the expression. Single quotes in
+            ' the values are doubled so the expression stays valid. No On
             ' Error handler is enabled yet at this point in the tick.
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
             ' This must be set before the conversion factor is read from
             ' UnitConversionDataGridView's current row below. The row picked depends on both the
             ' item code and the conversion head in cell 4.
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
 
             ' The four INOUTText cases are separate Ifs, not ElseIf. A value matching none of them
             ' leaves the current row unpriced, but the totals and the save block below still run.
             If MainTransaction.INOUTText.Text = "IN" Then
                 ' A discount cell holding Nothing makes ToString raise an error, and this handler
-                ' then skips the defaulting and goes straight to the arithmetic. If no error
-                ' occurs there, the handler stays enabled until the next On Error statement, so
-                ' the first run-time error in the lines below also jumps back to label 10.
+                ' then skips the defaulting and goes straight to the arithmetic. The handler is
+                ' turned off again at label 10, so it catches nothing in the lines below.
                 On Error GoTo 10
                 ' The late-bound arithmetic below cannot convert a blank string to a number, so a
                 ' blank or whitespace discount becomes "0" first. A DBNull cell gives an empty
@@ -38,6 +37,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 10:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Cell 14 is the line amount before tax: quantity × rate − per-unit discount ×
                 ' quantity. IN and PROUT price at cell 5; OUT and SRIN price at cell 6. Example:
                 ' quantity 4, rate 25 and discount 2 give 100 − 8 = 92.
@@ -105,7 +106,7 @@ Partial Public Class MOP2Frm
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
                         ' Refiltering makes ItemMasterDataGridView's current row this item's
                         ' record. The two writes below assume the item code is present there.
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Item cost takes cell 5 and item sale price takes cell 6.
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
@@ -124,7 +125,7 @@ Partial Public Class MOP2Frm
                     ' Restricts MainBindingSource3 to lines of this item whose voucher mode equals
                     ' the form's Text, the same value stamped into cell 22. The sums that follow
                     ' read AvgCostingGrid after this filter change.
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     ' Sum of the quantities in column 2 of AvgCostingGrid.
                     Dim avgqty As String = 0
@@ -150,7 +151,7 @@ Partial Public Class MOP2Frm
                     ' 1, while Val("1234.57") is 1234.57.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", "")
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Cost takes the average; the sale price still comes from cell 6 of the
                         ' line.
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
@@ -168,13 +169,15 @@ Partial Public Class MOP2Frm
             ' Outward case. It prices at cell 6, records profit in cell 16 and stock out in cell
             ' 18, and never rewrites item master prices.
             If MainTransaction.INOUTText.Text = "OUT" Then
-                ' Same blank-discount defaulting as the IN case. This handler likewise stays
-                ' enabled past label 11 until the next On Error statement.
+                ' Same blank-discount defaulting as the IN case. This handler is likewise turned
+                ' off again at label 11.
                 On Error GoTo 11
                 If String.IsNullOrWhiteSpace(MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value.ToString) Then
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 11:
+                On Error GoTo -1
+                On Error GoTo 0
 
                 ' Same formula as the IN case, with cell 6 as the rate: quantity 4, rate 25 and
                 ' discount 2 give 92.
@@ -222,6 +225,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 12:
+                On Error GoTo -1
+                On Error GoTo 0
 
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = (((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100)
@@ -264,6 +269,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 13:
+                On Error GoTo -1
+                On Error GoTo 0
 
                 ' Same line-amount formula as the IN case, at cell 5.
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
@@ -302,7 +309,7 @@ Partial Public Class MOP2Frm
                 ' enabled.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -314,7 +321,7 @@ Partial Public Class MOP2Frm
                 ' Same average-cost update as the IN case.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
 
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     Dim avgqty As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
@@ -334,7 +341,7 @@ Partial Public Class MOP2Frm
                     ' 1,000 and above.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", "")
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -353,15 +360,15 @@ Partial Public Class MOP2Frm
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 totalamt += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            ' At this point TotalTaxTxt still holds its value from before this tick; only the loop
-            ' below refreshes it. With line totals summing to 96.6, tax 4.6 left from the previous
-            ' tick and discount 5, TotalBillAmt is 96.6 − 4.6 + 5 = 97.
-            MainTransaction.TotalBillAmt.Text = Val(totalamt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
+            ' TotalTaxTxt is refreshed from the tax cells first, so TotalBillAmt uses this tick's
+            ' tax. With line totals summing to 96.6, tax 4.6 and discount 5, TotalBillAmt is
+            ' 96.6 − 4.6 + 5 = 97.
             Dim totaltax As String = 0
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 totaltax += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = totaltax
+            MainTransaction.TotalBillAmt.Text = Val(totalamt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             ' Net = total + ExtraAccBtn + tax − discount: 97 + 0 + 4.6 − 5 = 96.6. When the tax is
             ' unchanged between ticks, discount and tax cancel out, and the net equals the sum of
             ' line totals plus ExtraAccBtn.
@@ -572,17 +579,19 @@ Partial Public Class MOP2Frm
         ' the settlement of the summary row and the ledger columns of the cash and TittleHead rows
         ' differ.
         If MainTransaction.Text = "Sales Return" Or MainTransaction.Text = "Purchase" Then
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
 
             If MainTransaction.INOUTText.Text = "IN" Then
-                ' Same blank-discount defaulting as the first branch. This handler stays enabled
-                ' past label 14 until the next On Error statement.
+                ' Same blank-discount defaulting as the first branch. This handler is turned off
+                ' again at label 14.
                 On Error GoTo 14
                 If String.IsNullOrWhiteSpace(MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value.ToString) Then
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 14:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Same line-amount formula at cell 5 as the first branch's IN case: quantity 4,
                 ' rate 25 and discount 2 give 92.
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
@@ -621,7 +630,7 @@ Partial Public Class MOP2Frm
                 ' enabled.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -633,7 +642,7 @@ Partial Public Class MOP2Frm
                 ' Same average-cost update as the first branch.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
 
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     Dim avgqty As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
@@ -652,7 +661,7 @@ Partial Public Class MOP2Frm
                     ' Stripping the commas keeps Val from reading "1,234.57" as 1.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", "")
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -671,6 +680,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 15:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = (((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -712,6 +723,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 16:
+                On Error GoTo -1
+                On Error GoTo 0
 
 
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
@@ -754,6 +767,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 17:
+                On Error GoTo -1
+                On Error GoTo 0
 
 
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
@@ -791,7 +806,7 @@ Partial Public Class MOP2Frm
                 ' Same item master update as the IN case.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -803,7 +818,7 @@ Partial Public Class MOP2Frm
                 ' Same average-cost update as the IN case.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
 
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     Dim avgqty As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
@@ -821,7 +836,7 @@ Partial Public Class MOP2Frm
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", "")
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -838,14 +853,14 @@ Partial Public Class MOP2Frm
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 totalamt += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            ' As in the first branch, TotalTaxTxt here still holds the value from before this
-            ' tick; the loop below refreshes it.
-            MainTransaction.TotalBillAmt.Text = Val(totalamt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
+            ' As in the first branch, TotalTaxTxt is refreshed from the tax cells before
+            ' TotalBillAmt is set.
             Dim totaltax As String = 0
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 totaltax += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = totaltax
+            MainTransaction.TotalBillAmt.Text = Val(totalamt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
 
             ' As in the first branch, this is the only block that saves the voucher and stops
