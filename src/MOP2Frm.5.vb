@@ -20,16 +20,15 @@ Partial Public Class MOP2Frm
             ' Both filters are set before any INOUTText path runs. The unit conversion filter on
             ' item code and Cells(4) must be in place before Cells(17) or Cells(18) reads
             ' UnitConversionDataGridView.CurrentRow.
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
             ' IN path: amounts come from Cells(5) and the converted quantity goes into Cells(17).
             ' Cells(16) is not computed, and the item master may be updated.
             If MainTransaction.INOUTText.Text = "IN" Then
                 ' Cells(13).Value can be Nothing, and then ToString raises an error; the handler
                 ' sends control to L0 and skips the default below. DBNull gives empty text and is
-                ' caught by the blank check instead. The handler is not switched off after the
-                ' check, so it stays in force for the statements that follow until the next On
-                ' Error.
+                ' caught by the blank check instead. The handler is reset and switched off at L0,
+                ' so it catches nothing in the statements that follow.
                 On Error GoTo L0
                 ' Blank text becomes "0" because the late-bound arithmetic below cannot convert an
                 ' empty string to a number.
@@ -37,6 +36,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L0:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Order matters: Cells(14) comes first, then Cells(8) from it, Cells(9) and
                 ' Cells(10) from Cells(8), and Cells(11), Cells(12) and Cells(15) last. Cells(13)
                 ' is a per-unit deduction scaled by Cells(3). Example with Cells(3)=2,
@@ -101,7 +102,7 @@ L0:
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
                         ' The item filter is set again so that ItemMasterDataGridView.CurrentRow
                         ' is this item's row. If no row matches, CurrentRow is Nothing.
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Item master Cells(6) takes the line's Cells(5), and Cells(7) takes the
                         ' line's Cells(6).
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
@@ -122,7 +123,7 @@ L0:
                     ' This limits MainBindingSource3 to rows of this item code and this voucher
                     ' mode, which is MainTransaction.Text. The sums below read AvgCostingGrid
                     ' after this filter is applied.
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     ' The running sum is a String. Its += adds numerically only while the cells
                     ' hold numbers; text cells would be joined instead.
                     Dim avgqty As String = 0
@@ -146,7 +147,7 @@ L0:
                     ' 1, while Val("1234.50") is 1234.5.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Val reads back the comma-free text written just above.
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
@@ -165,6 +166,8 @@ L0:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L1:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Same chain as IN, but on Cells(6). Example with Cells(3)=2, Cells(6)=120,
                 ' Cells(13)=5, Cells(7)=10: Cells(14)=230, Cells(8)=11.5, Cells(9)=23,
                 ' Cells(15)=253.
@@ -214,6 +217,8 @@ L1:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L2:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -255,6 +260,8 @@ L2:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L3:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -287,7 +294,7 @@ L3:
 
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -298,7 +305,7 @@ L3:
 
 
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     Dim avgqty As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
@@ -314,7 +321,7 @@ L3:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -332,17 +339,17 @@ L3:
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 total += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            ' TotalTaxTxt here still holds the value from before this tick; it is refreshed only
-            ' below. Example: Cells(15) sum 209, earlier tax 19, discount 10 gives TotalBillAmt =
+            ' TotalTaxTxt is refreshed first, so the bill before tax uses this tick's tax.
+            ' Example: Cells(15) sum 209, tax 19, discount 10 gives TotalBillAmt =
             ' 209-19+10 = 200.
-            MainTransaction.TotalBillAmt.Text = Val(total) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             Dim totaltax As String = 0
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 totaltax += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = totaltax
+            MainTransaction.TotalBillAmt.Text = Val(total) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             ' Continuing the example with tax 19 and ExtraAccBtn 0: 200+0+19-10 = 209. This equals
-            ' the Cells(15) sum whenever the earlier and new tax agree.
+            ' the Cells(15) sum whenever ExtraAccBtn is 0.
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
 
 
@@ -533,8 +540,8 @@ L4:
         ' Sales Return and Purchase: the line arithmetic is as in the first branch. The final
         ' stage differs in the ledger columns and the pending fields.
         If MainTransaction.Text = "Sales Return" Or MainTransaction.Text = "Purchase" Then
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
 
             ' IN path as in the first branch: Cells(5), Cells(17), and an optional item master
             ' update.
@@ -546,6 +553,8 @@ L4:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L5:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -580,7 +589,7 @@ L5:
                 MainTransaction.MainDataGridView.CurrentRow.Cells(23).Value = MainTransaction.ReferMain.Text
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -589,7 +598,7 @@ L5:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
 
                     Dim avgqty As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
@@ -606,7 +615,7 @@ L5:
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
 
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -624,6 +633,8 @@ L5:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L6:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -664,6 +675,8 @@ L6:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L7:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -705,6 +718,8 @@ L7:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 L8:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -738,7 +753,7 @@ L8:
 
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -747,7 +762,7 @@ L8:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     Dim avgqty As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
                         avgqty += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -762,7 +777,7 @@ L8:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -773,17 +788,17 @@ L8:
 
             End If
 
-            ' Same totals as the first branch; TotalTaxTxt is again read before being refreshed.
+            ' Same totals as the first branch; TotalTaxTxt is again refreshed before being read.
             Dim total As String = 0
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 total += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            MainTransaction.TotalBillAmt.Text = Val(total) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             Dim totaltax As String = 0
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 totaltax += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = totaltax
+            MainTransaction.TotalBillAmt.Text = Val(total) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
 
 
