@@ -315,10 +315,10 @@ label7:
                 MainDataGridView.Rows(I).Cells(10).Value = (MainDataGridView.Rows(I).Cells(14).Value / MainDataGridView.Rows(I).Cells(3).Value) + MainDataGridView.Rows(I).Cells(8).Value
                 MainDataGridView.Rows(I).Cells(11).Value = MainDataGridView.Rows(I).Cells(10).Value - MainDataGridView.Rows(I).Cells(8).Value
                 MainDataGridView.Rows(I).Cells(12).Value = (MainDataGridView.Rows(I).Cells(3).Value) * MainDataGridView.Rows(I).Cells(10).Value
-                ' Here the line total is quantity times column 10 less the line discount, rather
-                ' than column 14 plus column 9. With the example figures this gives 212.8 − 10 =
-                ' 202.8.
-                MainDataGridView.Rows(I).Cells(15).Value = (MainDataGridView.Rows(I).Cells(3).Value) * MainDataGridView.Rows(I).Cells(10).Value - MainDataGridView.Rows(I).Cells(13).Value * MainDataGridView.Rows(I).Cells(3).Value
+                ' Here the line total is quantity times column 10, rather than column 14 plus
+                ' column 9. Column 10 is already net of the discount, so with the example figures
+                ' this gives 212.8.
+                MainDataGridView.Rows(I).Cells(15).Value = (MainDataGridView.Rows(I).Cells(3).Value) * MainDataGridView.Rows(I).Cells(10).Value
                 MainDataGridView.Rows(I).Cells(39).Value = (MainDataGridView.Rows(I).Cells(3).Value) * MainDataGridView.Rows(I).Cells(13).Value
 
                 MainDataGridView.Rows(I).Cells(19).Value = DatePicMain.Text
@@ -378,10 +378,11 @@ label7:
 
             If ZeroValueItemEntryTextBox.Text = "Reject" And (MainDataGridView.Rows(I).Cells(15).Value = 0) Then
                 MsgBox("Zero Value Entry Not Accepetd")
-                ' Removes whichever item MainBindingSource holds as current, which is the row
-                ' selected in the binding source.
-                Me.MainBindingSource.RemoveCurrent()
+                ' Removes the zero row itself, then recomputes the bill over the remaining rows.
+                Me.MainBindingSource.Remove(MainDataGridView.Rows(I).DataBoundItem)
                 SearchText2.Focus()
+                DiscountAmtCon_TextChanged(sender, e)
+                Exit For
             End If
 
             ' Rounds the four totals to the configured number of decimal places. Only "2" to "5"
