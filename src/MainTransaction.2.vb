@@ -131,9 +131,9 @@ NULFix1:
                 On Error GoTo NULFix2
                 If String.IsNullOrWhiteSpace(MainDataGridView.CurrentRow.Cells(13).Value.ToString) Then MainDataGridView.CurrentRow.Cells(13).Value = "0"
 NULFix2:
-                ' The percentage is taken of cell 5, while the amount below is built on cell 6.
+                ' The percentage is taken of cell 6, the same rate the amount below is built on.
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
+                    MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
                 End If
 
                 MainDataGridView.CurrentRow.Cells(14).Value = MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(6).Value - MainDataGridView.CurrentRow.Cells(13).Value * MainDataGridView.CurrentRow.Cells(3).Value
@@ -174,9 +174,9 @@ NULFix2:
                 If String.IsNullOrWhiteSpace(MainDataGridView.CurrentRow.Cells(13).Value.ToString) Then MainDataGridView.CurrentRow.Cells(13).Value = "0"
 NULFix3:
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    ' The percentage is taken of cell 6, while the amount below is built on cell
-                    ' 5. Stock goes to cell 18.
-                    MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
+                    ' The percentage is taken of cell 5, the same rate the amount below is built
+                    ' on. Stock goes to cell 18.
+                    MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
                 End If
 
                 MainDataGridView.CurrentRow.Cells(14).Value = MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(5).Value - MainDataGridView.CurrentRow.Cells(13).Value * MainDataGridView.CurrentRow.Cells(3).Value
@@ -254,9 +254,9 @@ NULFix5:
                 MainDataGridView.CurrentRow.Cells(10).Value = ((MainDataGridView.CurrentRow.Cells(14).Value / MainDataGridView.CurrentRow.Cells(3).Value) + (MainDataGridView.CurrentRow.Cells(8).Value))
                 MainDataGridView.CurrentRow.Cells(11).Value = (MainDataGridView.CurrentRow.Cells(10).Value - MainDataGridView.CurrentRow.Cells(8).Value)
                 MainDataGridView.CurrentRow.Cells(12).Value = MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(10).Value
-                ' Line total is the tax-inclusive amount less the line discount. For the example
-                ' above that is 598.5 - 30 = 568.5, rather than 570 + 28.5.
-                MainDataGridView.CurrentRow.Cells(15).Value = (MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(10).Value) - (MainDataGridView.CurrentRow.Cells(13).Value * MainDataGridView.CurrentRow.Cells(3).Value)
+                ' Line total is the tax-inclusive amount, already net of the line discount. For the
+                ' example above that is 598.5, the same as 570 + 28.5.
+                MainDataGridView.CurrentRow.Cells(15).Value = (MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(10).Value)
                 MainDataGridView.CurrentRow.Cells(39).Value = MainDataGridView.CurrentRow.Cells(3).Value * MainDataGridView.CurrentRow.Cells(13).Value
                 MainDataGridView.CurrentRow.Cells(19).Value = DatePicMain.Text
                 MainDataGridView.CurrentRow.Cells(20).Value = TimePicMain.Text
