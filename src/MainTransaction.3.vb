@@ -17,6 +17,7 @@ Partial Public Class MainTransaction
         ' The title is parked on Form1 across the rebuild and put back afterwards, because every
         ' branch below picks its behavior by matching Me.Text exactly.
         Form1.TempFormName.Text = Me.Text
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         Me.Text = Form1.TempFormName.Text
@@ -405,6 +406,13 @@ Partial Public Class MainTransaction
 
         End If
 
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
     ''' <summary>
