@@ -229,7 +229,7 @@ ErrHand1:
                 End If
 ErrHand2:
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    Me.MainDataGridView.CurrentRow.Cells(13).Value = (Me.MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
+                    Me.MainDataGridView.CurrentRow.Cells(13).Value = (Me.MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
 
                 End If
 
@@ -279,7 +279,7 @@ ErrHand2:
                 End If
 ErrHand3:
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    Me.MainDataGridView.CurrentRow.Cells(13).Value = (Me.MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
+                    Me.MainDataGridView.CurrentRow.Cells(13).Value = (Me.MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
 
                 End If
 
