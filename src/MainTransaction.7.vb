@@ -281,6 +281,7 @@ Partial Public Class MainTransaction
                     SmartSerchGridView.Visible = False
                     UnitConversionDataGridView.Visible = False
                     SearchText2.Text = ""
+                    e.Handled = True
                 End If
             End If
         End If
@@ -572,8 +573,8 @@ OutDiscDone:
                             MainDataGridView.CurrentRow.Cells(23).Value = ReferMain.Text
 
                         End If
-                        ' SRIN: the percentage discount is taken on cost (cell 5), while the line
-                        ' amount in cell 14 is built on cell 6.
+                        ' SRIN: the percentage discount is taken on cell 6, the same rate the line
+                        ' amount in cell 14 is built on.
                         If INOUTText.Text = "SRIN" Then
 
                             On Error GoTo SrInDiscDone
@@ -584,7 +585,7 @@ SrInDiscDone:
                             If Val(DiscPerTxt.Text) <> 0 Then
 
 
-                                MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
+                                MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
 
 
                             End If
@@ -639,8 +640,8 @@ SrInDiscDone:
                             MainDataGridView.CurrentRow.Cells(23).Value = ReferMain.Text
 
                         End If
-                        ' PROUT: the percentage discount is taken on cell 6, while the line amount
-                        ' in cell 14 is built on cost (cell 5). Cell 32 is not written in this
+                        ' PROUT: the percentage discount is taken on cost (cell 5), the same rate
+                        ' the line amount in cell 14 is built on. Cell 32 is not written in this
                         ' branch.
                         If INOUTText.Text = "PROUT" Then
 
@@ -652,7 +653,7 @@ PrOutDiscDone:
                             If Val(DiscPerTxt.Text) <> 0 Then
 
 
-                                MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text)) / 100
+                                MainDataGridView.CurrentRow.Cells(13).Value = (MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text)) / 100
 
 
                             End If
@@ -874,7 +875,7 @@ NoInDiscDone:
 
         ' Enter in the invoice grid acts as Tab. Handled marks the key as processed so it is not
         ' also treated as Enter.
-        If SmartSerchGridView.Visible = False And e.KeyCode = Keys.Enter And MainDataGridView.Focused = True And MLineDescriptionTextBox.Focused = False And MarrationMain.Focused = False Then
+        If SmartSerchGridView.Visible = False And e.KeyCode = Keys.Enter And MainDataGridView.Focused = True And MLineDescriptionTextBox.Focused = False And MarrationMain.Focused = False And e.Handled = False Then
             SendKeys.Send("{TAB}")
             e.Handled = True
 
@@ -987,8 +988,8 @@ NoInDiscDone:
         End If
 
         ' TextBox1 "33": Enter opens BatchMaster for the current invoice line's item. It reads
-        ' CurrentRow, so the grid must have a current row.
-        If SmartSerchGridView.Visible = False And e.KeyCode = Keys.Enter And TextBox1.Text = "33" And MLineDescriptionTextBox.Focused = False And MarrationMain.Focused = False Then
+        ' CurrentRow, so nothing opens while the grid has no current row.
+        If SmartSerchGridView.Visible = False And e.KeyCode = Keys.Enter And TextBox1.Text = "33" And MLineDescriptionTextBox.Focused = False And MarrationMain.Focused = False And MainDataGridView.CurrentRow IsNot Nothing Then
 
             BatchMaster.MdiParent = Form1
 
