@@ -94,7 +94,7 @@ Partial Public Class MainTransaction
                 AddtoLitBtn.Visible = True
                 PrvDeal.Visible = True
                 QtyDisplay.Visible = True
-                ItemMasterBindingSource.Filter = "ItemName" & " Like " & "'%" & SearchText2.Text & "%'"
+                ItemMasterBindingSource.Filter = "ItemName" & " Like " & "'%" & SearchText2.Text.Replace("'", "''") & "%'"
 
 
             End If
@@ -114,7 +114,7 @@ Partial Public Class MainTransaction
                 SmartSerchGridView.Visible = True
                 ' Barcode mode needs an exact code match, while the two Like modes match any part
                 ' of the name or code.
-                ItemMasterBindingSource.Filter = "ItemCode =  " & "'" & SearchText2.Text & "'"
+                ItemMasterBindingSource.Filter = "ItemCode =  " & "'" & SearchText2.Text.Replace("'", "''") & "'"
 
                 AddtoLitBtn.Visible = True
                 PrvDeal.Visible = True
@@ -123,7 +123,7 @@ Partial Public Class MainTransaction
             If ItemSearchModeComboBox.Text = "Item Code Search" Then
 
                 SmartSerchGridView.Visible = True
-                ItemMasterBindingSource.Filter = "ItemCode" & " Like " & "'%" & SearchText2.Text & "%'"
+                ItemMasterBindingSource.Filter = "ItemCode" & " Like " & "'%" & SearchText2.Text.Replace("'", "''") & "%'"
 
                 AddtoLitBtn.Visible = True
                 PrvDeal.Visible = True
@@ -172,6 +172,7 @@ Partial Public Class MainTransaction
         ItemFrm.SmartSerchCodeTxt.Text = MainDataGridView.CurrentRow.Cells(1).Value
         Cursor = Cursors.Default
 1:
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub Button14_Click_1(sender As Object, e As EventArgs)
