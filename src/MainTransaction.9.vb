@@ -7,10 +7,11 @@ Partial Public Class MainTransaction
     ''' <summary>
     ''' Copies the keypad quantity and sale price into the current invoice line. For the four
     ''' TextBox1 values tested below, it then reprices that line according to the INOUTText mode and
-    ''' re-adds the bill totals. The timer is switched off at the end, so each enabling gives one
+    ''' re-adds the bill totals. The timer is switched off first, so each enabling gives one
     ''' pass.
     ''' </summary>
     Private Sub EnterTimer_Tick(sender As Object, e As EventArgs) Handles EnterTimer.Tick
+        EnterTimer.Enabled = False
         ' SendWait returns only after the focused control has processed the Enter key, and that
         ' happens before the grid's current cell is moved.
         SendKeys.SendWait("{ENTER}")
@@ -52,8 +53,8 @@ LA4:
 LE4:
                 If Val(DiscPerTxt.Text) <> 0 Then
                     ' A nonzero bill discount percentage overwrites any per-unit discount already
-                    ' in cell 13. IN, SRIN and NOIN base it on the cost price in cell 5; OUT,
-                    ' PROUT and NOOUT base it on the sale price in cell 6. A zero percentage
+                    ' in cell 13. IN, PROUT and NOIN base it on the cost price in cell 5; OUT,
+                    ' SRIN and NOOUT base it on the sale price in cell 6. A zero percentage
                     ' leaves cell 13 as it stands. Example: a price of 50 at 10% gives 5 per unit.
                     MainDataGridView.CurrentRow.Cells(13).Value = MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text) / 100
 
@@ -187,9 +188,9 @@ LA1:
 
 LE1:
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    ' Unlike its line amount below, which uses the sale price in cell 6, this
-                    ' discount is based on the cost price in cell 5.
-                    MainDataGridView.CurrentRow.Cells(13).Value = MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text) / 100
+                    ' Like its line amount below, this discount is based on the sale price in
+                    ' cell 6.
+                    MainDataGridView.CurrentRow.Cells(13).Value = MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text) / 100
 
                 End If
 
@@ -245,9 +246,9 @@ LA2:
 
 LE2:
                 If Val(DiscPerTxt.Text) <> 0 Then
-                    ' This discount is based on the sale price in cell 6, while the line amount
-                    ' below uses the cost price in cell 5.
-                    MainDataGridView.CurrentRow.Cells(13).Value = MainDataGridView.CurrentRow.Cells(6).Value * Val(DiscPerTxt.Text) / 100
+                    ' Like the line amount below, this discount is based on the cost price in
+                    ' cell 5.
+                    MainDataGridView.CurrentRow.Cells(13).Value = MainDataGridView.CurrentRow.Cells(5).Value * Val(DiscPerTxt.Text) / 100
 
                 End If
 
@@ -283,6 +284,7 @@ LE2:
 
 
                 MainDataGridView.CurrentRow.Cells(31).Value = MainDataGridView.CurrentRow.Cells(5).Value
+                MainDataGridView.CurrentRow.Cells(32).Value = MarrationMain.Text
 
 
             End If
@@ -415,17 +417,17 @@ LE7:
             ' This is the gross before tax and discount: the sum of line totals, minus tax, plus
             ' discount added back. It reads the two text boxes set just above, so those sums must
             ' run first. Example: 94.5 - 4.5 + 10 = 100, which is 2 x 50.
-            TotalBillAmt.Text = Val(val2) - Val(TotalTaxTxt.Text) + Val(PurBillDiscountTextBox.Text)
+            TotalBillAmt.Text = CDbl(val2) - CDbl(TotalTaxTxt.Text) + CDbl(PurBillDiscountTextBox.Text)
 
             ' The net bill is gross plus the extra charge read from ExtraAccBtn's text, plus tax,
             ' minus discount. Example with no extra: 100 + 0 + 4.5 - 10 = 94.5.
-            BillAmountNet.Text = Val(TotalBillAmt.Text) + Val(ExtraAccBtn.Text) + Val(TotalTaxTxt.Text) - Val(PurBillDiscountTextBox.Text)
+            BillAmountNet.Text = CDbl(TotalBillAmt.Text) + Val(ExtraAccBtn.Text) + CDbl(TotalTaxTxt.Text) - CDbl(PurBillDiscountTextBox.Text)
 
 
         End If
 
-        ' Nothing fires again until the timer is re-enabled. An exception that escapes before this
-        ' line leaves the timer enabled.
+        ' Nothing fires again until the timer is re-enabled. The timer was already switched off
+        ' at the start of this handler.
         EnterTimer.Enabled = False
 
 
