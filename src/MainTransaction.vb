@@ -50,8 +50,10 @@ Partial Public Class MainTransaction
         ' contain no single quote, or the filter expression fails.
         MainLastINVBindingSource.Filter = "LastInvVoucherMode = '" & Me.Text & "'"
         ' Cells(2) is the third column of the current row. If it holds 41, the box shows 42. If
-        ' the filter leaves no row, CurrentRow is Nothing and loading throws.
-        VcNoMain.Text = MainLastINVDataGridView.CurrentRow.Cells(2).Value + 1
+        ' the filter leaves no row, CurrentRow is Nothing and the box is left as it is.
+        If MainLastINVDataGridView.CurrentRow IsNot Nothing Then
+            VcNoMain.Text = MainLastINVDataGridView.CurrentRow.Cells(2).Value + 1
+        End If
         LedgerNamesMasterBindingSource.Filter = "LedgerType = 'EMPLOYEE'"
         EAPnl.Hide()
         RefreshTimer.Enabled = True
