@@ -50,14 +50,17 @@ Public Class ManufacturerFrm
     End Sub
 
     Private Sub SaveBtn_Click(sender As Object, e As EventArgs) Handles SaveBtn.Click
+        If TextBox1.Text = "" Then
+            Exit Sub
+        End If
         If TextBox1.Text <> "" Then
             ' Quotes are doubled for the filter literal, so O'Neil becomes 'O''Neil'. If a row
-            ' with this exact name exists, the bound ManufactNameTextBox shows it. With empty text
-            ' no filter is set, and the check below compares against the current row.
+            ' with this exact name exists, the bound ManufactNameTextBox shows it. Empty text
+            ' returns above without saving.
             Me.ManufacturerMasterBindingSource.Filter = "ManufactName = '" & Replace(TextBox1.Text, "'", "''") & "'"
         End If
        
-        If ManufactNameTextBox.Text = TextBox1.Text Then
+        If String.Compare(ManufactNameTextBox.Text, TextBox1.Text, True) = 0 Then
             MsgBox("This Rack Already Exist")
             RectangleShape2.Width = Me.Width
             RectangleShape2.Height = Me.Height
@@ -74,6 +77,7 @@ Public Class ManufacturerFrm
             MsgBox("New Manufacturar Created")
             ' The form is rebuilt with a fresh dataset and refilled, which also drops the filter
             ' and selection.
+            DisposeOldControls()
             Me.Controls.Clear()
 
             InitializeComponent()
@@ -87,6 +91,13 @@ Public Class ManufacturerFrm
             RectangleShape2.Top = 0
         End If
 
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
     Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
@@ -112,7 +123,10 @@ Public Class ManufacturerFrm
                 ' row); swapping these two calls reverses the rename.
                 myCommand.Parameters.AddWithValue("MManufactureerer", ManufactCurrent)
                 i = myCommand.ExecuteNonQuery
-            Catch
+            Catch ex As Exception
+                myConnection.Close()
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             myConnection.Close()
@@ -126,7 +140,10 @@ Public Class ManufacturerFrm
                 myCommand2.Parameters.AddWithValue("ItemManufactureer", ManufactPrevious)
                 myCommand2.Parameters.AddWithValue("ItemManufactureer", ManufactCurrent)
                 i2 = myCommand2.ExecuteNonQuery
-            Catch
+            Catch ex As Exception
+                myConnection2.Close()
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             myConnection2.Close()
@@ -139,6 +156,7 @@ Public Class ManufacturerFrm
             Me.ManufacturerMasterBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             MsgBox("Successfully Updated")
+            DisposeOldControls()
             Me.Controls.Clear()
             InitializeComponent()
             ManufacturerFrm_Load(e, e)
@@ -195,9 +213,11 @@ Public Class ManufacturerFrm
     End Sub
 
     Private Sub SearchText2_TextChanged(sender As Object, e As EventArgs) Handles SearchText2.TextChanged
-        ' Clearing the search box leaves the last filter in place.
+        ' Clearing the search box removes the filter.
         If SearchText2.Text <> "" Then
             Me.ManufacturerMasterBindingSource.Filter = "ManufactName Like '%" & Replace(SearchText2.Text, "'", "''") & "%'"
+        Else
+            Me.ManufacturerMasterBindingSource.RemoveFilter()
         End If
     End Sub
 
