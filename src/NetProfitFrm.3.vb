@@ -57,6 +57,7 @@ Partial Public Class NetProfitFrm
 
     Private Sub LedgerMasterDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles LedgerMasterDataGridView.DoubleClick
 
+        If LedgerMasterDataGridView.CurrentRow Is Nothing Then Return
         Me.Cursor = Cursors.WaitCursor
         ' Column 2 holds the voucher type and column 1 the voucher number.
         VcName.Text = CStr(LedgerMasterDataGridView.CurrentRow.Cells(2).Value)
@@ -81,6 +82,7 @@ Partial Public Class NetProfitFrm
     End Sub
 
     Private Sub DataGridView2_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView2.DoubleClick
+        If DataGridView2.CurrentRow Is Nothing Then Return
         Me.Cursor = Cursors.WaitCursor
         VcName.Text = CStr(DataGridView2.CurrentRow.Cells(2).Value)
         VCNo.Text = CStr(DataGridView2.CurrentRow.Cells(1).Value)
