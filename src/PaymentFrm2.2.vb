@@ -107,11 +107,11 @@ Partial Public Class PaymentFrm2
     Private Sub VCNoTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VCNoTxt.TextChanged
 
         If VCNoTxt.Text <> "" Then
-            PmrRcptMainBindingSource.Filter = "PRVcNo = '" & VCNoTxt.Text & "' and PRVcMode = '" & HedderLabel.Text & "'"
-            LedgerMasterBindingSource.Filter = "LedVno = '" & VCNoTxt.Text & "' and LedVtype = '" & HedderLabel.Text & "'"
-            PmtRcptSingleBindingSource.Filter = "PRVcNo = '" & VCNoTxt.Text & "' and PRVcType = '" & HedderLabel.Text & "'"
-            ' Only this filter passes the number through Val, so "007" matches settlement number 7
-            ' while the other filters need the exact text.
+            PmrRcptMainBindingSource.Filter = "PRVcNo = '" & Val(VCNoTxt.Text) & "' and PRVcMode = '" & HedderLabel.Text & "'"
+            LedgerMasterBindingSource.Filter = "LedVno = '" & Val(VCNoTxt.Text) & "' and LedVtype = '" & HedderLabel.Text & "'"
+            PmtRcptSingleBindingSource.Filter = "PRVcNo = '" & Val(VCNoTxt.Text) & "' and PRVcType = '" & HedderLabel.Text & "'"
+            ' Every filter passes the number through Val, so "007" matches number 7 and a typed
+            ' quote or letter cannot break the expressions.
             BVSettlementBindingSource.Filter = "SetVcNo = '" & Val(VCNoTxt.Text) & "'and SetVc ='" & HedderLabel.Text & "'"
 
             ' A match disables every editing control. Any other number turns them back on, so
@@ -342,6 +342,7 @@ L0:
     ''' </summary>
     Private Sub RefreshBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshBtn.Click
         Form1.TempFormName.Text = HedderLabel.Text
+        DisposeOldControls()
         Me.Controls.Clear()
         Me.InitializeComponent()
         HedderLabel.Text = Form1.TempFormName.Text
@@ -356,5 +357,12 @@ L0:
         FormStrip.Visible = False
 
 
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 End Class
