@@ -263,6 +263,7 @@ Partial Public Class PaymentFrm2
                 Form1.TempFormName.Text = HedderLabel.Text
                 ' Clearing the controls and running InitializeComponent again gives a blank form
                 ' for the next voucher when the print page is not opened.
+                DisposeOldControls()
                 Me.Controls.Clear()
                 InitializeComponent()
                 ' InitializeComponent puts the label back to its designer text, so the voucher
@@ -447,7 +448,7 @@ L0:
     ''' One-shot: calls the save handler once, then switches itself off.
     ''' </summary>
     Private Sub ClickSaveTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClickSaveTimer.Tick
-        SaveBtn2_Click(sender, e)
         ClickSaveTimer.Enabled = False
+        SaveBtn2_Click(sender, e)
     End Sub
 End Class
