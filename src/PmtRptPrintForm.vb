@@ -49,16 +49,16 @@ Public Class PmtRptPrintForm
         Me.TextBox1.Text = Form1.TempVCINVNo.Text
 
         ComboBox2.Items.Clear()
-        Dim strDirectory As String = System.Environment.CurrentDirectory & "\Templates\Vouchers"
-        ' The folder is resolved against the current directory, not the program folder. GetFiles
-        ' throws if it is missing, and it lists every file, whatever its extension.
-        Dim Files As String() = System.IO.Directory.GetFiles(strDirectory)
+        Dim strDirectory As String = My.Application.Info.DirectoryPath & "\Templates\Vouchers"
+        ' The folder is resolved against the program folder. GetFiles throws if it is missing,
+        ' and it lists only .rdlc report templates.
+        Dim Files As String() = System.IO.Directory.GetFiles(strDirectory, "*.rdlc")
         For Each Filelist As String In Files
             Me.ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(Filelist))
         Next
         ' The designer sets CheckBox1 checked and hidden.
         If CheckBox1.Checked = True Then
-            Me.ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Vouchers\" & DefVoucherDesignTextBox.Text & ".rdlc"
+            Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Vouchers\" & DefVoucherDesignTextBox.Text & ".rdlc"
 
         End If
 
@@ -73,7 +73,7 @@ Public Class PmtRptPrintForm
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         If CheckBox1.Checked = True Then
             DefVoucherDesignTextBox.Text = ComboBox2.Text
-            Me.ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Vouchers\" & DefVoucherDesignTextBox.Text & ".rdlc"
+            Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Vouchers\" & DefVoucherDesignTextBox.Text & ".rdlc"
             ReportViewer1.RefreshReport()
             ' Validate and EndEdit push the bound text into the MainLastINV row first. Without
             ' them Update finds no change to write.
