@@ -55,7 +55,7 @@ Public Class PurchasePrintFrm
     End Sub
     ''' <summary>
     ''' This runs every time the form gains focus, so both lists are rebuilt each time. On Error
-    ''' skips every later step, so a missing Templates folder leaves the filters and template choice
+    ''' skips every later step, so an unexpected error leaves the filters and template choice
     ''' unset.
     ''' </summary>
     Private Sub PurchasePrintFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
@@ -76,17 +76,19 @@ Public Class PurchasePrintFrm
         ComboBox2.Items.Clear()
         Dim tempFileName As String
 
-        tempFileName = String.Concat(Environment.CurrentDirectory, "\Templates\Invoices")
+        tempFileName = String.Concat(My.Application.Info.DirectoryPath, "\Templates\Invoices")
 
-        For Each foundFile As String In Directory.GetFiles(tempFileName)
+        If Directory.Exists(tempFileName) Then
+            For Each foundFile As String In Directory.GetFiles(tempFileName, "*.rdlc")
 
-            ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
+                ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
 
-        Next
+            Next
+        End If
 
         ' The filter must be set before the next two lines. DefVoucherDesignTextBox reads from the
         ' row this filter leaves current.
-        MainLastINVBindingSource.Filter = "LastInvVoucherMode = '" & InvTittleTextBox.Text & "'"
+        MainLastINVBindingSource.Filter = "LastInvVoucherMode = '" & InvTittleTextBox.Text.Replace("'", "''") & "'"
         ' Setting the text raises InvTxtSearch_TextChanged, which filters the invoice rows.
         InvTxtSearch.Text = Form1.TempVCINVNo.Text
         ' On a DropDownList this selects an item only when a template file of that name was
@@ -100,8 +102,8 @@ L0:
     Private Sub InvTxtSearch_TextChanged(sender As System.Object, e As System.EventArgs) Handles InvTxtSearch.TextChanged
         ' Main and MainSingle feed the MainSet and MainSingle report sources, so both take the
         ' same invoice and mode filter.
-        MainBindingSource.Filter = "MPurInv = '" & InvTxtSearch.Text & "'" & "and MVoucherMode" & " ='" & InvTittleTextBox.Text & "'"
-        MainSingleBindingSource.Filter = "MSPurInv = '" & InvTxtSearch.Text & "'" & "and MSVoucherMode" & " ='" & InvTittleTextBox.Text & "'"
+        MainBindingSource.Filter = "MPurInv = '" & InvTxtSearch.Text.Replace("'", "''") & "'" & "and MVoucherMode" & " ='" & InvTittleTextBox.Text & "'"
+        MainSingleBindingSource.Filter = "MSPurInv = '" & InvTxtSearch.Text.Replace("'", "''") & "'" & "and MSVoucherMode" & " ='" & InvTittleTextBox.Text & "'"
 
     End Sub
 
@@ -215,21 +217,23 @@ L0:
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Label2.Text = Val(Label2.Text) + 1
-        ' This compares the text with 5 through VB conversion. The counter resets only inside the
+        ' This compares the counter with 5 or more. The counter resets only inside the
         ' CheckBox1 branch.
-        If Label2.Text = 5 Then
+        If Val(Label2.Text) >= 5 Then
             If CheckBox1.Checked = True Then
                 DefVoucherDesignTextBox.Text = ComboBox2.Text
-                ' Templates are resolved from the working directory, not the executable folder.
-                ' For example, "A4" becomes CurrentDirectory\Templates\Invoices\A4.rdlc.
-                ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory & "\Templates\Invoices\" & DefVoucherDesignTextBox.Text & ".rdlc"
+                ' Templates are resolved from the program folder, not the working directory.
+                ' For example, "A4" becomes <program folder>\Templates\Invoices\A4.rdlc.
+                ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Invoices\" & DefVoucherDesignTextBox.Text & ".rdlc"
                 ReportViewer1.RefreshReport()
                 ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
-                Me.Validate()
-                Me.MainLastINVBindingSource.EndEdit()
-                ' This writes the shown template back as DefVoucherDesign for the filtered
-                ' MainLastINV row.
-                Me.MainLastINVTableAdapter.Update(Me.RPDataDataSet)
+                If ComboBox2.Text <> "" AndAlso MainLastINVBindingSource.Filter <> "" Then
+                    Me.Validate()
+                    Me.MainLastINVBindingSource.EndEdit()
+                    ' This writes the shown template back as DefVoucherDesign for the filtered
+                    ' MainLastINV row.
+                    Me.MainLastINVTableAdapter.Update(Me.RPDataDataSet)
+                End If
 
                 Timer1.Enabled = False
                 Label2.Text = "0"
@@ -241,7 +245,7 @@ L0:
         On Error GoTo L0
         If CheckBox1.Checked = True Then
 
-            ReportViewer1.LocalReport.ReportPath = String.Concat(Environment.CurrentDirectory, "\Templates\Invoices\", ComboBox2.Text, ".rdlc")
+            ReportViewer1.LocalReport.ReportPath = String.Concat(My.Application.Info.DirectoryPath, "\Templates\Invoices\", ComboBox2.Text, ".rdlc")
             ReportViewer1.RefreshReport()
             ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
 
