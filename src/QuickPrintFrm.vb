@@ -181,10 +181,10 @@ Partial Public Class QuickPrintFrm
                 ' page break above leaves with Exit Sub.
                 rowTodo = 0
                 Dim VAltPos As Integer
-                ' Places the totals 23 units per ListBox1 item below the row start at 240, not
-                ' below the last printed row. With 5 items, VAltPos is 355, the totals sit at 375,
-                ' 395 and 415, and the notes at 455.
-                VAltPos = 23 * ListBox1.Items.Count
+                ' Places the totals just below the last printed row on this page. With the last
+                ' row ending at 355, VAltPos is 355, the totals sit at 375, 395 and 415, and the
+                ' notes at 455.
+                VAltPos = CInt(yPos) - 240
                 VAltPos = VAltPos + 240
                 e.Graphics.DrawString("_____________________________________", Me.FontDialog1.Font, Brushes.Black, 0, VAltPos)
 
@@ -216,39 +216,39 @@ Err:
         If MainSingleBindingSource.Count = 0 Then Exit Sub
 
         If Form1.DecimalPlTextBox.Text = "2" Then
-            ' Formats to the set number of decimals and then strips grouping commas. For example,
+            ' Formats to the set number of decimals and then strips group separators. For example,
             ' 1234.5 becomes "1,234.50" and then "1234.50". Decimal settings other than 2 to 5
             ' leave the text unchanged.
             MSSGrossAmtTextBox.Text = String.Format("{0:n2}", CDbl(MSSGrossAmtTextBox.Text))
-            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(",", String.Empty)
+            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSDiscountAmtTextBox.Text = String.Format("{0:n2}", CDbl(MSSDiscountAmtTextBox.Text))
-            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(",", String.Empty)
+            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSNetAmtTextBox.Text = String.Format("{0:n2}", CDbl(MSSNetAmtTextBox.Text))
-            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(",", String.Empty)
+            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "3" Then
             MSSGrossAmtTextBox.Text = String.Format("{0:n3}", CDbl(MSSGrossAmtTextBox.Text))
-            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(",", String.Empty)
+            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSDiscountAmtTextBox.Text = String.Format("{0:n3}", CDbl(MSSDiscountAmtTextBox.Text))
-            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(",", String.Empty)
+            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSNetAmtTextBox.Text = String.Format("{0:n3}", CDbl(MSSNetAmtTextBox.Text))
-            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(",", String.Empty)
+            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "4" Then
             MSSGrossAmtTextBox.Text = String.Format("{0:n4}", CDbl(MSSGrossAmtTextBox.Text))
-            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(",", String.Empty)
+            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSDiscountAmtTextBox.Text = String.Format("{0:n4}", CDbl(MSSDiscountAmtTextBox.Text))
-            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(",", String.Empty)
+            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSNetAmtTextBox.Text = String.Format("{0:n4}", CDbl(MSSNetAmtTextBox.Text))
-            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(",", String.Empty)
+            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "5" Then
             MSSGrossAmtTextBox.Text = String.Format("{0:n5}", CDbl(MSSGrossAmtTextBox.Text))
-            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(",", String.Empty)
+            MSSGrossAmtTextBox.Text = MSSGrossAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSDiscountAmtTextBox.Text = String.Format("{0:n5}", CDbl(MSSDiscountAmtTextBox.Text))
-            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(",", String.Empty)
+            MSSDiscountAmtTextBox.Text = MSSDiscountAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             MSSNetAmtTextBox.Text = String.Format("{0:n5}", CDbl(MSSNetAmtTextBox.Text))
-            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(",", String.Empty)
+            MSSNetAmtTextBox.Text = MSSNetAmtTextBox.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
 
     End Sub
@@ -276,8 +276,10 @@ Err:
             PrintDocument1.DefaultPageSettings.Landscape = False
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintDocument1.Print()
+            GoTo Err2
 
 Err:
+            On Error GoTo -1
             On Error GoTo Err2
             Dim setting2 As PrinterSettings
             setting2 = PrintDialog1.PrinterSettings
@@ -311,8 +313,10 @@ Err2:
             PrintDocument1.DefaultPageSettings.Landscape = False
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
             PrintDocument1.Print()
+            GoTo Err2
 
 Err:
+            On Error GoTo -1
             On Error GoTo Err2
             Dim setting2 As PrinterSettings
             setting2 = PrintDialog1.PrinterSettings
