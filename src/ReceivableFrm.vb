@@ -110,6 +110,16 @@ L0:
             End If
 
 
+        Else
+            nextingtimer.Enabled = False
+            Tottal.Text = 0
+            Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Form1.UserLabel.Text.Replace("'", "''") & "'and PerVoucher ='Dash Board'"
+            If Form1.PerViewTextBox.Text = "Block" Then
+                MenueRetailFrm.customer.Text = "Hidden"
+            Else
+                MenueRetailFrm.customer.Text = Tottal.Text
+            End If
+            Me.Close()
         End If
     End Sub
 
