@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Globalization
 Imports DevExpress.XtraEditors
 
 Public Class ReminderFrm
@@ -36,7 +37,7 @@ Public Class ReminderFrm
 
     Private Sub ReminderFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Sets this user's short date format to day/month/year. Dates travel as picker text into
-        ' new rows and into the date filter, so they depend on this format.
+        ' new rows, so they depend on this format.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
 
         LedgerNamesMasterTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -96,7 +97,7 @@ Public Class ReminderFrm
         If ComboBox1.Text = "Search By Date" Then
             ' Shows only reminders marked Show that are due on or before the chosen date. The head
             ' search below also shows hidden ones.
-            DiaryBindingSource.Filter = "DiaryDate <= '" & DateSearch.Text & "'and Diarycus2 ='Show'"
+            DiaryBindingSource.Filter = "DiaryDate <= #" & DateSearch.Value.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) & "# and Diarycus2 ='Show'"
         End If
         If ComboBox1.Text = "Search By Head" Then
             ' Doubles apostrophes so a head like A's Store becomes 'A''s Store' and the filter
@@ -150,8 +151,10 @@ Public Class ReminderFrm
         SMSFrm.MdiParent = Form1
         SMSFrm.Show()
         ' Needs a current row; it sends cell 1 (head) and cell 2 (text).
-        SMSFrm.LEDName.Text = DiaryDataGridView.CurrentRow.Cells(1).Value
-        SMSFrm.MSGTXT.Text = DiaryDataGridView.CurrentRow.Cells(2).Value
+        If DiaryDataGridView.CurrentRow IsNot Nothing Then
+            SMSFrm.LEDName.Text = DiaryDataGridView.CurrentRow.Cells(1).Value
+            SMSFrm.MSGTXT.Text = DiaryDataGridView.CurrentRow.Cells(2).Value
+        End If
 
     End Sub
 End Class
