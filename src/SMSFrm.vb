@@ -58,7 +58,7 @@ Public Class SMSFrm
     End Sub
 
     Private Sub SMSBtn_Click(sender As Object, e As EventArgs) Handles SMSBtn.Click
-        ' Any error jumps to the end, skipping the remaining steps without a message.
+        ' Any error jumps to the end, skipping the remaining steps and showing the error.
         On Error GoTo L0
         Panel1.Visible = True
 
@@ -66,14 +66,16 @@ Public Class SMSFrm
         ' after it; e.g. "…?username=" + "shop1" gives "…?username=shop1&password=…". The mobile
         ' number is LedgerTct02 of the ledger row picked in LEDName, which shares its binding
         ' source.
-        TextBox1.Text = CusTxt01TextBox.Text + CusTxt02TextBox.Text + "&password=" + CusTxt03TextBox.Text + "&sms=" + MSGTXT.Text + "&mobile=" + LedgerTct02TextBox.Text + "&binary=0"
+        TextBox1.Text = CusTxt01TextBox.Text + Uri.EscapeDataString(CusTxt02TextBox.Text) + "&password=" + Uri.EscapeDataString(CusTxt03TextBox.Text) + "&sms=" + Uri.EscapeDataString(MSGTXT.Text) + "&mobile=" + Uri.EscapeDataString(LedgerTct02TextBox.Text) + "&binary=0"
         Brouser.Navigate(TextBox1.Text)
         Panel1.Visible = False
         ' Hide rather than Close keeps the WebBrowser alive while its asynchronous Navigate
         ' completes.
         Me.Hide()
+        Exit Sub
 
 L0:
+        MsgBox("SMS not sent: " & Err.Description)
     End Sub
 
     Private Sub SettingsBtn_Click(sender As Object, e As EventArgs) Handles SettingsBtn.Click
@@ -113,8 +115,9 @@ L0:
     End Sub
 
     Private Sub AutoSendTimer_Tick(sender As Object, e As EventArgs) Handles AutoSendTimer.Tick
-        SMSBtn_Click(sender, e)
-        ' Sends only once; SMSBtn_Click swallows its own errors, so the timer is always stopped.
+        ' Sends only once; the timer is stopped first, so it doesn't tick again while an error
+        ' message from SMSBtn_Click is up.
         AutoSendTimer.Enabled = False
+        SMSBtn_Click(sender, e)
     End Sub
 End Class
