@@ -100,45 +100,45 @@ Public Class SalesProAnalFrm
             TextBox1.Text = String.Format("{0:n2}", CDbl(TextBox1.Text))
             ' Group separators are stripped so CDbl can parse the text again in the second pass
             ' below. For example, 12345.6 becomes "12,345.60" and then "12345.60".
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "3" Then
             TextBox1.Text = String.Format("{0:n3}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "4" Then
             TextBox1.Text = String.Format("{0:n4}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "5" Then
             TextBox1.Text = String.Format("{0:n5}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
 
         ''>>Bill Templates
         ComboBox1.Items.Clear()
-        ' The path is relative to the current directory, not the program folder.
+        ' The path is relative to the program folder, not the current directory.
         ' Directory.GetFiles throws if the folder is missing.
-        Dim dirpath As String = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitBill"
-        Dim filenames As String() = Directory.GetFiles(dirpath)
+        Dim dirpath As String = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitBill"
+        Dim filenames As String() = Directory.GetFiles(dirpath, "*.rdlc")
         For Each filename As String In filenames
             ComboBox1.Items.Add(Path.GetFileNameWithoutExtension(filename))
         Next
         ' CheckBox1 is checked and hidden in the designer, so templates from the folder are used
         ' unless code unchecks it.
         If CheckBox1.Checked = True Then
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitBill\" & ComboBox1.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitBill\" & ComboBox1.Text & ".rdlc"
         End If
 
         ''>>Item Templates
         ComboBox2.Items.Clear()
-        Dim dirpath1 As String = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitItem"
-        Dim filenames1 As String() = Directory.GetFiles(dirpath1)
+        Dim dirpath1 As String = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitItem"
+        Dim filenames1 As String() = Directory.GetFiles(dirpath1, "*.rdlc")
         For Each filename1 As String In filenames1
             ComboBox2.Items.Add(Path.GetFileNameWithoutExtension(filename1))
         Next
         If CheckBox1.Checked = True Then
-            ReportViewer2.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitItem\" & ComboBox2.Text & ".rdlc"
+            ReportViewer2.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitItem\" & ComboBox2.Text & ".rdlc"
         End If
         ComboBox1.Width = Button4.Width() - 1
         ComboBox2.Width = Button4.Width() - 1
@@ -151,23 +151,23 @@ Public Class SalesProAnalFrm
         ComboBox1.Text = "Default"
         ComboBox2.Text = "Default"
 
-        ' This formats TextBox1 a second time. It relies on the commas removed in the first pass.
+        ' This formats TextBox1 a second time. It relies on the group separators removed in the first pass.
         If Form1.DecimalPlTextBox.Text = "2" Then
             TextBox1.Text = String.Format("{0:n2}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "3" Then
             TextBox1.Text = String.Format("{0:n3}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         If Form1.DecimalPlTextBox.Text = "4" Then
             TextBox1.Text = String.Format("{0:n4}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
 
         If Form1.DecimalPlTextBox.Text = "5" Then
             TextBox1.Text = String.Format("{0:n5}", CDbl(TextBox1.Text))
-            TextBox1.Text = TextBox1.Text.Replace(",", String.Empty)
+            TextBox1.Text = TextBox1.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
         End If
         ' Refreshed after the report paths are set, so the chosen templates render.
         Me.ReportViewer1.RefreshReport()
@@ -262,7 +262,7 @@ Public Class SalesProAnalFrm
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         ''>>Item Templates
         If CheckBox1.Checked = True Then
-            ReportViewer2.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitItem\" & ComboBox2.Text & ".rdlc"
+            ReportViewer2.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitItem\" & ComboBox2.Text & ".rdlc"
         End If
         TabControl2.SelectedTab = ItemRpt
         TabControl1.SelectedTab = ItemMain
@@ -276,7 +276,7 @@ Public Class SalesProAnalFrm
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ''>>Bill Templates
         If CheckBox1.Checked = True Then
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory & "\Templates\Reports\ProfitBill\" & ComboBox1.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\ProfitBill\" & ComboBox1.Text & ".rdlc"
             TabControl1.SelectedTab = BillMain
             TabControl3.SelectedTab = BillReport
             Me.ReportViewer1.RefreshReport()
