@@ -93,22 +93,22 @@ ERRWS:
             Next
             CostValueText.Text = Total
             ' Only decimal-place settings 2 to 5 are applied; any other setting leaves the raw
-            ' sum. Commas are then stripped, so 12345.6 at 2 places becomes "12345.60".
+            ' sum. Group separators are then stripped, so 12345.6 at 2 places becomes "12345.60".
             If Form1.DecimalPlTextBox.Text = "2" Then
                 CostValueText.Text = String.Format("{0:n2}", CDbl(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
             If Form1.DecimalPlTextBox.Text = "3" Then
                 CostValueText.Text = String.Format("{0:n3}", CDbl(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
             If Form1.DecimalPlTextBox.Text = "4" Then
                 CostValueText.Text = String.Format("{0:n4}", CDbl(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
             If Form1.DecimalPlTextBox.Text = "5" Then
                 CostValueText.Text = String.Format("{0:n5}", CDbl(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
 
             Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Form1.UserLabel.Text.Replace("'", "''") & "'and PerVoucher ='Dash Board'"
