@@ -74,18 +74,18 @@ Public Class StockHistoryFrm
         ComboBox1.Width = Button4.Width - 1
         ComboBox1.Items.Clear()
 
-        ' The path depends on the current directory. If the folder is missing, GetFiles throws and
-        ' Load stops. Every file is listed, and ".rdlc" is added back when one is picked.
-        Dim mymainpath As String = System.Environment.CurrentDirectory + "\Templates\Reports\ItemHistory"
+        ' The path is the program folder's. If the folder is missing, GetFiles throws and
+        ' Load stops. Only .rdlc files are listed, and ".rdlc" is added back when one is picked.
+        Dim mymainpath As String = My.Application.Info.DirectoryPath + "\Templates\Reports\ItemHistory"
         Dim d() As String
         'load a folder
-        d = IO.Directory.GetFiles(mymainpath)
+        d = IO.Directory.GetFiles(mymainpath, "*.rdlc")
         'loop through each item in the folder
         For Each t In d
             ComboBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(t))
         Next
         If CheckBox1.Checked = True Then
-            Me.ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\ItemHistory\" + ComboBox1.Text + ".rdlc"
+            Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\ItemHistory\" + ComboBox1.Text + ".rdlc"
         End If
         ' On a DropDownList, setting Text to an item's name selects it. That raises
         ' SelectedIndexChanged, which loads that template and switches to the report tab. If no
@@ -100,7 +100,7 @@ Public Class StockHistoryFrm
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         If CheckBox1.Checked = True Then
-            Me.ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\ItemHistory\" + ComboBox1.Text + ".rdlc"
+            Me.ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\ItemHistory\" + ComboBox1.Text + ".rdlc"
             TabControl1.SelectedTab = TabPage2
             Me.ReportViewer1.RefreshReport()
         End If
@@ -115,8 +115,8 @@ Public Class StockHistoryFrm
         If MainDataGridView.CurrentRow IsNot Nothing Then
             ' Cells 3 and 4 are the Voucher and VcNo columns. Reordering the grid columns changes
             ' what is copied.
-            VcName.Text = MainDataGridView.CurrentRow.Cells(3).Value
-            VCNo.Text = MainDataGridView.CurrentRow.Cells(4).Value
+            VcName.Text = Convert.ToString(MainDataGridView.CurrentRow.Cells(3).Value)
+            VCNo.Text = Convert.ToString(MainDataGridView.CurrentRow.Cells(4).Value)
         End If
 
         Me.Cursor = Cursors.Default
