@@ -47,13 +47,13 @@ Public Class StockRptFrm
         End If
         ComboBox1.Width = Button4.Width - 1
         ComboBox1.Items.Clear()
-        Dim strPath As String = Environment.CurrentDirectory + "\Templates\Reports\StockReport"
-        Dim Filenames As String() = Directory.GetFiles(strPath)
+        Dim strPath As String = My.Application.Info.DirectoryPath + "\Templates\Reports\StockReport"
+        Dim Filenames As String() = Directory.GetFiles(strPath, "*.rdlc")
         For Each Filename As String In Filenames
             ComboBox1.Items.Add(System.IO.Path.GetFileNameWithoutExtension(Filename))
         Next
         If CheckBox1.Checked Then
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\StockReport\" + ComboBox1.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StockReport\" + ComboBox1.Text + ".rdlc"
         End If
         ComboBox1.Text = "Default"
 
@@ -105,7 +105,7 @@ Public Class StockRptFrm
     End Sub
 
     Private Sub Sval_Tick(sender As System.Object, e As System.EventArgs) Handles Sval.Tick
-        MainBindingSource.Filter = "MDate >= '" & StockRptSelectFrm.DateTimePicker3.Text & "'and MDate <='" & StockRptSelectFrm.DateTimePicker2.Text & "'and MItemCode = '" & ItemCodeTextBox.Text & "'"
+        MainBindingSource.Filter = "MDate >= '" & StockRptSelectFrm.DateTimePicker3.Text & "'and MDate <='" & StockRptSelectFrm.DateTimePicker2.Text & "'and MItemCode = '" & ItemCodeTextBox.Text.Replace("'", "''") & "'"
         Dim tqo As String
         tqo = 0
         Dim r As Integer
@@ -124,10 +124,11 @@ Public Class StockRptFrm
 
         AvlQtyTxt.Text = Val(TotalInTxt.Text) - Val(TotalOutTxt.Text)
         ItemMasterDataGridView.CurrentRow.Cells(10).Value = ""
-        ItemMasterDataGridView.CurrentRow.Cells(3).Value = "0"
+        ItemMasterDataGridView.CurrentRow.Cells(3).Value = Val(AvlQtyTxt.Text)
         indextext.Text = Val(indextext.Text) + 1
         If StockRptSelectFrm.RptMode.Text = "All" Or StockRptSelectFrm.RptMode.Text = "Stock Available Items" Or StockRptSelectFrm.RptMode.Text = "Stock Zero Items" Or StockRptSelectFrm.RptMode.Text = "Stock Negative Items" Then
             On Error GoTo L0
+            ItemMasterDataGridView.CurrentRow.Cells(7).Value = 0
             ItemMasterDataGridView.CurrentRow.Cells(6).Value = ((ItemMasterDataGridView.CurrentRow.Cells(4).Value * ItemMasterDataGridView.CurrentRow.Cells(5).Value) / 100) + ItemMasterDataGridView.CurrentRow.Cells(4).Value
             ItemMasterDataGridView.CurrentRow.Cells(3).Value = Val(AvlQtyTxt.Text)
             ItemMasterDataGridView.CurrentRow.Cells(7).Value = ItemMasterDataGridView.CurrentRow.Cells(3).Value * ItemMasterDataGridView.CurrentRow.Cells(6).Value
@@ -138,6 +139,7 @@ L0:
         If StockRptSelectFrm.RptMode.Text = "Re Order Level" Then
             If Val(AvlQtyTxt.Text) <= Val(ItemMinQtyTextBox.Text) Then
                 On Error GoTo L1
+                ItemMasterDataGridView.CurrentRow.Cells(7).Value = 0
                 ItemMasterDataGridView.CurrentRow.Cells(10).Value = "Yes"
                 ItemMasterDataGridView.CurrentRow.Cells(6).Value = ((ItemMasterDataGridView.CurrentRow.Cells(4).Value * ItemMasterDataGridView.CurrentRow.Cells(5).Value) / 100) + ItemMasterDataGridView.CurrentRow.Cells(4).Value
                 ItemMasterDataGridView.CurrentRow.Cells(3).Value = Val(AvlQtyTxt.Text)
@@ -146,6 +148,7 @@ L1:
             End If
         End If
 
+        On Error GoTo 0
         If indextext.Text = ItmCount.Text Then
             Sval.Enabled = False
 
@@ -159,7 +162,7 @@ L1:
 
                 If StockRptSelectFrm.CheckBox1.Checked = False Then
                     If StockRptSelectFrm.RptMode.Text = "Re Order Level" Then
-                        ItemMasterBindingSource.Filter = "ReOrder = 'Yes'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text & "'"
+                        ItemMasterBindingSource.Filter = "ReOrder = 'Yes'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text.Replace("'", "''") & "'"
                         ItemMasterDataGridView.Sort(ItemMasterDataGridView.Columns(3), System.ComponentModel.ListSortDirection.Descending)
                     End If
 
@@ -172,7 +175,7 @@ L1:
 
                 If StockRptSelectFrm.CheckBox1.Checked = False Then
                     If StockRptSelectFrm.RptMode.Text = "Stock Available Items" Then
-                        ItemMasterBindingSource.Filter = "ItemAvailableQty > '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text & "'"
+                        ItemMasterBindingSource.Filter = "ItemAvailableQty > '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text.Replace("'", "''") & "'"
                     End If
                 Else
                     If StockRptSelectFrm.RptMode.Text = "Stock Available Items" Then
@@ -182,7 +185,7 @@ L1:
 
                 If StockRptSelectFrm.CheckBox1.Checked = False Then
                     If StockRptSelectFrm.RptMode.Text = "Stock Zero Items" Then
-                        ItemMasterBindingSource.Filter = "ItemAvailableQty = '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text & "'"
+                        ItemMasterBindingSource.Filter = "ItemAvailableQty = '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text.Replace("'", "''") & "'"
                     End If
                 Else
                     If StockRptSelectFrm.RptMode.Text = "Stock Zero Items" Then
@@ -192,7 +195,7 @@ L1:
 
                 If StockRptSelectFrm.CheckBox1.Checked = False Then
                     If StockRptSelectFrm.RptMode.Text = "Stock Negative Items" Then
-                        ItemMasterBindingSource.Filter = "ItemAvailableQty < '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text & "'"
+                        ItemMasterBindingSource.Filter = "ItemAvailableQty < '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox1.Text.Replace("'", "''") & "'"
                     End If
                 Else
                     If StockRptSelectFrm.RptMode.Text = "Stock Negative Items" Then
@@ -204,17 +207,17 @@ L1:
 
             If StockRptSelectFrm.TaskText.Text = "Category" Then
                 If StockRptSelectFrm.RptMode.Text = "Re Order Level" Then
-                    ItemMasterBindingSource.Filter = "ReOrder = 'Yes'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text & "'"
+                    ItemMasterBindingSource.Filter = "ReOrder = 'Yes'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text.Replace("'", "''") & "'"
                     ItemMasterDataGridView.Sort(ItemMasterDataGridView.Columns(3), System.ComponentModel.ListSortDirection.Descending)
                 End If
                 If StockRptSelectFrm.RptMode.Text = "Stock Available Items" Then
-                    ItemMasterBindingSource.Filter = "ItemAvailableQty > '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text & "'"
+                    ItemMasterBindingSource.Filter = "ItemAvailableQty > '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text.Replace("'", "''") & "'"
                 End If
                 If StockRptSelectFrm.RptMode.Text = "Stock Zero Items" Then
-                    ItemMasterBindingSource.Filter = "ItemAvailableQty = '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text & "'"
+                    ItemMasterBindingSource.Filter = "ItemAvailableQty = '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text.Replace("'", "''") & "'"
                 End If
                 If StockRptSelectFrm.RptMode.Text = "Stock Negative Items" Then
-                    ItemMasterBindingSource.Filter = "ItemAvailableQty < '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text & "'"
+                    ItemMasterBindingSource.Filter = "ItemAvailableQty < '0'and ItemCategory ='" & StockRptSelectFrm.ComboBox4.Text.Replace("'", "''") & "'"
                 End If
             End If
 
@@ -261,22 +264,22 @@ L1:
             CostValueText.Text = tqc
             If Form1.DecimalPlTextBox.Text = "2" Then
                 CostValueText.Text = String.Format("{0:n2}", Convert.ToDouble(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
 
             If Form1.DecimalPlTextBox.Text = "3" Then
                 CostValueText.Text = String.Format("{0:n3}", Convert.ToDouble(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
 
             If Form1.DecimalPlTextBox.Text = "4" Then
                 CostValueText.Text = String.Format("{0:n4}", Convert.ToDouble(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
 
             If Form1.DecimalPlTextBox.Text = "5" Then
                 CostValueText.Text = String.Format("{0:n5}", Convert.ToDouble(CostValueText.Text))
-                CostValueText.Text = CostValueText.Text.Replace(",", String.Empty)
+                CostValueText.Text = CostValueText.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
             End If
 
             MsgBox("Done")
@@ -309,7 +312,7 @@ L1:
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If CheckBox1.Checked Then
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory + "\Templates\Reports\StockReport\" + ComboBox1.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\StockReport\" + ComboBox1.Text + ".rdlc"
         End If
     End Sub
 
