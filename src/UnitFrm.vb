@@ -22,6 +22,13 @@ Public Class UnitFrm
     End Sub
 
 
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
+    End Sub
+
     Private Sub AddBtn_Click(sender As Object, e As EventArgs)
 
 
@@ -41,10 +48,11 @@ Public Class UnitFrm
         ' The duplicate check depends on the filter set in TextBox1_TextChanged. If a unit with
         ' the typed name exists, the current row is that unit and UnitNameTextBox shows it. If
         ' none exists, the filtered list is empty and the names differ.
-        If UnitNameTextBox.Text = TextBox1.Text Then
+        If String.Compare(UnitNameTextBox.Text, TextBox1.Text, True) = 0 Then
             MsgBox("This Unit already exist.")
             ' The form is rebuilt and reloaded to drop the filter and any pending edits before the
             ' next action.
+            DisposeOldControls()
             Controls.Clear()
             InitializeComponent()
 
@@ -65,6 +73,7 @@ Public Class UnitFrm
         MsgBox("Saved")
         TextBox1.Enabled = False
         SaveBtn.Enabled = False
+        DisposeOldControls()
         Controls.Clear()
         InitializeComponent()
         UnitFrm_Load(e, e)
@@ -186,6 +195,7 @@ Public Class UnitFrm
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
 
         MsgBox("Updated")
+        DisposeOldControls()
         Controls.Clear()
         InitializeComponent()
         UnitFrm_Load(e, e)
@@ -218,11 +228,14 @@ Public Class UnitFrm
             Me.UnitMasterBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             MsgBox("Deleted")
+            DisposeOldControls()
             Controls.Clear()
             InitializeComponent()
             UnitFrm_Load(e, e)
         Else
             MsgBox("This Unit Asinged Another Vouchers. Can't Delete.")
+            Me.ItemMasterBindingSource.RemoveFilter()
+            Me.MainBindingSource.RemoveFilter()
 
         End If
     End Sub
