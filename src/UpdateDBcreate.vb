@@ -50,6 +50,7 @@ Public Class UpdateDBcreate
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         ' Each handler calls the next one directly. Clicking any single button runs every later
         ' step as well, ending with the form closing and UpdateDB opening.
         ReOrd_Click(sender, e)
@@ -63,6 +64,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         PrefixSuffics_Click(sender, e)
     End Sub
 
@@ -79,6 +81,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         VCInv_Click(sender, e)
     End Sub
 
@@ -91,6 +94,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         PrintVcNo_Click(sender, e)
     End Sub
 
@@ -103,6 +107,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         BillWiseSettleTbl_Click(sender, e)
     End Sub
 
@@ -117,6 +122,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         SettlementBtn_Click(sender, e)
     End Sub
 
@@ -131,6 +137,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         TaxTbl_Click(sender, e)
     End Sub
 
@@ -143,6 +150,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         TxtblMain_Click(sender, e)
     End Sub
 
@@ -155,6 +163,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         TxtblMS_Click(sender, e)
     End Sub
 
@@ -167,6 +176,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         GoodsBtn_Click(sender, e)
     End Sub
 
@@ -225,6 +235,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         mrponmain_Click(sender, e)
     End Sub
 
@@ -237,6 +248,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         DiscTot_Click(sender, e)
     End Sub
 
@@ -249,6 +261,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         MSTx_Click(sender, e)
     End Sub
 
@@ -261,6 +274,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         ' The wait cursor set in Button1_Click is cleared here, before the last two steps run.
         ' DiscPerSingle_Click clears it again for when it is clicked alone.
         Me.Cursor = Cursors.Default
@@ -282,7 +296,9 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        On Error GoTo -1
         On Error GoTo L1
+        If vcon3 IsNot Nothing Then vcon3.Close()
         Dim vcon31 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon31.Open()
         Dim vcmd31 As New System.Data.OleDb.OleDbCommand("", vcon31)
@@ -290,7 +306,9 @@ L0:
         vcmd31.ExecuteNonQuery()
         vcon31.Close()
 L1:
+        On Error GoTo -1
         On Error GoTo L2
+        If vcon31 IsNot Nothing Then vcon31.Close()
         Dim vcon32 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon32.Open()
         Dim vcmd32 As New System.Data.OleDb.OleDbCommand("", vcon32)
@@ -298,7 +316,9 @@ L1:
         vcmd32.ExecuteNonQuery()
         vcon32.Close()
 L2:
+        On Error GoTo -1
         On Error GoTo L3
+        If vcon32 IsNot Nothing Then vcon32.Close()
         Dim vcon33 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon33.Open()
         Dim vcmd33 As New System.Data.OleDb.OleDbCommand("", vcon33)
@@ -306,7 +326,9 @@ L2:
         vcmd33.ExecuteNonQuery()
         vcon33.Close()
 L3:
+        On Error GoTo -1
         On Error GoTo L4
+        If vcon33 IsNot Nothing Then vcon33.Close()
         Dim vcon34 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon34.Open()
         Dim vcmd34 As New System.Data.OleDb.OleDbCommand("", vcon34)
@@ -314,7 +336,9 @@ L3:
         vcmd34.ExecuteNonQuery()
         vcon34.Close()
 L4:
+        On Error GoTo -1
         On Error GoTo L5
+        If vcon34 IsNot Nothing Then vcon34.Close()
         Dim vcon35 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon35.Open()
         Dim vcmd35 As New System.Data.OleDb.OleDbCommand("", vcon35)
@@ -322,7 +346,9 @@ L4:
         vcmd35.ExecuteNonQuery()
         vcon35.Close()
 L5:
+        On Error GoTo -1
         On Error GoTo L6
+        If vcon35 IsNot Nothing Then vcon35.Close()
         Dim vcon36 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon36.Open()
         Dim vcmd36 As New System.Data.OleDb.OleDbCommand("", vcon36)
@@ -330,7 +356,9 @@ L5:
         vcmd36.ExecuteNonQuery()
         vcon36.Close()
 L6:
+        On Error GoTo -1
         On Error GoTo L7
+        If vcon36 IsNot Nothing Then vcon36.Close()
         Dim vcon37 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
         vcon37.Open()
         Dim vcmd37 As New System.Data.OleDb.OleDbCommand("", vcon37)
@@ -338,6 +366,7 @@ L6:
         vcmd37.ExecuteNonQuery()
         vcon37.Close()
 L7:
+        If vcon37 IsNot Nothing Then vcon37.Close()
     End Sub
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         ' Typing this word shows the hidden drop button, and any other text hides it again. The
@@ -362,6 +391,7 @@ L7:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         DiscPerSingle_Click(sender, e)
     End Sub
 
@@ -374,6 +404,7 @@ L0:
         vcmd3.ExecuteNonQuery()
         vcon3.Close()
 L0:
+        If vcon3 IsNot Nothing Then vcon3.Close()
         Me.Cursor = Cursors.Default
         ' This is the end of the chain. This form closes, and control passes to the UpdateDB
         ' dialog as the next update step.
