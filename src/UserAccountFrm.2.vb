@@ -153,6 +153,7 @@ Partial Public Class UserAccountFrm
         MsgBox("Updated")
         ' The form is rebuilt and reloaded so every grid shows the saved names. The shape is then
         ' stretched over the whole form, and the new button and cursor are reset.
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         UserAccountFrm_Load(e, e)
@@ -189,6 +190,7 @@ Partial Public Class UserAccountFrm
 
     'Refresh form
     Private Sub RefreshBtn_Click(sender As Object, e As EventArgs) Handles RefreshBtn.Click
+        DisposeOldControls()
         Me.Controls.Clear()
         InitializeComponent()
         UserAccountFrm_Load(e, e)

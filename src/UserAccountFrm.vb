@@ -695,25 +695,31 @@ Partial Public Class UserAccountFrm
             ' be a pending new row and be left out of the update.
             Me.Validate()
             Me.UserPermissionsBindingSource.EndEdit()
-            ' UpdateAll sends the pending changes in RPDataDataSet to the database through the
-            ' adapters the manager holds. Permissions are saved before the user row. If the second
-            ' save fails, the permission rows for the new name are already stored.
-            Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
 
 
             ' The UserSingle row is still pending from its AddNew until this EndEdit, because
             ' later AddNew calls were on a different binding source and did not commit it.
             Me.Validate()
             Me.UserSingleBindingSource.EndEdit()
-            ' Nothing in this handler catches a failed update. An exception from either save
-            ' leaves the handler before the success message and before the form is reset, so the
-            ' entered values stay on screen.
-            Me.UserSingleTableAdapter.Update(Me.RPDataDataSet)
+            ' A failed user save discards the unsaved rows of this attempt and is raised again.
+            ' An exception from either save leaves the handler before the success message and
+            ' before the form is reset, so the entered values stay on screen.
+            Try
+                Me.UserSingleTableAdapter.Update(Me.RPDataDataSet)
+            Catch
+                Me.RPDataDataSet.RejectChanges()
+                Throw
+            End Try
+            ' UpdateAll sends the pending changes in RPDataDataSet to the database through the
+            ' adapters the manager holds. The user row is saved before the permissions, so a
+            ' failed user save stores no permission rows.
+            Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
             ' Reaching this line means both updates returned without raising an error.
             MsgBox("Successfully Created")
             ' Clearing the controls and rerunning InitializeComponent recreates every designer
             ' control with its designer defaults. This is how the text boxes, combo box and grids
             ' come back empty for the next account.
+            DisposeOldControls()
             Me.Controls.Clear()
             Me.InitializeComponent()
             ' Load fires only once for a form that is already shown, so its handler is called by
@@ -731,6 +737,13 @@ Partial Public Class UserAccountFrm
             Button6.Enabled = True
             Me.Cursor = Cursors.Default
         End If
+    End Sub
+
+    Private Sub DisposeOldControls()
+        For i As Integer = Controls.Count - 1 To 0 Step -1
+            Controls(i).Dispose()
+        Next
+        If components IsNot Nothing Then components.Dispose()
     End Sub
 
 End Class
