@@ -124,6 +124,7 @@ Public Class VoucherSettingsFrm
 
         ' Cells(3) is the Permission column, because the hidden ID and VoucherMode columns still
         ' count in the index. This line needs a current row to exist.
+        If Me.ComboBox1.SelectedIndex = -1 Then Exit Sub
         Me.VoucherSettingsDataGridView.CurrentRow.Cells(3).Value = Me.ComboBox1.Text
     End Sub
 
