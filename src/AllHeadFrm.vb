@@ -40,10 +40,10 @@ Public Class AllHeadFrm
 
         ComboBox1.Items.Clear()
 
-        Dim patch As String = Environment.CurrentDirectory() & "\Templates\Reports\HeadReview"
+        Dim patch As String = My.Application.Info.DirectoryPath & "\Templates\Reports\HeadReview"
 
         ' GetFiles throws if the template folder is missing, and Load then stops here.
-        Dim allFiles() As String = IO.Directory.GetFiles(patch)
+        Dim allFiles() As String = IO.Directory.GetFiles(patch, "*.rdlc")
 
         For Each file As String In allFiles
             ComboBox1.Items.Add(IO.Path.GetFileNameWithoutExtension(file))
@@ -134,7 +134,7 @@ L1:
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         If CheckBox1.Checked = True Then
-            ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory() & "\Templates\Reports\HeadReview\" & ComboBox1.Text & ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\HeadReview\" & ComboBox1.Text & ".rdlc"
 
         End If
 
@@ -145,6 +145,7 @@ L1:
     End Sub
 
     Private Sub HeadAllRptDataGridView_DoubleClick(sender As Object, e As EventArgs) Handles HeadAllRptDataGridView.DoubleClick
+        If HeadAllRptDataGridView.CurrentRow Is Nothing Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         VcName.Text = HeadAllRptDataGridView.CurrentRow.Cells(0).Value
         HedRptSecletorFrm.MdiParent = Form1
@@ -163,7 +164,7 @@ L1:
         If ViewReport.Text = "Print Preview" Then
 
             If CheckBox1.Checked = True Then
-                ReportViewer1.LocalReport.ReportPath = Environment.CurrentDirectory() & "\Templates\Reports\HeadReview\" & ComboBox1.Text & ".rdlc"
+                ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\Templates\Reports\HeadReview\" & ComboBox1.Text & ".rdlc"
 
             End If
 
