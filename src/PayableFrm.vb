@@ -78,20 +78,20 @@ l0:
                 ' the raw sum.
                 If Form1.DecimalPlTextBox.Text = "2" Then
                     Tottal.Text = String.Format("{0:n2}", CDbl(Tottal.Text))
-                    Tottal.Text = Tottal.Text.Replace(",", String.Empty)
+                    Tottal.Text = Tottal.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
                 End If
 
                 If Form1.DecimalPlTextBox.Text = "3" Then
                     Tottal.Text = String.Format("{0:n3}", CDbl(Tottal.Text))
-                    Tottal.Text = Tottal.Text.Replace(",", String.Empty)
+                    Tottal.Text = Tottal.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
                 End If
                 If Form1.DecimalPlTextBox.Text = "4" Then
                     Tottal.Text = String.Format("{0:n4}", CDbl(Tottal.Text))
-                    Tottal.Text = Tottal.Text.Replace(",", String.Empty)
+                    Tottal.Text = Tottal.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
                 End If
                 If Form1.DecimalPlTextBox.Text = "5" Then
                     Tottal.Text = String.Format("{0:n5}", CDbl(Tottal.Text))
-                    Tottal.Text = Tottal.Text.Replace(",", String.Empty)
+                    Tottal.Text = Tottal.Text.Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, String.Empty)
                 End If
                 ' The filter must be applied before PerViewTextBox is read, so that the current
                 ' user's Dash Board permission decides.
@@ -106,6 +106,16 @@ l0:
             End If
 
 
+        Else
+            nextingtimer.Enabled = False
+            Tottal.Text = 0
+            Form1.UserPermissionsBindingSource.Filter = "UserName = '" & Form1.UserLabel.Text.Replace("'", "''") & "'and PerVoucher ='Dash Board'"
+            If Form1.PerViewTextBox.Text = "Block" Then
+                MenueRetailFrm.supplier.Text = "Hidden"
+            Else
+                MenueRetailFrm.supplier.Text = Tottal.Text
+            End If
+            Me.Close()
         End If
 
     End Sub
