@@ -344,4 +344,21 @@ Public Class ReportTests
         Assert.Equal(0, f.HeadAllRptBindingSource.Position)
         f.Close()
     End Sub
+
+    ' With no bank account the dashboard shows 0 for the bank, as it does for an account without entries.
+    <Fact>
+    Public Sub DashboardShowsNoughtForTheBankWhenThereIsNoBankAccount()
+        Vouchers()
+        Dim m = Forms.MenueRetailFrm
+        Dim shown = Function() Not m.DashRefresh.Enabled AndAlso {m.Cash, m.bank, m.customer, m.supplier, m.StockValTxt}.All(Function(t) t.Text <> "Loading")
+        Assert.True(WaitFor(shown, 30))
+        Scalar("UPDATE LedgerNamesMaster SET LedgerType = 'RpNoBank' WHERE LedgerType = 'BANK'")
+        Try
+            m.Button9.PerformClick()
+            Assert.True(WaitFor(shown, 30))
+            Assert.Equal("0", m.bank.Text)
+        Finally
+            Scalar("UPDATE LedgerNamesMaster SET LedgerType = 'BANK' WHERE LedgerType = 'RpNoBank'")
+        End Try
+    End Sub
 End Class
