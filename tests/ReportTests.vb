@@ -361,4 +361,22 @@ Public Class ReportTests
             Scalar("UPDATE LedgerNamesMaster SET LedgerType = 'BANK' WHERE LedgerType = 'RpNoBank'")
         End Try
     End Sub
+
+    ' The statement's opening row has no voucher number: double-clicking it opens nothing.
+    <Fact>
+    Public Sub HeadStatementsOpeningRowOpensNoVoucher()
+        Vouchers()
+        Forms.Form1.AccountHeadReportToolStripMenuItem.PerformClick()
+        Dim f = Forms.HedRptSecletorFrm
+        f.ComboBox1.Text = "RpSupplier"
+        f.NewFrom.Value = March : f.NewTo.Value = March.AddDays(30)
+        f.ViewReport.PerformClick()
+        Dim h = Forms.HeadReportFrm2, g = h.LedgerReportDataGridView
+        Assert.True(WaitFor(Function() Not h.Nexting.Enabled))
+        g.CurrentCell = g.Rows(0).Cells(1)
+        Assert.Equal("Opening", g.CurrentRow.Cells(1).Value & "")
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {EventArgs.Empty})
+        Assert.Equal("", h.VCNo.Text)
+        h.Close() : f.Close()
+    End Sub
 End Class
