@@ -379,4 +379,25 @@ Public Class ReportTests
         Assert.Equal("", h.VCNo.Text)
         h.Close() : f.Close()
     End Sub
+
+    ' A head whose name has an apostrophe is reviewed like any other.
+    <Fact>
+    Public Sub AccountReviewTakesAHeadWithAnApostrophe()
+        Vouchers()
+        Scalar("INSERT INTO LedgerNamesMaster (LedgerName, LedgerType, LedgerACGroup) VALUES ('RpOwner''s Capital', 'Capital Account', 'Capital Accounts')")
+        Scalar("INSERT INTO LedgerMaster (LedName, LedDate, LedVtype, LedVno, LedDebit, LedCredit) VALUES ('RpOwner''s Capital', '2021-03-01 00:00:00', 'Journal', 906, 0, 40)")
+        Try
+            Forms.MenueRetailFrm.Button7.PerformClick()
+            Dim f = Forms.AccRptSmart
+            Assert.True(WaitFor(Function() Not f.Timer1.Enabled And Not f.nextingtimer.Enabled, 30))
+            f.ComboBox1.Text = "ALL"
+            f.SearchBtn.PerformClick()
+            Assert.True(WaitFor(Function() Not f.nextingtimer.Enabled, 30))
+            Assert.Equal({"RpOwner's Capital", "Capital Account", -40D}, Row(f.HeadAllRptDataGridView, 0, "RpOwner's Capital"))
+            f.Close()
+        Finally
+            Scalar("DELETE FROM LedgerMaster WHERE LedName = 'RpOwner''s Capital'")
+            Scalar("DELETE FROM LedgerNamesMaster WHERE LedgerName = 'RpOwner''s Capital'")
+        End Try
+    End Sub
 End Class
