@@ -26,15 +26,15 @@ Public Class InvoiceDesigns
 
     ''' <summary>
     ''' Lists the templates, each time the kept dialog is shown, the way the print form that opened it
-    ''' reads them: every file of CurrentDirectory\Templates\Invoices (PmtRptPrintForm: \Templates\Vouchers),
+    ''' reads them: every .rdlc file of <program folder>\Templates\Invoices (PmtRptPrintForm: \Templates\Vouchers),
     ''' by name without extension. A missing folder leaves the list empty.
     ''' </summary>
     Private Sub InvoiceDesigns_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        Dim folder As String = String.Concat(Environment.CurrentDirectory, If(TypeOf Form1.ActiveMdiChild Is PmtRptPrintForm, "\Templates\Vouchers", "\Templates\Invoices"))
+        Dim folder As String = String.Concat(My.Application.Info.DirectoryPath, If(TypeOf Form1.ActiveMdiChild Is PmtRptPrintForm, "\Templates\Vouchers", "\Templates\Invoices"))
         FolderLabel.Text = "Templates in " & folder
         ListBox1.Items.Clear()
         On Error GoTo L0
-        For Each foundFile As String In Directory.GetFiles(folder)
+        For Each foundFile As String In Directory.GetFiles(folder, "*.rdlc")
             ListBox1.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
         Next
 L0:
