@@ -400,4 +400,22 @@ Public Class ReportTests
             Scalar("DELETE FROM LedgerNamesMaster WHERE LedgerName = 'RpOwner''s Capital'")
         End Try
     End Sub
+
+    ' The re-order level report keeps the available quantity of an item above its minimum quantity (none set here).
+    <Fact>
+    Public Sub ReOrderLevelReportKeepsTheStockOfAnItemAboveItsMinimum()
+        Vouchers()
+        Forms.Form1.StockReportToolStripMenuItem1.PerformClick()
+        Dim f = Forms.StockRptSelectFrm
+        f.DateTimePicker3.Value = March : f.DateTimePicker2.Value = March.AddDays(30)
+        f.RptMode.Text = "Re Order Level"
+        Using boxes As New MessageBoxes
+            f.ViewReport.PerformClick()
+            Dim s = Forms.StockRptFrm
+            Assert.True(WaitFor(Function() Not s.Sval.Enabled, 60))
+            Assert.Equal(7D, CDec(Scalar("SELECT ItemAvailableQty FROM ItemMaster WHERE ItemCode = 'RPI1'")))
+            s.Close()
+        End Using
+        f.Close()
+    End Sub
 End Class
