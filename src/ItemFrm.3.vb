@@ -75,6 +75,7 @@ Partial Public Class ItemFrm
     ''' unsaved entry on any tab is lost.
     ''' </summary>
     Private Sub Button6_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshBtn.Click
+        DisposeOldControls()
         Me.Controls.Clear()
         Me.InitializeComponent()
         Call ItemFrm_Load(e, e)
@@ -361,6 +362,7 @@ Partial Public Class ItemFrm
         ' The form is then rebuilt, which throws away the entry.
         If ListBox1.Text = ItemCodeTextBox1.Text And Not ItemNameTextBox1.Text = ListBox2.Text Then
             MsgBox("This item code already exist.")
+            DisposeOldControls()
             Me.Controls.Clear()
             Me.InitializeComponent()
             Call ItemFrm_Load(e, e)
