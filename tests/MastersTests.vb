@@ -433,6 +433,25 @@ Public Class MastersTests
         Assert.Equal("M22 Candy", Scalar("SELECT ItemCategory FROM ItemMaster WHERE ItemCode = 'M22T'"))
         Assert.Equal("M22 Candy", Scalar("SELECT MCategory FROM Main WHERE MItemCode = 'M22T'"))
     End Sub
+
+    ' A head's first tax number goes into its own vouchers only, not into every voucher without one.
+    <Fact>
+    Public Sub AHeadsNewTaxNumberReachesOnlyItsOwnVouchers()
+        Start()
+        Scalar("INSERT INTO LedgerNamesMaster (LedgerName, LedgerID, LedgerType, LedgerACGroup, LedgerType2, LedTaxNo) VALUES ('M23 Own Traders', 'M23 Own Traders', 'CUSTOMER', 'Current Assets', 'Normal', '')")
+        Scalar("INSERT INTO Main (MParty, MTaxNo, MVoucherMode) VALUES ('M23 Own Traders', '', 'M23'), ('M23 Other Traders', '', 'M23')")
+        Scalar("INSERT INTO MainSingle (MSParty, MSTaxNo, MSVoucherMode) VALUES ('M23 Own Traders', '', 'M23'), ('M23 Other Traders', '', 'M23')")
+        Dim f = Open(Sub() Forms.Form1.CustomerHeadToolStripMenuItem.PerformClick(), Function() Forms.LedgerFrm)
+        Using boxes As New MessageBoxes
+            f.SearchText2.Text = "M23 Own"
+            f.EditBtn.PerformClick()
+            f.LedTaxNoTextBox2.Text = "TX M23"
+            f.Button1.PerformClick()
+            Assert.Equal({"Updated"}, boxes.Texts)
+        End Using
+        Assert.Equal("M23 Other Traders|,M23 Own Traders|TX M23", Scalar("SELECT group_concat(MParty || '|' || MTaxNo) FROM (SELECT MParty, MTaxNo FROM Main WHERE MVoucherMode = 'M23' ORDER BY 1)"))
+        Assert.Equal("M23 Other Traders|,M23 Own Traders|TX M23", Scalar("SELECT group_concat(MSParty || '|' || MSTaxNo) FROM (SELECT MSParty, MSTaxNo FROM MainSingle WHERE MSVoucherMode = 'M23' ORDER BY 1)"))
+    End Sub
 End Class
 
 ' The company master's and the data location's jobs, which end with End: run by Program.Main in a child process.
