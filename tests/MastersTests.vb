@@ -452,6 +452,20 @@ Public Class MastersTests
         Assert.Equal("M23 Other Traders|,M23 Own Traders|TX M23", Scalar("SELECT group_concat(MParty || '|' || MTaxNo) FROM (SELECT MParty, MTaxNo FROM Main WHERE MVoucherMode = 'M23' ORDER BY 1)"))
         Assert.Equal("M23 Other Traders|,M23 Own Traders|TX M23", Scalar("SELECT group_concat(MSParty || '|' || MSTaxNo) FROM (SELECT MSParty, MSTaxNo FROM MainSingle WHERE MSVoucherMode = 'M23' ORDER BY 1)"))
     End Sub
+
+    ' A head whose name has an apostrophe is made, found and deleted.
+    <Fact>
+    Public Sub AHeadNamedWithAnApostropheIsMadeAndDeleted()
+        Dim f = Open(Sub() Forms.Form1.CustomerHeadToolStripMenuItem.PerformClick(), Function() Forms.LedgerFrm)
+        Using boxes As New MessageBoxes
+            NewHead(f, "M23 O'Neil")
+            f.SearchText2.Text = "M23 O'Neil"
+            f.DeleteBtn.PerformClick()
+            f.Button2.PerformClick()
+            Assert.Equal({"Deleted"}, boxes.Texts)
+        End Using
+        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM LedgerNamesMaster WHERE LedgerName = 'M23 O''Neil'"))
+    End Sub
 End Class
 
 ' The company master's and the data location's jobs, which end with End: run by Program.Main in a child process.
