@@ -466,6 +466,27 @@ Public Class MastersTests
         End Using
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM LedgerNamesMaster WHERE LedgerName = 'M23 O''Neil'"))
     End Sub
+
+    ' A unit that could not be deleted is still renamed in all its items afterwards.
+    <Fact>
+    Public Sub AUnitThatCouldNotBeDeletedIsRenamedInAllItsItems()
+        Start()
+        Scalar("INSERT INTO UnitMaster (UnitName) VALUES ('M23 Box'), ('M23 Crate')")
+        Scalar("INSERT INTO ItemMaster (ItemCode, ItemName, ItemUnit) VALUES ('M23A', 'M23 Nails', 'M23 Box'), ('M23B', 'M23 Screws', 'M23 Crate')")
+        Forms.MenueRetailFrm.Button1.PerformClick()
+        Dim f = Open(Sub() Forms.MenueRetailFrm.UnitBtn.PerformClick(), Function() Forms.UnitFrm)
+        Using boxes As New MessageBoxes
+            f.ComboBox1.Text = "M23 Crate"
+            f.DeleteBtn.PerformClick()
+            f.Button2.PerformClick()
+            f.ComboBox1.Text = "M23 Box"
+            f.EditBtn.PerformClick()
+            f.UnitNameTextBox1.Text = "M23 Carton"
+            f.Button1.PerformClick()
+            Assert.Equal({"This Unit Asinged Another Vouchers. Can't Delete.", "Updated"}, boxes.Texts)
+        End Using
+        Assert.Equal("M23 Carton", Scalar("SELECT ItemUnit FROM ItemMaster WHERE ItemCode = 'M23A'"))
+    End Sub
 End Class
 
 ' The company master's and the data location's jobs, which end with End: run by Program.Main in a child process.
