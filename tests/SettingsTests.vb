@@ -328,9 +328,8 @@ Public Class SettingsTests
                 AnswerFileDialog(notes)
                 docs.AttachBtn.PerformClick()
                 Assert.Single(boxes.Texts)
-                ' The new row has no picture: its cell shows the null image, and the window draws it and goes on.
-                Assert.Equal("S24-1", docs.AttachDataGridView.CurrentRow.Cells(2).Value)
-                Assert.Null(docs.AttachDataGridView1.CurrentRow.Cells(0).FormattedValue)
+                ' No row is added without a picture, and the window draws and goes on.
+                Assert.Equal(0, docs.AttachBindingSource.Count)
                 docs.Refresh()
                 Assert.True(docs.Visible)
             Finally
