@@ -516,4 +516,34 @@ Public Class VoucherTests
         Assert.Equal("VT1 4 12 " & Customer & "|VT2 1 30 " & Customer, Scalar("SELECT group_concat(MItemCode || ' ' || CAST(MQty AS INTEGER) || ' ' || CAST(MSrate AS INTEGER) || ' ' || MParty, '|') FROM (SELECT * FROM Main WHERE MVoucherMode = 'Sales' AND MPurInv = " & no & " ORDER BY ID)"))
         Assert.Equal(empty, Scalar("SELECT count(*) FROM Main WHERE MItemCode IS NULL"))
     End Sub
+
+    ' A party with a 10% discount on a sales return, a purchase return and a purchase order: the discount is taken of
+    ' the rate the line is priced at, the sale price on a sales return as on a sale, the cost on a purchase return or
+    ' order as on a purchase. Two of item one (cost 10, sale 15): the bill shown and the bill saved.
+    <Theory>
+    <InlineData("SalesReturnToolStripMenuItem1", "Sales Return", "CUSTOMER", 27)>
+    <InlineData("PurchaseReturnToolStripMenuItem1", "Purchase Return", "SUPPLIER", 18)>
+    <InlineData("PurchaseOrderToolStripMenuItem1", "Purchase Order", "SUPPLIER", 18)>
+    Public Sub PartyDiscountIsTakenOfTheRateTheLineIsPricedAt(item As String, kind As String, side As String, net As Integer)
+        Prepare()
+        Dim head = "VchT Disc " & side
+        If CLng(Scalar("SELECT count(*) FROM LedgerNamesMaster WHERE LedgerName = '" & head & "'")) = 0 Then
+            Scalar("INSERT INTO LedgerNamesMaster (LedgerName, LedgerID, LedgerType, LedgerLimits, LedgerType2, LedDiscPer) VALUES ('" & head & "', '" & head & "', '" & side & "', 0, 'Normal', '10')")
+        End If
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu(item)), no = m.VcNoMain.Text
+            Party(m, head)
+            AddLine(m, "VchT Item One", 2)
+            Assert.Equal(net, Val(m.BillAmountNet.Text))
+            If kind = "Purchase Order" Then
+                m.SaveButn.PerformClick()
+                Assert.True(WaitFor(Function() Forms.PurchasePrintFrm.Visible), "print window not opened")
+            Else
+                Pay(m, Function(p) p.MOPCashBtn, Function(p) p.CashSaveBtn)
+            End If
+            Assert.Equal(CDec(net), CDec(Scalar("SELECT MSNetAmt FROM MainSingle WHERE MSVoucherMode = '" & kind & "' AND MSPurInv = " & no)))
+            Forms.PurchasePrintFrm.Button4.PerformClick()
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
 End Class
