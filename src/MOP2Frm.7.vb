@@ -9,11 +9,11 @@ Partial Class MOP2Frm
     ''' </summary>
     Private Sub BankTimer_Tick(sender As Object, e As EventArgs) Handles BankTimer.Tick
         If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and CunversionHead =" & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and CunversionHead =" & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
             If MainTransaction.INOUTText.Text = "IN" Then
-                ' An On Error GoTo stays in force for the rest of the method until the next On
-                ' Error statement replaces it, not just for the next line.
+                ' An On Error GoTo stays in force until the next On Error statement replaces it,
+                ' not just for the next line; the two at SalesInCalc reset it and turn it off.
                 On Error GoTo SalesInCalc
                 ' A DBNull or blank discount gives an empty or whitespace string and is set to
                 ' "0", so the multiplications below get a number. If the cell holds Nothing,
@@ -23,6 +23,8 @@ Partial Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 SalesInCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Per-line figures. Quantity is cell 3, discount per unit is cell 13 and tax rate
                 ' in percent is cell 7. IN rows are priced at cost (cell 5). Example: qty 4, cost
                 ' 50, discount 2, tax 10 gives 4*50 - 2*4 = 192 before tax.
@@ -73,7 +75,7 @@ SalesInCalc:
                 ' and sales price are left as they were.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Master cost takes the row's cost and master sales price takes the row's
                         ' price. Update is called right away for this one item, so the master
                         ' change is saved even if the bill-level save below is not reached on this
@@ -88,7 +90,7 @@ SalesInCalc:
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
                     ' Narrows MainBindingSource3 to this item's rows of the same voucher type (the
                     ' form title) before the AvgCostingGrid totals are read.
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
                     Dim AvgQtyInt As String = 0
                     ' The running total is held as text. With Option Strict off, String + number
                     ' adds numerically, but String + String joins the two. So this sums correctly
@@ -116,7 +118,7 @@ SalesInCalc:
                     ' 1234.5.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Only the cost is replaced by the average; the sales price still comes
                         ' from the row's cell 6.
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
@@ -133,6 +135,8 @@ SalesInCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 SalesOutCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' OUT rows are priced at the sales price (cell 6) instead of cost. Example: qty 4,
                 ' price 60, discount 2, tax 10 give 232 before tax, 5.8 tax per unit and 255.2
                 ' with tax.
@@ -173,6 +177,8 @@ SalesOutCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 SalesSrinCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -210,6 +216,8 @@ SalesSrinCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 SalesProutCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -239,7 +247,7 @@ SalesProutCalc:
                 MainTransaction.MainDataGridView.CurrentRow.Cells(23).Value = MainTransaction.ReferMain.Text
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -249,7 +257,7 @@ SalesProutCalc:
                 End If
 
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
                     Dim AvgQtyInt As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
                         AvgQtyInt += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -265,7 +273,7 @@ SalesProutCalc:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -282,12 +290,12 @@ SalesProutCalc:
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 TotalInt += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            MainTransaction.TotalBillAmt.Text = Val(TotalInt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             Dim TaxTotalint As String = 0
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 TaxTotalint += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = TaxTotalint
+            MainTransaction.TotalBillAmt.Text = Val(TotalInt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
             If MainTransaction.COUNT.Text = MainTransaction.intexlxt.Text Then
                 If MainTransaction.CheckBox1.Checked = True Then
@@ -504,8 +512,8 @@ SalesNextDone:
         ' Same line, total, save and print sequence as the branch above, for Sales Return and
         ' Purchase titles. Only the settled marking and the ledger amounts differ.
         If MainTransaction.Text = "Sales Return" Or MainTransaction.Text = "Purchase" Then
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and CunversionHead =" & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and CunversionHead =" & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
             If MainTransaction.INOUTText.Text = "IN" Then
                 ' The handler jumps to PurchaseInCalc on a Nothing discount cell, exactly as in
                 ' the sales branch.
@@ -514,6 +522,8 @@ SalesNextDone:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 PurchaseInCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -545,7 +555,7 @@ PurchaseInCalc:
                 ' unit conversion is off, and it is saved immediately.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -554,7 +564,7 @@ PurchaseInCalc:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
                     Dim AvgQtyInt As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
                         AvgQtyInt += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -570,7 +580,7 @@ PurchaseInCalc:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -585,6 +595,8 @@ PurchaseInCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 PurchaseOutCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' OUT rows use the sales price (cell 6) and also set profit in cell 16.
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
@@ -623,6 +635,8 @@ PurchaseOutCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 PurchaseSrinCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -659,6 +673,8 @@ PurchaseSrinCalc:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 PurchaseProutCalc:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value) - (MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value)
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value
@@ -688,7 +704,7 @@ PurchaseProutCalc:
                 MainTransaction.MainDataGridView.CurrentRow.Cells(23).Value = MainTransaction.ReferMain.Text
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -697,7 +713,7 @@ PurchaseProutCalc:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'" & "and MVoucherMode =" & "'" & MainTransaction.Text & "'"
                     Dim AvgQtyInt As String = 0
                     For i As Integer = 0 To MainTransaction.AvgCostingGrid.RowCount - 1 Step +1
                         AvgQtyInt += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -713,7 +729,7 @@ PurchaseProutCalc:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = " & "'" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -727,12 +743,12 @@ PurchaseProutCalc:
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 TotalInt += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            MainTransaction.TotalBillAmt.Text = Val(TotalInt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             Dim TaxTotalint As String = 0
             For i As Integer = 0 To MainTransaction.MainDataGridView.RowCount - 1 Step +1
                 TaxTotalint += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
             MainTransaction.TotalTaxTxt.Text = TaxTotalint
+            MainTransaction.TotalBillAmt.Text = Val(TotalInt) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
             ' The bill-level save runs only when COUNT equals intexlxt.
             If MainTransaction.COUNT.Text = MainTransaction.intexlxt.Text Then
