@@ -12,14 +12,13 @@ Partial Public Class MOP2Frm
         'purchase and salse mode
         If MainTransaction.Text = "Sales" Or MainTransaction.Text = "Purchase Return" Or MainTransaction.Text = "Cash Memo" Or MainTransaction.Text = "POS" Or MainTransaction.Text = "Services" Then
             ' This narrows the item master to the line's item code in Cells(1).
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
             ' This narrows the unit-conversion rows to this item and the unit named in Cells(4),
             ' so the factor read further down comes from the matching row.
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
             If MainTransaction.INOUTText.Text = "IN" Then
-                ' The handler set here stays in force until the next On Error statement. Any
-                ' runtime error later in this procedure, not only one from Cells(13), jumps to
-                ' WillCSerror and runs the row calculation again.
+                ' The handler set here is reset and turned off again at WillCSerror, so a runtime
+                ' error later in this procedure does not run the row calculation again.
                 On Error GoTo WillCSerror
                 ' A DBNull cell gives an empty string here and is set to "0", because an empty
                 ' string cannot be converted for the multiplications below. A cell that is Nothing
@@ -28,6 +27,8 @@ Partial Public Class MOP2Frm
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' Cells(14) is the line amount after the per-unit Cells(13) is taken off every
                 ' unit. Worked numbers for this and the next lines use Cells(3) 4, Cells(5) 25,
                 ' Cells(13) 2 and Cells(7) 10, giving Cells(14) = 100 - 8 = 92.
@@ -87,7 +88,7 @@ WillCSerror:
                         ' Re-filtering puts this item's row under
                         ' ItemMasterDataGridView.CurrentRow, and the two writes below go to
                         ' whichever row is current there.
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         ' Validate and EndEdit commit the grid edit into its data row before
@@ -101,7 +102,7 @@ WillCSerror:
                     ' The average is taken from AvgCostingGrid after MainBindingSource3 is
                     ' narrowed to this item and to the form's voucher type. This filter has to be
                     ' set before the two loops read the grid.
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     ' Iq is a String, so += adds numerically only while the grid cells hold
                     ' numbers; each step converts the running text back to a number. A cell
                     ' holding text would be appended to Iq instead of added.
@@ -127,7 +128,7 @@ WillCSerror:
                     ' groups with commas and uses a period for decimals.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Only the rounded average, not the raw quotient, becomes the item's cost.
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
@@ -141,13 +142,14 @@ WillCSerror:
             ' Cells(18) instead of Cells(17). It also fills Cells(16) and never touches item
             ' costs.
             If MainTransaction.INOUTText.Text = "OUT" Then
-                ' This replaces the handler set for the IN block, so from here on errors land on
-                ' WillCSerror1.
+                ' Set only for the discount check below, as in the IN block.
                 On Error GoTo WillCSerror1
                 If String.IsNullOrWhiteSpace(MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value.ToString) Then
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror1:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -191,6 +193,8 @@ WillCSerror1:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror2:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -230,6 +234,8 @@ WillCSerror2:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror3:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -260,7 +266,7 @@ WillCSerror3:
                 MainTransaction.MainDataGridView.CurrentRow.Cells(23).Value = MainTransaction.ReferMain.Text
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -269,7 +275,7 @@ WillCSerror3:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     Dim Iq As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
                         Iq += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -284,7 +290,7 @@ WillCSerror3:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -300,19 +306,18 @@ WillCSerror3:
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 tBill += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            ' TotalTaxTxt still holds the tax total from before this tick, because it is refreshed
-            ' from the new line taxes only below. Example: line totals 101.2 and 55, previous tax
-            ' 14.2 and discount 10 give 156.2 - 14.2 + 10 = 152. Moving the tax refresh above this
-            ' line changes the result on any tick where a line's tax changed.
-            MainTransaction.TotalBillAmt.Text = Val(tBill) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
+            ' TotalTaxTxt is refreshed from the line taxes first, so the bill before tax uses this
+            ' tick's tax. Example: line totals 101.2 and 55, tax 14.2 and discount 10 give
+            ' 156.2 - 14.2 + 10 = 152.
             Dim GSTsum As String = 0
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 GSTsum += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
 
             MainTransaction.TotalTaxTxt.Text = GSTsum
+            MainTransaction.TotalBillAmt.Text = Val(tBill) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
 
-            ' Continuing the example with ExtraAccBtn 0 and tax unchanged at 14.2: 152 + 0 + 14.2
+            ' Continuing the example with ExtraAccBtn 0 and tax 14.2: 152 + 0 + 14.2
             ' - 10 = 156.2, which is the plain sum of Cells(15). The discount added back above and
             ' taken off here cancel out, as do the two tax terms.
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
@@ -537,11 +542,11 @@ AlterRowError:
             ' The row calculation here matches the Sales half. This half differs only in which
             ' side of the ledger the party, cash, bank and TittleHead rows land on, and in writing
             ' no settlement status.
-            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
-            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
+            MainTransaction.UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
             If MainTransaction.INOUTText.Text = "IN" Then
-                ' The handler stays in force until the next On Error statement, so later errors in
-                ' this half also jump to WillCSerror4.
+                ' The handler is reset and turned off again at WillCSerror4, so later errors in
+                ' this half do not jump back to it.
                 On Error GoTo WillCSerror4
                 ' A DBNull cell becomes "0" so the multiplications below can convert it; a Nothing
                 ' cell jumps straight to the label.
@@ -549,6 +554,8 @@ AlterRowError:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror4:
+                On Error GoTo -1
+                On Error GoTo 0
                 ' The amounts follow the same worked numbers as the Sales half: 4 × 25 - 4 × 2 =
                 ' 92.
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
@@ -584,7 +591,7 @@ WillCSerror4:
                 ' Cost updates are skipped when unit conversion is on.
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -593,7 +600,7 @@ WillCSerror4:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     Dim Iq As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
                         Iq += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -610,7 +617,7 @@ WillCSerror4:
                     ' The commas are stripped so Val does not stop at the group separator.
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -627,6 +634,8 @@ WillCSerror4:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror5:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -667,6 +676,8 @@ WillCSerror5:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror6:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -705,6 +716,8 @@ WillCSerror6:
                     MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value = "0"
                 End If
 WillCSerror7:
+                On Error GoTo -1
+                On Error GoTo 0
                 MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value - MainTransaction.MainDataGridView.CurrentRow.Cells(13).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value
                 MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value = ((MainTransaction.MainDataGridView.CurrentRow.Cells(14).Value / MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value) * MainTransaction.MainDataGridView.CurrentRow.Cells(7).Value) / 100
                 MainTransaction.MainDataGridView.CurrentRow.Cells(9).Value = (MainTransaction.MainDataGridView.CurrentRow.Cells(3).Value * MainTransaction.MainDataGridView.CurrentRow.Cells(8).Value)
@@ -735,7 +748,7 @@ WillCSerror7:
                 MainTransaction.MainDataGridView.CurrentRow.Cells(23).Value = MainTransaction.ReferMain.Text
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Auto Update Cost & Sales Price On Save" Then
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(5).Value
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -744,7 +757,7 @@ WillCSerror7:
                     End If
                 End If
                 If MainTransaction.UpdateItemHead_Cost_SalesPrice_TextBox.Text = "Update Cost Price As Average Cost" Then
-                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & MainTransaction.Text & "'"
+                    MainTransaction.MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & MainTransaction.Text & "'"
                     Dim Iq As String = 0
                     For i = 0 To MainTransaction.AvgCostingGrid.RowCount - 1
                         Iq += MainTransaction.AvgCostingGrid.Rows(i).Cells(2).Value
@@ -759,7 +772,7 @@ WillCSerror7:
                     MainTransaction.AverageCostTxt.Text = String.Format("{0:n2}", CDbl(MainTransaction.AverageCostTxt.Text))
                     MainTransaction.AverageCostTxt.Text = MainTransaction.AverageCostTxt.Text.Replace(",", String.Empty)
                     If MainTransaction.ItemConversionTextBox.Text <> "UnitConversionEnabled" Then 'unitcodeset2
-                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        MainTransaction.ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainTransaction.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(MainTransaction.AverageCostTxt.Text)
                         MainTransaction.ItemMasterDataGridView.CurrentRow.Cells(7).Value = MainTransaction.MainDataGridView.CurrentRow.Cells(6).Value
                         MainTransaction.Validate()
@@ -774,18 +787,17 @@ WillCSerror7:
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 tBill1 += MainTransaction.MainDataGridView.Rows(i).Cells(15).Value
             Next
-            ' TotalTaxTxt here is still the tax total from before this tick; it is refreshed only
-            ' below.
-            MainTransaction.TotalBillAmt.Text = Val(tBill1) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
+            ' TotalTaxTxt is refreshed from the line taxes first, as in the first branch.
             Dim GSTsum As String = 0
             For i = 0 To MainTransaction.MainDataGridView.RowCount - 1
                 GSTsum += MainTransaction.MainDataGridView.Rows(i).Cells(9).Value
             Next
 
             MainTransaction.TotalTaxTxt.Text = GSTsum
+            MainTransaction.TotalBillAmt.Text = Val(tBill1) - Val(MainTransaction.TotalTaxTxt.Text) + Val(MainTransaction.PurBillDiscountTextBox.Text)
 
-            ' When the tax total is unchanged, this equals the sum of Cells(15) plus ExtraAccBtn,
-            ' because the discount and tax terms cancel.
+            ' This equals the sum of Cells(15) plus ExtraAccBtn, because the discount and tax
+            ' terms cancel.
             MainTransaction.BillAmountNet.Text = Val(MainTransaction.TotalBillAmt.Text) + Val(MainTransaction.ExtraAccBtn.Text) + Val(MainTransaction.TotalTaxTxt.Text) - Val(MainTransaction.PurBillDiscountTextBox.Text)
 
 
