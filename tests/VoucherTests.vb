@@ -546,4 +546,40 @@ Public Class VoucherTests
             Assert.Empty(boxes.Texts)
         End Using
     End Sub
+
+    ' A line taxed at 12.5% (its tax has three decimals, shown rounded to two before saving), saved as a sale in cash, a
+    ' purchase on credit and a sale by bank: the saved total, net amount and postings are the line's own figures.
+    <Fact>
+    Public Sub TaxedLineIsSavedWithItsOwnTotalAndTax()
+        Prepare()
+        If CLng(Scalar("SELECT count(*) FROM ItemMaster WHERE ItemCode = 'VT3'")) = 0 Then
+            Dim ds As New RetailPlus.RPDataDataSet(), items As New RetailPlus.RPDataDataSetTableAdapters.ItemMasterTableAdapter(), r = ds.Tables("ItemMaster").NewRow()
+            items.Connection.ConnectionString = Forms.LoadingFrm.DataLinkFilal.Text
+            r("ItemCode") = "VT3" : r("ItemName") = "VchT Taxed Item" : r("ItemUnit") = "Nos" : r("ItemCostPrice") = 11 : r("ItemSalePrice") = 15
+            r("ItemTaxPer") = 12.5 : r("ItemPurchaseTaxPer") = 12.5 : r("ItemMode") = "Stock"
+            ds.Tables("ItemMaster").Rows.Add(r)
+            items.Update(ds)
+        End If
+        For Each v In {"Sales|Cash|15|16.875", "Purchase|" & Supplier & "|11|-12.375", "Sales|Bank|15|16.875"}
+            Dim p = v.Split("|"c), head = Balance(p(1))
+            Using boxes As New MessageBoxes
+                Dim m = Open(Menu(If(p(0) = "Sales", "SalesPOSBillingToolStripMenuItem", "PurchaseToolStripMenuItem1"))), no = m.VcNoMain.Text
+                If p(0) = "Purchase" Then Party(m, Supplier)
+                AddLine(m, "VchT Taxed Item", 1)
+                If p(1) = "Cash" Then
+                    Pay(m, Function(f) f.MOPCashBtn, Function(f) f.CashSaveBtn)
+                ElseIf p(1) = "Bank" Then
+                    Pay(m, Function(f) f.MOPBankMenueBtn, Function(f) f.MOPBankSaveBtn)
+                Else
+                    Pay(m, Function(f) f.MOPCreditMenueBtn, Function(f) f.CreditSaveBtn2)
+                End If
+                Dim saved = " FROM MainSingle WHERE MSVoucherMode = '" & p(0) & "' AND MSPurInv = " & no
+                Assert.Equal(CDec(p(2)), CDec(Scalar("SELECT MSTottal" & saved)))
+                Assert.Equal(Math.Abs(CDec(p(3))), CDec(Scalar("SELECT MSNetAmt" & saved)))
+                Assert.Equal(head + CDec(p(3)), Balance(p(1)))
+                Forms.PurchasePrintFrm.Button4.PerformClick()
+                Assert.Empty(boxes.Texts)
+            End Using
+        Next
+    End Sub
 End Class
