@@ -102,13 +102,14 @@ Partial Public Class Form1
         Dim oStartInfo As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process()
         With oStartInfo
+            .FileName = MenueRetailFrm.BackupLink.Text
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
         ' If the file is missing, Process.Start throws before the End below is reached, and the
         ' program keeps running.
-        proc = Process.Start(MenueRetailFrm.BackupLink.Text)
+        proc = Process.Start(oStartInfo)
         End
 
     End Sub
@@ -188,11 +189,12 @@ Partial Public Class Form1
         Dim oStartInfo As New System.Diagnostics.ProcessStartInfo
         Dim proc As New System.Diagnostics.Process()
         With oStartInfo
+            .FileName = LogInFrm.RemoteSupportLink.Text
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
         End With
-        proc = Process.Start(LogInFrm.RemoteSupportLink.Text)
+        proc = Process.Start(oStartInfo)
         End
     End Sub
 
