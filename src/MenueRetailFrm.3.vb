@@ -343,6 +343,7 @@ Partial Public Class MenueRetailFrm
         Dim startInfo As New ProcessStartInfo()
         Dim proc = New Process()
         With startInfo
+            .FileName = BackupLink.Text
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas"
@@ -350,7 +351,7 @@ Partial Public Class MenueRetailFrm
         ' If the file is missing, Process.Start throws and the End that follows is not reached.
         ' Otherwise End stops this whole application at once, without raising form closing events,
         ' leaving only the backup tool running.
-        proc = Process.Start(BackupLink.Text)
+        proc = Process.Start(startInfo)
         End
     End Sub
     Private Sub JobCardBtn_Click(sender As Object, e As EventArgs) Handles JobCardBtn.Click
