@@ -224,13 +224,14 @@ Public Class CompanyMaster
         Dim backupProcess As New Process()
 
         With startInfo
+            .FileName = MenueRetailFrm.BackupLink.Text
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .Verb = "runas" ' request elevation
         End With
         ' End right after the launch closes this program, leaving the backup tool running on its
         ' own.
-        backupProcess = Process.Start(MenueRetailFrm.BackupLink.Text)
+        backupProcess = Process.Start(startInfo)
         End
     End Sub
 End Class
