@@ -337,6 +337,24 @@ Public Class SettingsTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SendSmsFromAnEmptyReminderListOpensTheSmsWindow()
+        Start()
+        Dashboard(Forms.MenueRetailFrm.Button17)
+        Dim reminders = Forms.ReminderFrm
+        Try
+            reminders.ComboBox1.Text = "Search By Head"
+            reminders.ComboBox2.Text = "S24 No Such Head"
+            reminders.SearchBtn.PerformClick()
+            Assert.Equal(0, reminders.DiaryDataGridView.Rows.Count)
+            reminders.Button6.PerformClick()
+            Assert.True(Forms.SMSFrm.Visible)
+        Finally
+            Forms.SMSFrm.Close()
+            reminders.Close()
+        End Try
+    End Sub
 End Class
 
 ' The settings jobs that end the program (End), as a child process runs them (Session.Child): the company is chosen
