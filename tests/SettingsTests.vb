@@ -119,6 +119,12 @@ Public Class SettingsTests
                 sms.SMSBtn.PerformClick()
                 Assert.True(WaitFor(Function() File.ReadAllText(kept) <> ""))
                 Assert.Equal("shop1" & vbTab & "9811122233" & vbTab & "Your bill is ready", File.ReadAllText(kept).TrimEnd())
+                ' A message with an ampersand and a plus reaches the gateway whole.
+                sms.Show()
+                sms.MSGTXT.Text = "Tea & cake: 2+1 free"
+                sms.SMSBtn.PerformClick()
+                Assert.True(WaitFor(Function() File.ReadAllLines(kept).Length = 2))
+                Assert.Equal("shop1" & vbTab & "9811122233" & vbTab & "Tea & cake: 2+1 free", File.ReadAllLines(kept)(1))
                 sms.Close()
             Finally
                 gateway.Kill()
