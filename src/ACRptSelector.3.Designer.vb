@@ -1,4 +1,0 @@
-Partial Class ACRptSelector
-    Inherits System.Windows.Forms.Form
-
-End Class
