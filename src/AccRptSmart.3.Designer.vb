@@ -1,4 +1,0 @@
-Partial Class AccRptSmart
-    Inherits System.Windows.Forms.Form
-
-End Class
