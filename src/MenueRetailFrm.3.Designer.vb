@@ -1,4 +1,0 @@
-Partial Class MenueRetailFrm
-    Inherits System.Windows.Forms.Form
-
-End Class
