@@ -1,4 +1,0 @@
-Partial Class UserAccountFrm
-    Inherits System.Windows.Forms.Form
-
-End Class
