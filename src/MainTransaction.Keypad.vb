@@ -31,10 +31,10 @@ Partial Public Class MainTransaction
         ' after copying the quantity and price.
         If TextBox1.Text = "3" Or TextBox1.Text = "5" Or TextBox1.Text = "6" Or TextBox1.Text = "13" Then
 
-            ItemMasterBindingSource.Filter = "ItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'"
+            ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
 
 
-            UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainDataGridView.CurrentRow.Cells(4).Value & "'"
+            UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
 
 
             If INOUTText.Text = "IN" Then

@@ -70,7 +70,7 @@ Partial Public Class MainTransaction
                     End If
 
                     'Sales price 
-                    ItemMasterBindingSource.Filter = "ItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                    ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
 
                     ' With unit conversion on, the conversion row's price is used whatever the
                     ' price list. Otherwise WholeSale takes search cell 4, Retail and None both
@@ -214,7 +214,7 @@ Partial Public Class MainTransaction
 
                     'Sales price
 
-                    ItemMasterBindingSource.Filter = "ItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                    ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                     If ItemConversionTextBox.Text = "UnitConversionEnabled" Then
                         MainDataGridView.CurrentRow.Cells(6).Value = UnitConversionDataGridView.CurrentRow.Cells(4).Value
 
@@ -412,9 +412,9 @@ Partial Public Class MainTransaction
                     ' Only these TextBox1 values get line amounts and bill totals. For any other
                     ' value the line keeps just the copied item data.
                     If TextBox1.Text = "3" Or TextBox1.Text = "5" Or TextBox1.Text = "6" Or TextBox1.Text = "13" Then
-                        ItemMasterBindingSource.Filter = "ItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'"
+                        ItemMasterBindingSource.Filter = "ItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
                         ' Narrows the conversion list to this item and the unit in cell 4.
-                        UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & MainDataGridView.CurrentRow.Cells(4).Value & "'"
+                        UnitConversionBindingSource.Filter = "UnitConvItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'"
 
                         If INOUTText.Text = "IN" Then
 

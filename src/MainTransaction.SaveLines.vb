@@ -24,8 +24,8 @@ Partial Public Class MainTransaction
             ' Both filters must be set before the ItemMaster and UnitConversion grids' current
             ' rows are read further down. They narrow each grid to this line's item in cell 1, and
             ' for conversion also to its unit head in cell 4.
-            ItemMasterBindingSource.Filter = ("ItemCode = '" & Me.MainDataGridView.CurrentRow.Cells(1).Value & "'")
-            UnitConversionBindingSource.Filter = ("UnitConvItemCode = '" & Me.MainDataGridView.CurrentRow.Cells(1).Value & "'and CunversionHead ='" & Me.MainDataGridView.CurrentRow.Cells(4).Value & "'")
+            ItemMasterBindingSource.Filter = ("ItemCode = '" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'")
+            UnitConversionBindingSource.Filter = ("UnitConvItemCode = '" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and CunversionHead ='" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(4).Value).Replace("'", "''") & "'")
 
             ' Every line is marked Non-Processed on each pass, like the header row written later.
             Me.MainDataGridView.CurrentRow.Cells(30).Value = "Non-Processed"
@@ -100,7 +100,7 @@ ErrHand:
                     ' Item master cost and sales price are overwritten with this line's rates only
                     ' when unit conversion is off. They are saved here and again with the voucher.
                     If ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        ItemMasterBindingSource.Filter = ("ItemCode = '" & Me.MainDataGridView.CurrentRow.Cells(1).Value & "'")
+                        ItemMasterBindingSource.Filter = ("ItemCode = '" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'")
                         Me.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Me.MainDataGridView.CurrentRow.Cells(5).Value
                         Me.ItemMasterDataGridView.CurrentRow.Cells(7).Value = Me.MainDataGridView.CurrentRow.Cells(6).Value
 
@@ -116,7 +116,7 @@ ErrHand:
 
                     ' Limits MainBindingSource3 to this item's lines of the same voucher title
                     ' before AvgCostingGrid is summed.
-                    MainBindingSource3.Filter = "MItemCode = '" & Me.MainDataGridView.CurrentRow.Cells(1).Value & "'and MVoucherMode ='" & Me.Text & "'"
+                    MainBindingSource3.Filter = "MItemCode = '" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'and MVoucherMode ='" & Me.Text & "'"
 
                     ' The running totals are Strings. Each + converts both sides to numbers and
                     ' stores the sum back as text. Cell 2 is summed as quantity and cell 4 as
@@ -148,7 +148,7 @@ ErrHand:
                     ' The same conversion rule as the auto-update mode applies: the averaged cost
                     ' is written only when unit conversion is off.
                     If ItemConversionTextBox.Text <> "UnitConversionEnabled" Then
-                        ItemMasterBindingSource.Filter = ("ItemCode = '" & Me.MainDataGridView.CurrentRow.Cells(1).Value & "'")
+                        ItemMasterBindingSource.Filter = ("ItemCode = '" & Convert.ToString(Me.MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'")
                         Me.ItemMasterDataGridView.CurrentRow.Cells(6).Value = Val(AverageCostTxt.Text)
                         Me.ItemMasterDataGridView.CurrentRow.Cells(7).Value = Me.MainDataGridView.CurrentRow.Cells(6).Value
 

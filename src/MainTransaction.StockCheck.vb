@@ -48,7 +48,7 @@ Partial Public Class MainTransaction
     Private Sub negstkchk_Tick(sender As Object, e As EventArgs) Handles negstkchk.Tick
         ' Narrows MainDataGridView2 to the movements of this row's item, so the two sums below
         ' cover that item only.
-        MainBindingSource1.Filter = "MItemCode = '" & MainDataGridView.CurrentRow.Cells(1).Value & "'"
+        MainBindingSource1.Filter = "MItemCode = '" & Convert.ToString(MainDataGridView.CurrentRow.Cells(1).Value).Replace("'", "''") & "'"
         Dim o As String = 0
         Dim k As String
 
