@@ -582,4 +582,28 @@ Public Class VoucherTests
             End Using
         Next
     End Sub
+
+    ' An item whose code holds a quote is sold and saved like any other: the voucher's and the payment window's item
+    ' filters take the code whole.
+    <Fact>
+    Public Sub AnItemWhoseCodeHoldsAQuoteIsSoldInCash()
+        Prepare()
+        If CLng(Scalar("SELECT count(*) FROM ItemMaster WHERE ItemCode = 'VT''4'")) = 0 Then
+            Dim ds As New RetailPlus.RPDataDataSet(), items As New RetailPlus.RPDataDataSetTableAdapters.ItemMasterTableAdapter(), r = ds.Tables("ItemMaster").NewRow()
+            items.Connection.ConnectionString = Forms.LoadingFrm.DataLinkFilal.Text
+            r("ItemCode") = "VT'4" : r("ItemName") = "VchT Quoted Item" : r("ItemUnit") = "Nos" : r("ItemCostPrice") = 5 : r("ItemSalePrice") = 8
+            r("ItemTaxPer") = 0 : r("ItemPurchaseTaxPer") = 0 : r("ItemMode") = "Stock"
+            ds.Tables("ItemMaster").Rows.Add(r)
+            items.Update(ds)
+        End If
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem")), no = m.VcNoMain.Text
+            AddLine(m, "VchT Quoted Item", 2)
+            Pay(m, Function(f) f.MOPCashBtn, Function(f) f.CashSaveBtn)
+            Assert.Equal(16D, CDec(Scalar("SELECT MSNetAmt FROM MainSingle WHERE MSVoucherMode = 'Sales' AND MSPurInv = " & no)))
+            Assert.Equal(2D, CDec(Scalar("SELECT MQty FROM Main WHERE MItemCode = 'VT''4' AND MVoucherMode = 'Sales' AND MPurInv = " & no)))
+            Forms.PurchasePrintFrm.Button4.PerformClick()
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
 End Class
