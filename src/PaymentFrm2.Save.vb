@@ -320,16 +320,13 @@ L0:
                 ' Row count minus 2 leaves the last row in place. With 5 rows the loop runs 0 to 3
                 ' and removes four, always at index 0 because the rest shift down. With one row or
                 ' none the loop does not run.
-                Dim PhRe As Integer = LedgerMasterDataGridView.Rows.Count - 2
-                Dim aHk As Integer
-                For aHk = 0 To PhRe
+                For i = 0 To LedgerMasterDataGridView.Rows.Count - 2
                     LedgerMasterDataGridView.Rows.RemoveAt(0)
                 Next
 
 
                 ' Same pruning for the summary grid.
-                Dim wHk As Integer = PmtRcptSingleDataGridView.Rows.Count - 2
-                For agHk = 0 To wHk
+                For j = 0 To PmtRcptSingleDataGridView.Rows.Count - 2
                     PmtRcptSingleDataGridView.Rows.RemoveAt(0)
                 Next
 
