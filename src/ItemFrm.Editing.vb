@@ -503,40 +503,40 @@ Partial Class ItemFrm
 
         Dim bname As String = ItemNameTextBox1.Text
         Dim mbname As String = ItemNameForBatchEdit.Text
-        Dim abc As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
-        Dim xyz As New System.Data.OleDb.OleDbCommand("Update BatchNoHead Set BatChCus1=@a where BatChCus1=@b", abc)
+        Dim nameConnection As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
+        Dim nameCommand As New System.Data.OleDb.OleDbCommand("Update BatchNoHead Set BatChCus1=@a where BatChCus1=@b", nameConnection)
         Dim x As Integer
         Try
-            abc.Open()
-            xyz.Parameters.AddWithValue("BatChCus1", bname)
-            xyz.Parameters.AddWithValue("BatChCus1", mbname)
-            x = xyz.ExecuteNonQuery
+            nameConnection.Open()
+            nameCommand.Parameters.AddWithValue("BatChCus1", bname)
+            nameCommand.Parameters.AddWithValue("BatChCus1", mbname)
+            x = nameCommand.ExecuteNonQuery
 
         Catch ex As Exception
-            abc.Close()
+            nameConnection.Close()
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        abc.Close()
+        nameConnection.Close()
 
         Dim bcode As String = ItemCodeTextBox1.Text
         Dim mbcode As String = ItemCodeForBatchEdit.Text
-        Dim abc2 As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
-        Dim xyz2 As New System.Data.OleDb.OleDbCommand("Update BatchNoHead Set BatChCus2=@c where BatChCus2=@d", abc2)
+        Dim codeConnection As New System.Data.OleDb.OleDbConnection(LoadingFrm.DataLinkFilal.Text & ";Persist Security Info=True")
+        Dim codeCommand As New System.Data.OleDb.OleDbCommand("Update BatchNoHead Set BatChCus2=@c where BatChCus2=@d", codeConnection)
         Try
-            abc2.Open()
-            xyz2.Parameters.AddWithValue("BatChCus2", bcode)
-            xyz2.Parameters.AddWithValue("BatChCus2", mbcode)
-            Dim x2 As Integer = xyz2.ExecuteNonQuery
+            codeConnection.Open()
+            codeCommand.Parameters.AddWithValue("BatChCus2", bcode)
+            codeCommand.Parameters.AddWithValue("BatChCus2", mbcode)
+            Dim x2 As Integer = codeCommand.ExecuteNonQuery
 
         Catch ex As Exception
-            abc2.Close()
+            codeConnection.Close()
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        abc2.Close()
+        codeConnection.Close()
 
 
         Me.Validate()
