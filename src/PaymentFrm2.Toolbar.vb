@@ -164,13 +164,9 @@ donttotalwithout:
             ' 5, which gives 4 and leaves "2.50".
             LenTextBox.Text = (Val(LenTextBox.Text)) - 1
 
-            Dim Left1 As String
-            Left1 = FullAmtTxt.Text
-            LoadLetterTxt.Text = Microsoft.VisualBasic.Left(Left1, 1)
+            LoadLetterTxt.Text = Microsoft.VisualBasic.Left(FullAmtTxt.Text, 1)
 
-            Dim Right1 As String
-            Right1 = FullAmtTxt.Text
-            RightTextBox.Text = Microsoft.VisualBasic.Right(Right1, Val(LenTextBox.Text))
+            RightTextBox.Text = Microsoft.VisualBasic.Right(FullAmtTxt.Text, Val(LenTextBox.Text))
 
             FullAmtTxt.Text = RightTextBox.Text
 
@@ -192,53 +188,38 @@ donttotalwithout:
             If FullAmtTxt.Text = "" Then
                 inwordsseperatetimer.Enabled = False
 
-                Dim MajorDo As String
-                MajorDo = MajorTxt.Text
-
-                Dim anglo1 As Converter
-                Dim anglo2 As Converter
-                Dim anglo3 As Converter
-                Dim anglo4 As Converter
-
                 ' With no major digits, the jump to skipminor leaves InWords unchanged.
-                If MajorDo = String.Empty Then
+                If MajorTxt.Text = String.Empty Then
                     InWordsMajorTxt.Text = String.Empty
                     GoTo skipminor
                 Else
-                    ' CLng needs MajorDo to hold only the collected characters as a number.
-                    Dim input As Long = CLng(MajorDo)
+                    ' CLng needs MajorTxt to hold only the collected characters as a number.
+                    Dim input As Long = CLng(MajorTxt.Text)
                     ' Only "International" and "Asian" set the words. Any other mode keeps the
                     ' previous text.
                     If Form1.InwModeTextBox.Text = "International" Then
-                        anglo1 = New Converter(input, Converter.ConvertStyle.English)
-                        InWordsMajorTxt.Text = anglo1.Convert()
+                        InWordsMajorTxt.Text = New Converter(input, Converter.ConvertStyle.English).Convert()
                     End If
 
                     If Form1.InwModeTextBox.Text = "Asian" Then
-                        anglo2 = New Converter(input, Converter.ConvertStyle.Asian)
-                        InWordsMajorTxt.Text = anglo2.Convert()
+                        InWordsMajorTxt.Text = New Converter(input, Converter.ConvertStyle.Asian).Convert()
                     End If
                 End If
 
                 ' A minor part of "0" or "00" gives Val 0, so the minor words are skipped. The
                 ' sentence then ends after the major currency, as in "Twelve Dollars Only".
                 If Val(MinorTxt.Text) > 0 Then
-                    Dim MinorDo As String
-                    MinorDo = MinorTxt.Text
-
-                    If MinorDo = String.Empty Then
+                    If MinorTxt.Text = String.Empty Then
                         InWordsMinor.Text = String.Empty
                         GoTo skipminor
                     Else
-                        Dim input As Long = CLng(MinorDo)
+                        Dim input As Long = CLng(MinorTxt.Text)
                         If Form1.InwModeTextBox.Text = "International" Then
-                            anglo3 = New Converter(input, Converter.ConvertStyle.English)
-                            InWordsMinor.Text = anglo3.Convert()
+                            InWordsMinor.Text = New Converter(input, Converter.ConvertStyle.English).Convert()
                         End If
 
                         If Form1.InwModeTextBox.Text = "Asian" Then
-                            anglo4 = New Converter(input, Converter.ConvertStyle.Asian)
-                            InWordsMinor.Text = anglo4.Convert()
+                            InWordsMinor.Text = New Converter(input, Converter.ConvertStyle.Asian).Convert()
                         End If
                     End If
                 End If
