@@ -262,11 +262,9 @@ L0:
         End If
         ' Rows are renumbered 1..n in column 0 after every click, even when the line was rejected
         ' above.
-        Dim whatisid As Integer = 0
         For kb As Integer = 0 To PmrRcptMainDataGridView.RowCount - 1
 
-            PmrRcptMainDataGridView.Rows(whatisid).Cells(0).Value = whatisid + 1
-            whatisid = whatisid + 1
+            PmrRcptMainDataGridView.Rows(kb).Cells(0).Value = kb + 1
         Next
         ' The total is rebuilt from column 7 of every row rather than adding only the new amount.
         Dim tot As String = 0
