@@ -354,15 +354,15 @@ label7:
             PurBillDiscountTextBox.Text = BillDisVar
 
 
-            Dim VAR11 As String
+            Dim TotalAmt As String
 
-            VAR11 = 0
+            TotalAmt = 0
             For RowCounter4 = 0 To (MainDataGridView.RowCount - 1)
-                VAR11 = (VAR11) + (MainDataGridView.Rows(RowCounter4).Cells(15).Value)
+                TotalAmt = (TotalAmt) + (MainDataGridView.Rows(RowCounter4).Cells(15).Value)
             Next
             ' Gross amount is the summed line totals with tax removed and discount added back. For
             ' example, 212.8 − 22.8 + 10 = 200, which is quantity × rate.
-            TotalBillAmt.Text = Val(VAR11) - Val(TotalTaxTxt.Text) + Val(PurBillDiscountTextBox.Text)
+            TotalBillAmt.Text = Val(TotalAmt) - Val(TotalTaxTxt.Text) + Val(PurBillDiscountTextBox.Text)
 
 
             ' Net bill is gross plus the extra amount plus tax less discount. For example, 200 + 0
