@@ -92,7 +92,7 @@ Partial Public Class MainTransaction
                     Dim i1 = 0
                     ' Runs Count - 1 times and always removes index 0, so every row but the last
                     ' is removed; with 4 rows, three go and the last stays.
-                    For P1 = 0 To MainSingleDataGridView.Rows.Count - 2
+                    For i1 = 0 To MainSingleDataGridView.Rows.Count - 2
 
                         MainSingleDataGridView.Rows.RemoveAt(0)
                     Next
