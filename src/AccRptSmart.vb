@@ -108,7 +108,7 @@ Partial Public Class AccRptSmart
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub AllHeadFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub AccRptSmart_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Stops the stepping timer so it no longer advances through the heads.
         nextingtimer.Enabled = False
     End Sub

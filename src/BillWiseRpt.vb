@@ -31,7 +31,7 @@ Public Class BillWiseRpt
 
     End Sub
 #End Region
-    Private Sub BillSettleFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub BillWiseRpt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Writes the current user's short date format in the registry, which applies to every
         ' program that user runs, not only this form.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")

@@ -1,5 +1,5 @@
 Public Class COH2
-    Private Sub AllHeadFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub COH2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Sets the current user's short date pattern to dd/MM/yyyy.
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         RptGenTimeTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -131,11 +131,11 @@ Public Class COH2
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub AllHeadFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub COH2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
     End Sub
 
-    Private Sub AllHeadFrm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+    Private Sub COH2_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
         ' Stops ticks that would otherwise keep running against a closed form.
         nextingtimer.Enabled = False
     End Sub

@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 
 Public Class CahshONBank2
 
-    Private Sub AllHeadFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CahshONBank2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This writes the current user's short-date setting, and it stays after the form closes.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         Me.RptGenTimeTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -191,11 +191,11 @@ L0:
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub AllHeadFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub CahshONBank2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
 
     End Sub
 
-    Private Sub AllHeadFrm_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
+    Private Sub CahshONBank2_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
 
         nextingtimer.Enabled = False
     End Sub

@@ -221,7 +221,7 @@ Public Class ManufacturerFrm
         End If
     End Sub
 
-    Private Sub RackMasterFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub ManufacturerFrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0

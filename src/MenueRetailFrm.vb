@@ -1,12 +1,12 @@
 Partial Public Class MenueRetailFrm
     Inherits System.Windows.Forms.Form
 
-    Private Sub MenueFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub MenueRetailFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Runs on every activation, so the menu drops behind its sibling windows each time it gets
         ' focus and never covers a transaction window opened from it.
         Me.SendToBack()
     End Sub
-    Private Sub MenueFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MenueRetailFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The logo fills the menu area until a panel button replaces it.
         LogoPnl.Dock = DockStyle.Fill

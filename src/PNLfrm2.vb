@@ -32,7 +32,7 @@ Public Class PNLfrm2
 
     End Sub
 
-    Private Sub PNLfrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PNLfrm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         Me.TBTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
         Me.TBTableAdapter.Fill(Me.RPDataDataSet.TB)
@@ -68,7 +68,7 @@ L0:
         Close()
     End Sub
 
-    Private Sub PNLfrm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub PNLfrm2_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Stretches the border to the form size on every activation.
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height

@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 Public Class PayableFrm
 
-    Private Sub AllHeadFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub PayableFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' This writes the short-date format for the whole Windows user, not just this form.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
         RptGenTimeTblTableAdapter.Connection.ConnectionString = LoadingFrm.DataLinkFilal.Text
@@ -151,11 +151,11 @@ l0:
     End Sub
 
 
-    Private Sub AllHeadFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub PayableFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
     End Sub
 
-    Private Sub AllHeadFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub PayableFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         nextingtimer.Enabled = False
     End Sub
 End Class

@@ -55,7 +55,7 @@ Public Class PrevDealFrm
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
 
     End Sub
-    Private Sub PdateFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub PrevDealFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' This writes the current user's short date setting, which applies to every program run by
         ' that user.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -96,7 +96,7 @@ Public Class PrevDealFrm
         MainDataGridView.Sort(MainDataGridView.Columns(2), System.ComponentModel.ListSortDirection.Descending)
     End Sub
 
-    Private Sub PdateFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub PrevDealFrm_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         RectangleShape2.Width = Me.Width
         RectangleShape2.Height = Me.Height
         RectangleShape2.Left = 0

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 
 Public Class ReceivableFrm
 
-    Private Sub AllHeadFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReceivableFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Forces the current user's short date pattern to day/month/year. The tick handler puts
         ' NewTo's text straight into the date filter, so the filter depends on this pattern.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -154,10 +154,10 @@ L0:
 
     End Sub
 
-    Private Sub AllHeadFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub ReceivableFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
     End Sub
 
-    Private Sub AllHeadFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+    Private Sub ReceivableFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Disabling the timer here stops ticks from running after the form has closed.
         nextingtimer.Enabled = False
     End Sub

@@ -29,7 +29,7 @@ Public Class SalesProAnalFrm
         Me.Refresh()
     End Sub
 
-    Private Sub AnalysisSelectFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub SalesProAnalFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
     End Sub
 

@@ -22,7 +22,7 @@ Public Class StkFrm
         drag = False
         Me.Refresh()
     End Sub
-    Private Sub StockRptFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StkFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This changes the short date format for the current Windows user, which affects every
         ' program, not only this form.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -137,7 +137,7 @@ ERRWS:
 
     End Sub
 
-    Private Sub StockRptFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub StkFrm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
     End Sub
 
@@ -153,7 +153,7 @@ ERRWS:
 
     End Sub
 
-    Private Sub StockRptFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub StkFrm_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         ' This stops ticks after closing, including an early close through Button4.
         Sval.Enabled = False
     End Sub
