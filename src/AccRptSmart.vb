@@ -7,7 +7,7 @@ Partial Public Class AccRptSmart
     ''' Each tick handles one account head: it moves to the next head, totals its ledger entries up
     ''' to the chosen date, and may add one row to the report grid.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
         If headlist.Items.Count > 0 Then
             ' The index is advanced before filtering, so with nothing selected (-1) the first tick
             ' handles the first head.

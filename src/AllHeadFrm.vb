@@ -55,7 +55,7 @@ Public Class AllHeadFrm
     ''' Each tick handles one head, so the 1 ms timer walks the whole list without a blocking loop.
     ''' Load sets the index to -1 so the first tick lands on 0.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(sender As Object, e As EventArgs) Handles nextingtimer.Tick
         LedgerNamesMasterBindingSource.Filter = "LedgerName <> ' '"
 
         If headlist.Items.Count > 0 Then

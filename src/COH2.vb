@@ -25,7 +25,7 @@ Public Class COH2
         RptGenTimeTblBindingSource.EndEdit()
         Me.RptGenTimeTblTableAdapter.Update(Me.RPDataDataSet)
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
         If headlist.Items.Count > 0 Then
             headlist.SelectedIndex = headlist.SelectedIndex + 1
             ' The date from NewTo is written as an invariant date literal. Quotes in the name are

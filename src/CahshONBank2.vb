@@ -28,7 +28,7 @@ Public Class CahshONBank2
         Me.RptGenTimeTblBindingSource.EndEdit()
         Me.RptGenTimeTblTableAdapter.Update(Me.RPDataDataSet)
     End Sub
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(sender As Object, e As EventArgs) Handles nextingtimer.Tick
 
         Dim cou As Integer
 

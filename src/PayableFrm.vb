@@ -23,7 +23,7 @@ Public Class PayableFrm
         ' This saves DateTimePicker3's value to RptGenTimeTbl as the report time.
         Me.RptGenTimeTblTableAdapter.Update(RPDataDataSet)
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
         If headlist.Items.Count > 0 Then
 
             ' Load leaves the index at -1, so the first tick selects item 0.

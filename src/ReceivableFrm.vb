@@ -28,7 +28,7 @@ Public Class ReceivableFrm
         Me.RptGenTimeTblBindingSource.EndEdit()
         Me.RptGenTimeTblTableAdapter.Update(Me.RPDataDataSet)
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
+    Private Sub nextingtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nextingtimer.Tick
         If headlist.Items.Count > 0 Then
             headlist.SelectedIndex = +headlist.SelectedIndex + 1
             ' Doubling single quotes keeps account names containing an apostrophe valid in the
