@@ -5,7 +5,7 @@ Partial Public Class ACRptSelector
     ''' Each NEXT1 tick adds one heading row for the current L1 item. TittleHead must match one of
     ''' the three titles exactly, or the tick adds nothing and changes no timer.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NEXT1.Tick
+    Private Sub NEXT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NEXT1.Tick
 
         If TittleHead.Text = "Trial Balance" Then
             ' AddNew makes the new row current, so every CurrentRow write below goes to this

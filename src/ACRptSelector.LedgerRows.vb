@@ -8,7 +8,7 @@ Partial Public Class ACRptSelector
     ''' Each tick of NEXT3 handles one ledger, the current entry of L3. The three TittleHead tests
     ''' compare against distinct titles, so at most one branch runs per tick.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles NEXT3.Tick
+    Private Sub NEXT3_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles NEXT3.Tick
         If TittleHead.Text = "Trial Balance" Then
 
             ' Single quotes in the ledger name are doubled so the filter keeps it as one quoted

@@ -5,11 +5,11 @@ Partial Public Class ACRptSelector
 
     End Sub
 
-    Private Sub ListBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L3.Click
+    Private Sub L3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L3.Click
 
     End Sub
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NEXT2.Tick
+    Private Sub NEXT2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NEXT2.Tick
         ' Only ledger names of the type selected in L2 are listed.
         LedgerNamesMasterBindingSource.Filter = "LedgerType = '" & L2.Text & "'"
 
@@ -28,11 +28,11 @@ L0:
 
     End Sub
 
-    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L2.SelectedIndexChanged
+    Private Sub L2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L2.SelectedIndexChanged
 
     End Sub
 
-    Private Sub ListBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L2.Click
+    Private Sub L2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L2.Click
 
     End Sub
 
@@ -170,7 +170,7 @@ L0:
 
 
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Total1Cr.TextChanged
+    Private Sub Total1Cr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Total1Cr.TextChanged
 
     End Sub
 

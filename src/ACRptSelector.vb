@@ -42,7 +42,7 @@ Partial Public Class ACRptSelector
 
     End Sub
 
-    Private Sub TrailBalance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ACRptSelector_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Registry.SetValue changes the short-date format for the whole current Windows user, not
         ' just this program, and the change stays after the form closes.
         Registry.SetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", "dd/MM/yyyy")
@@ -65,7 +65,7 @@ Partial Public Class ACRptSelector
 
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L1.SelectedIndexChanged
+    Private Sub L1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L1.SelectedIndexChanged
 
     End Sub
 
@@ -82,7 +82,7 @@ Partial Public Class ACRptSelector
 
     End Sub
 
-    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L3.SelectedIndexChanged
+    Private Sub L3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L3.SelectedIndexChanged
 
 
     End Sub
