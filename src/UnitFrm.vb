@@ -240,21 +240,21 @@ Public Class UnitFrm
         End If
     End Sub
 
-    Private Sub DiscountBtn_Click(sender As Object, e As EventArgs) Handles HomeBtn.Click
+    Private Sub HomeBtn_Click(sender As Object, e As EventArgs) Handles HomeBtn.Click
         TabControl1.SelectedIndex = 0
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles NewBtn.Click
+    Private Sub NewBtn_Click(sender As Object, e As EventArgs) Handles NewBtn.Click
         TabControl1.SelectedIndex = 1
     End Sub
 
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
+    Private Sub EditBtn_Click(sender As Object, e As EventArgs) Handles EditBtn.Click
         TabControl1.SelectedIndex = 2
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
+    Private Sub DeleteBtn_Click(sender As Object, e As EventArgs) Handles DeleteBtn.Click
         TabControl1.SelectedIndex = 3
     End Sub
 
