@@ -210,7 +210,7 @@ vvd:
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempcombo.SelectedIndexChanged
+    Private Sub tempcombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempcombo.SelectedIndexChanged
 
     End Sub
 

@@ -74,7 +74,7 @@ Partial Public Class ItemFrm
     ''' Refresh rebuilds the whole form: it drops every control, recreates them and reruns Load. Any
     ''' unsaved entry on any tab is lost.
     ''' </summary>
-    Private Sub Button6_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshBtn.Click
+    Private Sub RefreshBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshBtn.Click
         DisposeOldControls()
         Me.Controls.Clear()
         Me.InitializeComponent()

@@ -552,7 +552,7 @@ Line1:
 
     End Sub
 
-    Private Sub Button7_Click_1(sender As System.Object, e As System.EventArgs) Handles OpeningBtn.Click
+    Private Sub OpeningBtn_Click(sender As System.Object, e As System.EventArgs) Handles OpeningBtn.Click
         ' SelectedIndex is zero-based, so 4 selects the fifth tab.
         TabControl1.SelectedIndex = 4
     End Sub

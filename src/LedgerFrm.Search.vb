@@ -345,7 +345,7 @@ Partial Public Class LedgerFrm
         End If
     End Sub
 
-    Private Sub DLedgerNamesMasterDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles LedgerNamesMasterDataGridView.DataError
+    Private Sub LedgerNamesMasterDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles LedgerNamesMasterDataGridView.DataError
 
         ' Each error context shows its own message. More than one can appear only if the contexts
         ' overlap.

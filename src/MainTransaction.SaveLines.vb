@@ -12,7 +12,7 @@ Partial Public Class MainTransaction
     ''' place in this method that disables SavingTimer, so ticks keep repeating until that branch
     ''' runs.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles SavingTimer.Tick
+    Private Sub SavingTimer_Tick(sender As Object, e As EventArgs) Handles SavingTimer.Tick
         ' Saves once inwordsseperatetimer has used up FullAmtTxt, so the header gets the amount in words.
         If FullAmtTxt.Text <> "" Then Exit Sub
 

@@ -161,7 +161,7 @@ L0:
     Private Sub Button19_Click_2(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Button19_Click_3(sender As Object, e As EventArgs) Handles AddtoLitBtn.Click
+    Private Sub AddtoLitBtn_Click(sender As Object, e As EventArgs) Handles AddtoLitBtn.Click
 
         MsgBox("Please use -ENTER- key on your keyboard to add items to list")
         Me.SmartSerchGridView.Focus()
