@@ -54,7 +54,7 @@ L0:
     Private Sub Sval_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sval.Tick
         ' Each tick values only the current item. Its movements are filtered from DateTimePicker4
         ' to DateTimePicker3, and the binding source then moves to the next item.
-        MainBindingSource.Filter = "MDate >= '" & DateTimePicker4.Text & "'and MDate <='" & DateTimePicker3.Text & "'and MItemCode = '" & ItemCodeTextBox.Text & "'"
+        MainBindingSource.Filter = "MDate >= '" & DateTimePicker4.Text & "'and MDate <='" & DateTimePicker3.Text & "'and MItemCode = '" & ItemCodeTextBox.Text.Replace("'", "''") & "'"
 
         Dim totalOutTx As String = 0
         For r As Integer = 0 To MainDataGridView2.RowCount - 1
@@ -117,7 +117,7 @@ L0:
     Private Sub ClosingStkTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosingStkTimer.Tick
         ' This is the same valuation as the opening pass, but it ends at DateTimePicker2, which
         ' gives the closing stock.
-        MainBindingSource.Filter = "MDate >= '" & DateTimePicker4.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode = '" & ItemCodeTextBox.Text & "'"
+        MainBindingSource.Filter = "MDate >= '" & DateTimePicker4.Text & "'and MDate <='" & DateTimePicker2.Text & "'and MItemCode = '" & ItemCodeTextBox.Text.Replace("'", "''") & "'"
 
         Dim totalOutTx As String = 0
         For r As Integer = 0 To MainDataGridView2.RowCount - 1
