@@ -229,9 +229,11 @@ Public Class ReportTests
         m.Button9.PerformClick()
         Assert.True(WaitFor(shown, 30))
         Dim balance = Function(type As String) CDec(Scalar("SELECT IFNULL(SUM(LedDebit - LedCredit), 0) FROM LedgerMaster WHERE LedName IN (SELECT LedgerName FROM LedgerNamesMaster WHERE LedgerType = '" & type & "')"))
-        Assert.Equal({balance("CASH"), balance("BANK"), balance("CUSTOMER"), balance("SUPPLIER")}, {m.Cash, m.bank, m.customer, m.supplier}.Select(Function(t) CDec(t.Text)))
+        ' The dashboard shows each amount to the two decimal places set, rounded half away from zero.
+        Dim shownAs = Function(amount As Decimal) Math.Round(amount, 2, MidpointRounding.AwayFromZero)
+        Assert.Equal({shownAs(balance("CASH")), shownAs(balance("BANK")), shownAs(balance("CUSTOMER")), shownAs(balance("SUPPLIER"))}, {m.Cash, m.bank, m.customer, m.supplier}.Select(Function(t) CDec(t.Text)))
         Dim stock = CDec(Scalar("SELECT IFNULL(SUM((SELECT IFNULL(SUM(IFNULL(MQtyIn, 0) - IFNULL(MQtyOut, 0)), 0) FROM Main WHERE MItemCode = ItemCode) * ItemCostPrice * (1 + IFNULL(ItemTaxPer, 0) / 100)), 0) FROM ItemMaster"))
-        Assert.Equal(stock, CDec(m.StockValTxt.Text))
+        Assert.Equal(shownAs(stock), CDec(m.StockValTxt.Text))
     End Sub
 
     <Fact>
