@@ -102,16 +102,16 @@ Public Class HeadReportFrm2
         loadinglist.SelectedIndex = -1
 
         tempcombo.Items.Clear()
-        Dim templatePath As String = System.Environment.CurrentDirectory + "\Templates\Reports\Head"
-        ' Throws if Templates\Reports\Head is missing. The path is resolved from the current
-        ' directory, not the program folder.
-        Dim files As String() = System.IO.Directory.GetFiles(templatePath)
+        Dim templatePath As String = My.Application.Info.DirectoryPath + "\Templates\Reports\Head"
+        ' Throws if Templates\Reports\Head is missing. The path is resolved from the program
+        ' folder, not the current directory, and only .rdlc report templates are listed.
+        Dim files As String() = System.IO.Directory.GetFiles(templatePath, "*.rdlc")
         For Each foundFile As String In files
             tempcombo.Items.Add(Path.GetFileNameWithoutExtension(foundFile))
         Next
         'If Printing Function Then USing This Option
         If CheckBox1.Checked Then
-            ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\Head\" + tempcombo.Text + ".rdlc"
+            ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\Head\" + tempcombo.Text + ".rdlc"
         End If
 
 
@@ -326,7 +326,7 @@ vvd:
             ' The template from tempcombo is applied only while CheckBox1 is checked. The text
             ' still toggles either way.
             If CheckBox1.Checked Then
-                ReportViewer1.LocalReport.ReportPath = System.Environment.CurrentDirectory + "\Templates\Reports\Head\" + tempcombo.Text + ".rdlc"
+                ReportViewer1.LocalReport.ReportPath = My.Application.Info.DirectoryPath + "\Templates\Reports\Head\" + tempcombo.Text + ".rdlc"
                 TabControl1.SelectedTab = TabPage2
                 ReportViewer1.RefreshReport()
             End If
