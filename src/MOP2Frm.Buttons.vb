@@ -32,10 +32,13 @@ Partial Public Class MOP2Frm
     End Sub
 
 
+    Private panelLoaded As Boolean
+
     ''' <summary>
     ''' Activated fires each time the form regains focus. The panel choice, and for MIXED the split
-    ''' amounts, are reloaded from MainTransaction every time. An empty mode falls back to cash. An
-    ''' unrecognised mode leaves the current panel as it is.
+    ''' amounts, are loaded from MainTransaction on the first activation only, so a panel or amounts
+    ''' the user changed are kept. An empty mode falls back to cash. An unrecognised mode leaves the
+    ''' current panel as it is.
     ''' </summary>
     Private Sub MOP2Frm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' The rectangle is resized to the form on every activation, so it always outlines the full
@@ -46,6 +49,8 @@ Partial Public Class MOP2Frm
         RectangleShape2.Top = 0
         Me.BackColor = Color.White
         MainTransaction.inwordsseperatetimer.Enabled = True
+        If panelLoaded Then Exit Sub
+        panelLoaded = True
 
 
         If MainTransaction.MSMOPTextBox.Text = "" Then
