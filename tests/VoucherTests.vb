@@ -321,6 +321,27 @@ Public Class VoucherTests
         End Using
     End Sub
 
+    ' The payment panel the user chose stays when the payment window is activated again (after another window).
+    <Fact>
+    Public Sub ChosenPaymentPanelStaysWhenThePaymentWindowIsActivatedAgain()
+        Prepare()
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem"))
+            AddLine(m, "VchT Item One", 1)
+            m.SaveButn.PerformClick()
+            Assert.True(WaitFor(Function() Forms.MOP2Frm.Visible), "no payment window")
+            Dim p = Forms.MOP2Frm
+            p.MOPBankMenueBtn.PerformClick()
+            m.Activate()
+            Pump()
+            p.Activate()
+            Pump()
+            Assert.True(p.BankPanel.Visible)
+            Assert.False(p.CashPannel.Visible)
+            Assert.Empty(boxes.Texts)
+        End Using
+    End Sub
+
     ' The touch screen: an item found by its code, a quantity on the keypad, Add puts the line on the open voucher.
     <Fact>
     Public Sub TouchScreenAddsTheChosenItemWithItsQuantity()
