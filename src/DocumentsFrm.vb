@@ -111,7 +111,7 @@ Public Class DocumentsFrm
     End Sub
 
     Private Sub SaveBtn_Click(sender As Object, e As EventArgs) Handles SaveBtn.Click
-        ' Any error jumps to L0 and ends silently, so "Saved" shows only when UpdateAll succeeded.
+        ' Any error jumps to L0 and shows its description, so "Saved" shows only when UpdateAll succeeded.
         On Error GoTo L0
         ' Validate must run before EndEdit so the bound picture box writes its image into the row.
         Me.Validate()
@@ -119,7 +119,9 @@ Public Class DocumentsFrm
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
         Me.AttachTableAdapter.Fill(Me.RPDataDataSet.Attach)
         MsgBox("Saved")
+        Exit Sub
 L0:
+        MsgBox(Err.Description)
     End Sub
 
     Private Sub DelBtn_Click(sender As Object, e As EventArgs) Handles DelBtn.Click
