@@ -4,9 +4,10 @@ Partial Public Class UserAccountFrm
     ''' <summary>
     ''' Creates one staff account from the form's inputs. It first checks that both text boxes are
     ''' filled and that the signed-in user is not blocked for this screen. It then adds one
-    ''' UserSingle row and 57 UserPermissions rows, every flag set to "Allow", saves both tables,
-    ''' and rebuilds the form so it is empty for the next entry. A rejected attempt returns before
-    ''' any row is added, so the data set is left untouched.
+    ''' UserSingle row and 57 UserPermissions rows, every flag set to "Allow" except those the
+    ''' signed-in user has as "Block", saves both tables, and rebuilds the form so it is empty for
+    ''' the next entry. A rejected attempt returns before any row is added, so the data set is left
+    ''' untouched.
     ''' </summary>
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         ' Only an exactly empty string counts as missing; a name or password of spaces passes this
@@ -53,8 +54,8 @@ Partial Public Class UserAccountFrm
             ' Changing the spelling in this list alone, including "Recipt Note" and "Sales Prise
             ' Display", would leave the new user with no matching row for that screen.
             UserPermissionsDataGridView.CurrentRow.Cells(1).Value = "Purchase"
-            ' All seven flag cells get "Allow". The only deny value this handler tests for is
-            ' "Block", so every right in each row is granted.
+            ' All seven flag cells get "Allow" here. The flags the signed-in user has as "Block" are
+            ' set to "Block" after the last row, so no right he lacks is granted.
             UserPermissionsDataGridView.CurrentRow.Cells(2).Value = "Allow"
             UserPermissionsDataGridView.CurrentRow.Cells(3).Value = "Allow"
             UserPermissionsDataGridView.CurrentRow.Cells(4).Value = "Allow"
@@ -64,8 +65,8 @@ Partial Public Class UserAccountFrm
             UserPermissionsDataGridView.CurrentRow.Cells(8).Value = "Allow"
 
             ' Every following block repeats the same nine cell writes with only the name in cell 1
-            ' changed. The full list is 57 names, giving 57 rows × 7 flags = 399 "Allow" values
-            ' per new user.
+            ' changed. The full list is 57 names, giving 57 rows × 7 flags = 399 values per new
+            ' user, each "Allow" until the signed-in user's blocks are copied after the last row.
             UserPermissionsBindingSource.AddNew()
             UserPermissionsDataGridView.CurrentRow.Cells(0).Value = TextBox1.Text
             UserPermissionsDataGridView.CurrentRow.Cells(1).Value = "Sales"
@@ -610,8 +611,8 @@ Partial Public Class UserAccountFrm
             UserPermissionsDataGridView.CurrentRow.Cells(7).Value = "Allow"
             UserPermissionsDataGridView.CurrentRow.Cells(8).Value = "Allow"
 
-            ' This row is granted like every other, so the new account starts with the same
-            ' "Allow" values for user accounts as for everything else.
+            ' This row is written like every other, so the new account starts with the same
+            ' values for user accounts as for everything else: "Allow" less the creator's blocks.
             UserPermissionsBindingSource.AddNew()
             UserPermissionsDataGridView.CurrentRow.Cells(0).Value = TextBox1.Text
             UserPermissionsDataGridView.CurrentRow.Cells(1).Value = "User Accounts"
@@ -657,7 +658,7 @@ Partial Public Class UserAccountFrm
             UserPermissionsDataGridView.CurrentRow.Cells(8).Value = "Allow"
 
             ' The three price-display rows are written the same way as voucher rows, with all
-            ' seven flags set to "Allow".
+            ' seven flags set to "Allow" and the creator's blocks copied after the last row.
             UserPermissionsBindingSource.AddNew()
             UserPermissionsDataGridView.CurrentRow.Cells(0).Value = TextBox1.Text
             UserPermissionsDataGridView.CurrentRow.Cells(1).Value = "Cost Price Display"
@@ -695,6 +696,21 @@ Partial Public Class UserAccountFrm
             ' be a pending new row and be left out of the update.
             Me.Validate()
             Me.UserPermissionsBindingSource.EndEdit()
+            ' The new user gets no right the signed-in user lacks: every flag that is "Block" on one
+            ' of his rows becomes "Block" on the new user's row for the same voucher. The rows are
+            ' walked one by one: a Select here would leave an index by which the new rows are then
+            ' saved, out of the order above.
+            For Each own As DataRow In Me.RPDataDataSet.UserPermissions.Rows
+                If own("UserName").ToString() = Form1.UserLabel.Text Then
+                    For Each added As DataRow In Me.RPDataDataSet.UserPermissions.Rows
+                        If added.RowState = DataRowState.Added AndAlso added("UserName").ToString() = TextBox1.Text AndAlso added("PerVoucher").ToString() = own("PerVoucher").ToString() Then
+                            For Each flag As String In {"PerView", "PerNew", "PerEdit", "PerDelete", "PerDateEdit", "PerPrint", "PerSettings"}
+                                If own(flag).ToString() = "Block" Then added(flag) = "Block"
+                            Next
+                        End If
+                    Next
+                End If
+            Next
 
 
             ' The UserSingle row is still pending from its AddNew until this EndEdit, because
