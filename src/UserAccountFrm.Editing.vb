@@ -144,6 +144,7 @@ Partial Public Class UserAccountFrm
         ' UpdateAll writes every table the manager tracks in the shared dataset.
         Me.Validate()
         Me.UserPermissionsBindingSource.EndEdit()
+        Me.UserPermissionsBindingSource1.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.RPDataDataSet)
 
         Me.Validate()
