@@ -52,6 +52,24 @@ Public Class SettingsTests
                 boxes.Texts.Clear()
                 Forms.Form1.UnitHeadToolStripMenuItem.PerformClick()
                 Assert.True(WaitFor(Function() boxes.Texts.Contains("User Permission Denied")))
+                ' A user he creates gets no right that he lacks himself.
+                Dashboard(Forms.MenueRetailFrm.UserAccounts)
+                users = Forms.UserAccountFrm
+                users.NewBtn.PerformClick()
+                users.TextBox1.Text = "S16Helper"
+                users.TextBox2.Text = "pw3"
+                users.ComboBox1.Text = "User"
+                users.Button3.PerformClick()
+                Assert.Equal("Block", Scalar("SELECT PerView FROM UserPermissions WHERE UserName = 'S16Helper' AND PerVoucher = 'Unit Head'"))
+                Assert.Equal("Allow", Scalar("SELECT PerView FROM UserPermissions WHERE UserName = 'S16Helper' AND PerVoucher = 'Sales'"))
+                ' A new name that differs only in its capitals reaches all his rows, the last one of the table too.
+                users.HomeBtn.PerformClick()
+                users.ListBox1.SelectedIndex = users.ListBox1.FindStringExact("S16Helper")
+                users.EditBtn.PerformClick()
+                users.SingUserNameTextBox.Text = "S16HELPER"
+                users.Button6.PerformClick()
+                Assert.Equal(57L, Scalar("SELECT COUNT(*) FROM UserPermissions WHERE UserName = 'S16HELPER'"))
+                users.Button4.PerformClick()
             Finally
                 ' The log-in arms the dashboard's refresh again (past its once-only tick it never stops): what it began ends.
                 Forms.Form1.UserLabel.Text = "Admin"
