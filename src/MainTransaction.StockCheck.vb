@@ -109,9 +109,11 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Numeric columns 5 to 15 get the key filter below while a cell is being edited.
+    ''' Numeric columns 5 to 15 get the key filter below while a cell is being edited. The grid can reuse
+    ''' one editing TextBox for every cell, so the filter is taken off first and other columns take any key.
     ''' </summary>
     Private Sub MainDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles MainDataGridView.EditingControlShowing
+        If TypeOf e.Control Is TextBox Then RemoveHandler CType(e.Control, TextBox).KeyPress, AddressOf TextBox_keyPress
         If MainDataGridView.CurrentCell.ColumnIndex = 5 Then
             AddHandler CType(e.Control, TextBox).KeyPress, AddressOf TextBox_keyPress
         End If
@@ -140,9 +142,6 @@ L0:
             AddHandler CType(e.Control, TextBox).KeyPress, AddressOf TextBox_keyPress
         End If
         If MainDataGridView.CurrentCell.ColumnIndex = 14 Then
-            AddHandler CType(e.Control, TextBox).KeyPress, AddressOf TextBox_keyPress
-        End If
-        If MainDataGridView.CurrentCell.ColumnIndex = 15 Then
             AddHandler CType(e.Control, TextBox).KeyPress, AddressOf TextBox_keyPress
         End If
         If MainDataGridView.CurrentCell.ColumnIndex = 15 Then
