@@ -302,10 +302,11 @@ NULFix5:
             End If
 
             ' The totals above already include this row and are not rebuilt after it is removed
-            ' from MainBindingSource.
+            ' from MainBindingSource. The row is removed once the grid has finished ending the edit
+            ' (and moving on, for Enter or Tab), so the row itself is taken now.
             If ZeroValueItemEntryTextBox.Text = "Reject" And MainDataGridView.CurrentRow.Cells(15).Value = 0 Then
                 MsgBox("Zero Value Entry Not Accepetd")
-                MainBindingSource.RemoveCurrent()
+                BeginInvoke(New Action(Of Object)(AddressOf MainBindingSource.Remove), MainDataGridView.CurrentRow.DataBoundItem)
                 SearchText2.Focus()
             End If
         End If
