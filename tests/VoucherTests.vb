@@ -217,6 +217,31 @@ Public Class VoucherTests
         End Using
     End Sub
 
+    ' With the voucher setting "Zero Value Item Entry" at "Reject", a price of 0 typed into the first line and Enter,
+    ' which moves on to the next line: that line is taken off, the other stays.
+    <Fact>
+    Public Sub ZeroPricedLineIsRejectedOnEnter()
+        Prepare()
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem"))
+            Setting(m, Sub(s) s.ZeroValueItemEntryComboBox.SelectedItem = "Reject")
+            Try
+                m = Open(Menu("SalesPOSBillingToolStripMenuItem"))
+                AddLine(m, "VchT Item One", 1)
+                AddLine(m, "VchT Item Two", 2)
+                m.MainDataGridView.CurrentCell = m.MainDataGridView.Rows(0).Cells(6)
+                m.MainDataGridView.BeginEdit(True)
+                m.MainDataGridView.EditingControl.Text = "0"
+                GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.MainDataGridView.EditingControl, {Keys.Enter})
+                Pump()
+                Assert.Equal("Zero Value Entry Not Accepetd", boxes.Texts.Last())
+                Assert.Equal("VchT Item Two", m.MainDataGridView.Rows.Cast(Of DataGridViewRow)().Single().Cells(2).Value)
+            Finally
+                Setting(m, Sub(s) s.ZeroValueItemEntryComboBox.SelectedItem = "Warn")
+            End Try
+        End Using
+    End Sub
+
     Private Shared Function Menu(name As String) As Action
         Return Sub() CType(GetType(RetailPlus.Form1).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.Form1), ToolStripMenuItem).PerformClick()
     End Function
@@ -536,6 +561,25 @@ Public Class VoucherTests
         End Using
         Assert.Equal("VT1 4 12 " & Customer & "|VT2 1 30 " & Customer, Scalar("SELECT group_concat(MItemCode || ' ' || CAST(MQty AS INTEGER) || ' ' || CAST(MSrate AS INTEGER) || ' ' || MParty, '|') FROM (SELECT * FROM Main WHERE MVoucherMode = 'Sales' AND MPurInv = " & no & " ORDER BY ID)"))
         Assert.Equal(empty, Scalar("SELECT count(*) FROM Main WHERE MItemCode IS NULL"))
+    End Sub
+
+    ' The price columns take digits only, the item name cell letters too, also in the same editing box: the .NET grid
+    ' shows one box for every text cell (Mono makes a new one each time), here shown for a price, then the item name.
+    <Fact>
+    Public Sub ItemNameTakesLettersInTheBoxAPriceWasTypedIn()
+        Prepare()
+        Using boxes As New MessageBoxes
+            Dim m = Open(Menu("SalesPOSBillingToolStripMenuItem")), box As New DataGridViewTextBoxEditingControl()
+            AddLine(m, "VchT Item One", 1)
+            For Each column In {6, 2}
+                m.MainDataGridView.CurrentCell = m.MainDataGridView.CurrentRow.Cells(column)
+                GetType(DataGridView).GetMethod("OnEditingControlShowing", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.MainDataGridView, {New DataGridViewEditingControlShowingEventArgs(box, m.MainDataGridView.DefaultCellStyle)})
+                Dim letter As New KeyPressEventArgs("a"c)
+                GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {letter})
+                Assert.Equal(column = 6, letter.Handled)
+            Next
+            Assert.Empty(boxes.Texts)
+        End Using
     End Sub
 
     ' A party with a 10% discount on a sales return, a purchase return and a purchase order: the discount is taken of
