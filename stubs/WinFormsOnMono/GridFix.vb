@@ -18,6 +18,7 @@ Namespace Global.RetailPlus
         Private Shared ReadOnly onPosition As MethodInfo = GetType(DataGridView).GetMethod("OnListPositionChanged", flags)
         Private Shared ReadOnly newRow As FieldInfo = GetType(DataGridView).GetField("editing_row", flags)
         Private Shared ReadOnly firstShown As FieldInfo = GetType(DataGridView).GetField("first_row_index", flags)
+        Private Shared ReadOnly currentAddress As FieldInfo = GetType(DataGridView).GetField("currentCellAddress", flags)
         Private Shared ReadOnly context As FieldInfo = GetType(Control).GetField("binding_context", flags)
         Private Shared ReadOnly positionHandlers As FieldInfo = GetType(BindingManagerBase).GetField("onPositionChangedHandler", flags)
         Private Shared ReadOnly listHandlers As FieldInfo = GetType(CurrencyManager).GetField("ListChanged", flags)
@@ -150,12 +151,15 @@ Namespace Global.RetailPlus
         ' Mono's DataView tells once more of a row that AddNew added when it commits it (.NET's doesn't): the grid, which
         ' has the row already, isn't told again. A current row that leaves the list hands the current cell to the row
         ' after it, and where that is the new row, Mono takes it for a row the user began (it adds one to the list): as
-        ' on .NET, the row before it takes the current cell then.
+        ' on .NET, the row before it takes the current cell then. A row that leaves above the current one moves the
+        ' current cell's address up with its row, as on .NET (Mono keeps the old one, and Enter or Tab then fails).
         Private Sub Changed(sender As Object, e As ListChangedEventArgs)
             If sender IsNot heardFrom OrElse removing Then Return
             Dim c = grid.CurrentCell
             If e.ListChangedType = ListChangedType.ItemDeleted AndAlso c IsNot Nothing AndAlso c.RowIndex = e.NewIndex AndAlso e.NewIndex > 0 AndAlso grid.NewRowIndex = e.NewIndex + 1 Then Shown(Sub() grid.CurrentCell = grid(c.ColumnIndex, e.NewIndex - 1))
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse Rows() < heardFrom.Count Then Shown(Sub() changes(sender, e))
+            c = grid.CurrentCell
+            If e.ListChangedType = ListChangedType.ItemDeleted AndAlso c IsNot Nothing AndAlso grid.CurrentCellAddress.Y <> c.RowIndex Then currentAddress.SetValue(grid, New Point(c.ColumnIndex, c.RowIndex))
             If pending Then Moved(sender, e)
         End Sub
 
