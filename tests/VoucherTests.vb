@@ -236,6 +236,12 @@ Public Class VoucherTests
                 Pump()
                 Assert.Equal("Zero Value Entry Not Accepetd", boxes.Texts.Last())
                 Assert.Equal("VchT Item Two", m.MainDataGridView.Rows.Cast(Of DataGridViewRow)().Single().Cells(2).Value)
+                ' The line left takes a price and Tab moves on from it.
+                m.MainDataGridView.BeginEdit(True)
+                m.MainDataGridView.EditingControl.Text = "5"
+                GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.MainDataGridView.EditingControl, {Keys.Tab})
+                Pump()
+                Assert.Equal(New Point(7, 0), m.MainDataGridView.CurrentCellAddress)
             Finally
                 Setting(m, Sub(s) s.ZeroValueItemEntryComboBox.SelectedItem = "Warn")
             End Try
